@@ -1,0 +1,54 @@
+Public Class Fen_misesES
+
+    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
+
+        ' A missing or unreadable Bain2.rtf, looked up relative to the current directory, jumps to
+        ' L0 to ask the user where it is.
+        On Error GoTo L0
+        Texte.LoadFile("Bain2.rtf")
+        Exit Sub
+L0:
+
+        Dim fichier_sans_chemin
+        Dim chemin As String = ""
+        OpenFileDialog1.Title = "Ficher ""Bain2.rtf"" introuvable, préciser le chemin"
+        ' LoadFile(path) accepts only RTF content, so the dialog offers .rtf files only.
+        OpenFileDialog1.Filter = "(*.rtf)|*.rtf"
+        OpenFileDialog1.ShowDialog()
+        If OpenFileDialog1.FileName <> "" Then
+            chemin = OpenFileDialog1.FileName
+            If chemin <> "" Then
+                fichier_sans_chemin = extrait_nom_fichier(chemin)
+                Texte.LoadFile(CStr(fichier_sans_chemin))
+            End If
+        End If
+
+    End Sub
+
+    ''' <summary>
+    ''' Shows Bain1.rtf, with the same fallback prompt as Button2_Click.
+    ''' </summary>
+    Sub affiche()
+        On Error GoTo L0
+        Texte.LoadFile("Bain1.rtf")
+        Exit Sub
+L0:
+
+        Dim fichier_sans_chemin
+        Dim chemin As String = ""
+        OpenFileDialog1.Title = "Ficher ""Bain1.rtf"" introuvable, préciser le chemin"
+        OpenFileDialog1.Filter = "(*.rtf)|*.rtf"
+        OpenFileDialog1.ShowDialog()
+        If OpenFileDialog1.FileName <> "" Then
+            chemin = OpenFileDialog1.FileName
+            If chemin <> "" Then
+                fichier_sans_chemin = extrait_nom_fichier(chemin)
+                Texte.LoadFile(CStr(fichier_sans_chemin))
+            End If
+        End If
+    End Sub
+
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+        affiche()
+    End Sub
+End Class

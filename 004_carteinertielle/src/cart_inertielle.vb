@@ -382,7 +382,7 @@ Public Class cart_inertielle
         ' calcul et tracé de la limite basse
         If Not donnnees_carte.pas_de_tolerance Then
 
-            hauteurLI = Int(Ly_graf - (donnnees_carte.LSS - donnnees_carte.LIS) * hauteur)
+            hauteurLI = Int(Ly_graf - (donnnees_carte.LSS - donnnees_carte.cible) * hauteur)
             hauteurLS = CInt((donnnees_carte.LSS - donnnees_carte.LIS) * hauteur)
             g.FillRectangle(New SolidBrush(couleur_jaune), Lx_min, hauteurLI, largcadre + 10, hauteurLS)
             g.DrawLine(Pens.Red, Lx_min, hauteurLI, Lx_min + largcadre + 10, hauteurLI)
@@ -466,10 +466,8 @@ Public Class cart_inertielle
         Dim dashValues() As Single = {5, 3, 5, 3}
         PenR.DashPattern = dashValues
         g.DrawLine(PenR, Lx_min, hauteurLI, Lx_max, hauteurLI)
-        If i = 0 Then
-            chainefor = Format(donnnees_carte.cible, chainefor2)
-            g.DrawString(chainefor, petite_police, traitN, 14, hauteurLI - 5)
-        End If
+        chainefor = Format(donnnees_carte.cible, chainefor2)
+        g.DrawString(chainefor, petite_police, traitN, 14, hauteurLI - 5)
 L0:
     End Sub
 

@@ -683,7 +683,7 @@ L0:
                     Dim val_min1, val_max1 As Double
                     val_max1 = don.Tableau.InverseLeftProbability(0.75)
                     val_min1 = don.Tableau.InverseLeftProbability(0.25)
-                    For Each val In don.Tableau
+                    For Each val As Double In don.Tableau
                         ' Whiskers reach the farthest values within 1.5 × IQR of the quartiles;
                         ' values beyond stay outside the whiskers.
                         If val <= don.Tableau.InverseLeftProbability(0.75) + 1.5 * (don.Tableau.InverseLeftProbability(0.75) - don.Tableau.InverseLeftProbability(0.25)) Then

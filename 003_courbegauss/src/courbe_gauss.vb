@@ -34,7 +34,7 @@ Public Class courbe_gauss
     Public français() As String = New String() {"", "LSS", "LIS", "Cible", "% hors Maxi", "% hors Mini", "Inertie"}
     Public anglais() As String = New String() {"", "USL", "LSL", "Target", "% over USL", "% under LSL", "Inertia"}
     Public Japonais() As String = New String() {"", "USL", "LSL", "目標値", "USLを超える％", "LSLの下での％", "慣性"}
-    Public Allemand() As String = New String() {"", "OTG", "UTG", "Sollwert", "Anzeige Gaussverteilung", "% unter UTG", "Trägheit"}
+    Public Allemand() As String = New String() {"", "OTG", "UTG", "Sollwert", "% über OTG", "% unter UTG", "Trägheit"}
     Public Espagnol() As String = New String() {"", "USL", "LSL", "Objetivo", "% sobre USL", "% por debajo de LSL", "Inercia"}
     Public Italien() As String = New String() {"", "USL", "LSL", "Obiettivo", "% oltre USL", "% sotto LSL", "Inerzia"}
     Public Langue() As String
@@ -85,8 +85,8 @@ Public Class courbe_gauss
             ' Value 100 means the mean is on cible, so init always starts the bar at 100. A result
             ' outside 0 to 210 raises an error, which On Error skips.
             scroll_moy.Value = arrondi(100 + (.moyenne - .cible) * 100 / (1.3 * (.LSS - .cible)))
-            ' Value 100 means sigma = tolerance / 6, which init sets.
-            Scroll_sig.Value = arrondi(100 * (.sigma / ((.LSS - .LSI) / 6)))
+            ' Value 100 means sigma = tolerance / 6, which init sets; same mapping as Scroll_sig_Scroll.
+            Scroll_sig.Value = arrondi(202 - 102 * (.sigma / ((.LSS - .LSI) / 6)))
         End With
 
     End Sub
@@ -352,9 +352,9 @@ Public Class courbe_gauss
 
     Private Sub Scroll_sig_Scroll(ByVal sender As Object, ByVal e As System.Windows.Forms.ScrollEventArgs) Handles Scroll_sig.Scroll
         With co
-            ' Value 101 gives sigma = tolerance / 6, so Cp is 1. Lower values widen the spread:
-            ' value 1 doubles it, so Cp is 0.5.
-            .sigma = (201 - Scroll_sig.Value) / 100 * ((.LSS - .LSI) / 6)
+            ' Value 100 gives sigma = tolerance / 6, so Cp is 1. Lower values widen the spread:
+            ' value 0 gives Cp about 0.5; the bar's last reachable value, 201, gives Cp 102.
+            .sigma = (202 - Scroll_sig.Value) / 102 * ((.LSS - .LSI) / 6)
             Histo1.Refresh()
         End With
     End Sub
@@ -383,7 +383,7 @@ Public Class courbe_gauss
         With co
             ' In inertia mode (type > 2) sigma is set to Imax, which gives Cpi 1 when centred.
             If .type < 3 Then .sigma = (.LSS - .LSI) / 6 Else .sigma = .Imax
-            Scroll_sig.Value = arrondi(100 * (.sigma / ((.LSS - .LSI) / 6)))
+            Scroll_sig.Value = arrondi(202 - 102 * (.sigma / ((.LSS - .LSI) / 6)))
             Histo1.Refresh()
         End With
     End Sub

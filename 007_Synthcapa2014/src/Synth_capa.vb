@@ -804,6 +804,7 @@ Public Class Synth_capa
             .Legends.Clear()
             .Titles.Clear()
             .ChartAreas.Clear()
+            .Annotations.Clear()
 
             '-------------------------------------
             ' mise en place de la légende                                    
@@ -1023,7 +1024,7 @@ Public Class Synth_capa
                     Case Math_Stat_C.Capabilite.type_distrib.loi_lognormal3
                         Dim pas As Double = SD1.nb_valeur * SD1.Largeur
                         p_p3 = resultat.p_value
-                        resultat.tableau_trace_courbe(SD1.Largeur)
+                        resultat.tableau_trace_courbe(pas)
                         X = resultat.CX
                         Y = resultat.CY
                         .Series(valeurlue).Points.DataBindXY(X, Y)
@@ -2657,7 +2658,7 @@ Public Class Synth_capa
             DataGridView1(0, 28).ToolTipText = getString("String72")
 
             fusionne_cellule(2, 19, 1)
-            DataGridView1(2, 18).Value = getString("String73").ToUpper()
+            DataGridView1(2, 19).Value = getString("String73").ToUpper()
 
             DataGridView1(2, 19).Style.BackColor = gris1
 

@@ -197,7 +197,7 @@ Partial Public Class Form_principale
                 If Total_prod = 30 Then
                     MsgBox("Ce logiciel est limité à 30 pièces pour la démonstration", vbOKOnly, "Version Démonstration")
                     Production.Enabled = False
-                    Exit Sub
+                    Exit For
                 End If
             End If
             If Total_prod < maxi Then
@@ -216,9 +216,10 @@ Partial Public Class Form_principale
                 prod_outil += 1
                 Calc_cotes()          'à la réalisation d'une pièce on calcule ses cotes + usure outil
             Else
-                Exit Sub
+                Exit For
             End If
         Next i
+        If i = 1 Then Exit Sub
 
         ' The largest value a user can reach is Maximum - LargeChange + 1, so this makes the
         ' reachable maximum equal Total_prod.
@@ -510,7 +511,7 @@ ici:
     Private Sub aff_cartes_Click(sender As Object, e As EventArgs) Handles aff_cartes.Click
         On Error Resume Next
         If IsArray(Tab_cart) Then
-            Form_cartes2.num_cotes = 1                 '1ère côte par défaut
+            Form_cartes2.num_cotes = 0                 '1ère côte par défaut
             Form_cartes2.Show()
         End If
     End Sub

@@ -355,8 +355,8 @@ Module Init
         valeurs_théo(5) += 0.05
 
         ' definition de la matrice d'incidence
-        For I = 1 To 11
-            For J = 1 To 9
+        For I = 1 To 12
+            For J = 1 To 10
                 Matrice_incidence(I, J) = 0
             Next J
         Next I

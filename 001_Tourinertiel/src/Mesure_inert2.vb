@@ -12,6 +12,7 @@ Partial Public Class Mesure_inert2
     Private rouge As New DataGridViewCellStyle
     Private blanc As New DataGridViewCellStyle
     Dim car As Image
+    Dim piece_mesuree As Short
     Public Function AppPath(EndWithBackSlach As Boolean) As String
         Dim ApplicationPath As String = Windows.Forms.Application.ExecutablePath
         If EndWithBackSlach Then
@@ -45,6 +46,7 @@ Partial Public Class Mesure_inert2
         GridView1.BackgroundColor = Me.BackColor
         GridView1.BorderStyle = BorderStyle.None
         GridView1.ColumnHeadersDefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
+        GridView1.AllowUserToAddRows = False
         GridView1.RowCount = UBound(piece.cotes_plan) + 1
         For c = 0 To 13
             GridView1.Columns(c).SortMode = DataGridViewColumnSortMode.NotSortable
@@ -204,7 +206,7 @@ Partial Public Class Mesure_inert2
                     ' Matrice_incidence rows are dimensions and columns are correctors, both
                     ' 1-based. A non-zero entry means the corrector moves that dimension.
                     If tab_correcteur(c) <> 0 Then
-                        For c1 = 0 To UBound(Matrice_incidence, 2)
+                        For c1 = 0 To UBound(piece.cotes_plan)
                             If Matrice_incidence(c1 + 1, c + 1) <> 0 Then
                                 If tab_filtrage_cote(c1) Then
                                     tab_filtrage_cote(c1) = False
@@ -480,14 +482,14 @@ err:
     End Sub
 
     ''' <summary>
-    ''' Removes part Piece_cont from Tab_Val by shifting later parts down one place, then shrinks
+    ''' Removes the part just measured from Tab_Val by shifting later parts down one place, then shrinks
     ''' the array. The button disables itself, so only one part can be discarded per measurement.
     ''' </summary>
     Private Sub Poubelle_Click_1(sender As Object, e As EventArgs) Handles Poubelle.Click
         Dim c As Short
         If Piece_cont > 0 Then
             If Total_prod > 0 Then
-                For c = Piece_cont To Total_prod - 1
+                For c = piece_mesuree To Total_prod - 1
                     Tab_Val(c) = Tab_Val(c + 1)
                 Next
                 Total_prod = Total_prod - 1
@@ -549,6 +551,7 @@ err:
         Call affiche_result(Num_ech)
         ' Parts are taken counting down. After part 1, Mesure stays disabled until another part
         ' number is entered.
+        piece_mesuree = Piece_cont
         Piece_cont = Piece_cont - 1
         If Piece_cont < 1 Then
             Piece_cont = 1
@@ -566,7 +569,6 @@ err:
         ' Tab_cart not yet created.
         If IsArray(Tab_cart(echantillon_actuel).ech) Then
             If UBound(Tab_cart(echantillon_actuel).ech) = Taille_ech - 1 Then
-                ReDim Preserve Tab_cart(UBound(Tab_cart) + 1)
                 echantillon_actuel = echantillon_actuel + 1
             Else
                 Exit Sub

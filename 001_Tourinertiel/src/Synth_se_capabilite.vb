@@ -33,6 +33,7 @@ Public Class Synthèse_capabilite
         GridView1.BackgroundColor = Me.BackColor
         GridView1.BorderStyle = BorderStyle.None
         GridView1.ColumnHeadersDefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
+        GridView1.AllowUserToAddRows = False
         GridView1.RowCount = UBound(piece.cotes_plan) + 1
         For j = 0 To 5
             GridView1.Columns(j).SortMode = DataGridViewColumnSortMode.NotSortable
@@ -48,7 +49,7 @@ Public Class Synthèse_capabilite
             nbr = 0
             For i = 0 To UBound(Tab_cart)
                 nbr = 0
-                For k = 0 To Taille_ech - 1
+                For k = 0 To UBound(Tab_cart(i).ech)
                     ReDim Preserve Vect(nbr)
                     ReDim Preserve tm(nb)
                     tm(nb) = Tab_cart(i).ech(k).x(j)

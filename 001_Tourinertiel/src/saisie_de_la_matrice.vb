@@ -89,7 +89,7 @@ Public Class saisie_de_la_matrice
 
                     'initialisation de la matrice d'incidence
                     For r = 4 To Nb_colonnes - 1
-                        Grid1(i, r) = New SourceGrid.Cells.Cell(Matrice_incidence(i - 1, r - 4))
+                        Grid1(i, r) = New SourceGrid.Cells.Cell(Matrice_incidence(i, r - 3))
                         Grid1(i, r).View = blanc
                     Next
                 Next

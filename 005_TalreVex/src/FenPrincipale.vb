@@ -20,7 +20,7 @@ Public Class FenPrincipale
         Dim nombre As Integer = InStr(chemin, "\BRIRENEX MSP")
 
         projet_path_data = chemin.Remove(nombre) + "BRIRENEX MSP"
-
+        Init_PF()
 
         butParametrage.PerformClick()
 
@@ -34,7 +34,6 @@ Public Class FenPrincipale
         Listjour(3) = "Mercredi"
         Listjour(4) = "Jeudi"
         Listjour(5) = "Vendredi"
-        Init_PF()
         Initialisation()
 
     End Sub

@@ -12,6 +12,10 @@ Public Class Fen_Fichier
         Fen_simulation_production.Affdate.Text = "Lundi 01 (01)"
         Tab_val = Nothing
         Tab_regl = Nothing
+        Fen_simulation.Capabilité.Enabled = False
+        Fen_simulation.Mesure.Enabled = False
+        Fen_simulation.aff_film.Enabled = False
+        Fen_simulation_production.OK_regl.Enabled = False
 
         Masque_carte = -1
 

@@ -5,6 +5,7 @@ Public Class Fen_paramètrage
         ' A control has one parent, so Add moves this panel out of Fen_paramétrage_cartes.
         FenPrincipale.PanelCentral.Controls.Add(Fen_paramétrage_cartes.PanelCentral)
         FenPrincipale.PanelButTertiaires.Controls.Add(Fen_paramétrage_cartes.PanelButTertiaires)
+        Fen_paramétrage_cartes.Fen_paramétrage_cartes_Load(Nothing, Nothing)
     End Sub
 
     Private Sub but_programme_Click(sender As Object, e As EventArgs) Handles but_programme.Click

@@ -15,7 +15,6 @@ Public Class Fen_simulation
             FenPrincipale.PanelCentral.Controls.Add(Fen_simulation_production.PanelCentral)
             FenPrincipale.PanelButTertiaires.Controls.Add(Fen_simulation_production.PanelButTertiaires)
             Fen_simulation_production.Aff_pt.Text = Total_prod
-            Fen_simulation_production.Affiche_Date()
             Fen_simulation_production.Affiche_cout()
         End If
     End Sub

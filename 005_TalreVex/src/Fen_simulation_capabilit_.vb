@@ -13,7 +13,7 @@ Public Class Fen_simulation_capabilité
             capa.don.LSI = 5
             capa.don.LSS = 9
             capa.don.Nom = "Epaisseur"
-            capa.don.Titre = "Epaissuer"
+            capa.don.Titre = "Epaisseur"
             capa.don.type_de_cote = Math_Stat_C.Capabilite.TCote.Bilateral
             capa.don.pas_autre_transformation = True
             capa.Affiche()

@@ -3,6 +3,8 @@ Option Explicit On
 Partial Public Class Fen_simulation_cartes_Shewhart
 
     Dim numcote As Short = 1
+    ''' <summary>First sample shown (this chart's own; the EWMA view keeps the module's Position_curseur).</summary>
+    Dim Position_curseur As Short
     Private Sub Defil_Change(ByVal newScrollValue As Integer)
 
         Position_curseur = newScrollValue
@@ -123,8 +125,8 @@ Partial Public Class Fen_simulation_cartes_Shewhart
         Dim Color_fonte, Color_color As System.Drawing.SolidBrush
         Dim Color_color_bleu, Color_color_gris, Color_color_rouge, Color_color_vert As System.Drawing.SolidBrush
         Dim Color_color_rose, Color_color_cremeclair As System.Drawing.SolidBrush
-        Dim Color_color_bleu_fonce, Color_color_vert_fonce, Color_color_rouge_fonce As System.Pen
-        Dim Color_color_jaune, Color_color_noir As System.Pen
+        Dim Color_color_bleu_fonce, Color_color_vert_fonce, Color_color_rouge_fonce As System.Drawing.Pen
+        Dim Color_color_jaune, Color_color_noir As System.Drawing.Pen
         Dim g As System.Drawing.Graphics
 
         g = e.Graphics
@@ -390,6 +392,7 @@ Partial Public Class Fen_simulation_cartes_Shewhart
         ' A control has a single parent, so adding it here moves the panel out of this form.
         FenPrincipale.PanelCentral.Controls.Add(Me.PanelCentral)
         FenPrincipale.PanelButTertiaires.Controls.Add(Me.PanelButTertiaires)
+        carte1_Activated(Nothing, Nothing)
 
     End Sub
 

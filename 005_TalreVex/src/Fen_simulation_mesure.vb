@@ -30,8 +30,8 @@ Public Class Fen_simulation_mesure
         profondeur = Tab_val(i - 1)
         Prof_text.Text = Format(profondeur, "0.0")
         Dim ecart As Double
-        ' Deviation from a target of 5: a depth of 5.4 shows 0.4.
-        ecart = profondeur - 5
+        ' Deviation from the target 7: a depth of 7.4 shows 0.4.
+        ecart = profondeur - 7
         ecart_text.Text = Format(ecart, "0.0")
         ' trace le chiffre sous forme de point sur le panneau graphique
         PictureBox1.Refresh()
@@ -68,7 +68,7 @@ Public Class Fen_simulation_mesure
         End If
         Cout += 6
         ' The next measurement defaults to the earlier piece.
-        NumMesure.Value -= 1
+        If NumMesure.Value > NumMesure.Minimum Then NumMesure.Value -= 1
         If NumMesure.Value < 1 Then NumMesure.Value = 1
     End Sub
 

@@ -1,6 +1,8 @@
 Imports math_stat
 
 Public Class Fen_simulation_production
+    ''' <summary>Production button state before a pH check, given back when the check ends.</summary>
+    Dim production_permise As Boolean = True
 
     Private Sub butProduction_CheckedChanged(sender As Object, e As EventArgs) Handles butProduction.CheckedChanged
         FenPrincipale.efface()
@@ -30,6 +32,7 @@ Public Class Fen_simulation_production
     ''' </summary>
     Sub Affiche_Date()
         numjour += 1
+        Jour += 1
         Dim num_j As Integer = numjour Mod 7
         If num_j = 6 Then
             num_j = 1
@@ -207,7 +210,7 @@ Public Class Fen_simulation_production
             OK_regl.Enabled = True
             Fen_simulation.aff_film.Enabled = True
             If Total_prod < 29000 And Demo = False Then Production.Enabled = True
-            If Nb_Jour > 99 Then Production.Enabled = False
+            If Nb_Jour >= UBound(List_Prod) Then Production.Enabled = False
 
             ' Nb_Jour is increased before the List_Prod lookup, so Prod_Jour holds the next day's
             ' quota.
@@ -217,11 +220,10 @@ Public Class Fen_simulation_production
             Affiche_cout()
             Nb_Jour += 1
             Affiche_Date()
-            Prod_Jour = List_Prod(Nb_Jour)
+            Prod_Jour = If(Nb_Jour <= UBound(List_Prod), List_Prod(Nb_Jour), 0)
             Aff_pt.Text = Total_prod
             Aff_pj.Text = Prod_Jour
             Horloge.Stop()
-            Production.Enabled = True
             Controle.Enabled = True
             Fen_simulation_mesure.Nouv_ech.Visible = False
             Nb_ds_ech = 0
@@ -279,12 +281,13 @@ Public Class Fen_simulation_production
             Next
             Fen_simulation.Aff_cartes.Enabled = Not (Masque_carte)
             Horloge2.Stop()
-            Production.Enabled = True
+            Production.Enabled = production_permise
             Controle.Enabled = True
         End If
     End Sub
 
     Private Sub Contrôle_Click(sender As Object, e As EventArgs) Handles Controle.Click
+        production_permise = Production.Enabled
         Production.Enabled = False
         Controle.Enabled = False
         Horloge2.Interval = 400

@@ -30,7 +30,7 @@ Public Class Fen_paramétrage_cartes
         If ok Then Taille_ech = NumericUpDownTaille.Value
     End Sub
 
-    Private Sub Fen_paramétrage_cartes_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Friend Sub Fen_paramétrage_cartes_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Throws if Lambda is outside 0–1 or Taille_ech outside 2–6.
         NumericUpDownLambda.Value = Lambda
         NumericUpDownTaille.Value = Taille_ech

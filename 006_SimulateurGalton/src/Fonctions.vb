@@ -43,8 +43,9 @@ Module Fonctions
         ' TickCount counts milliseconds, so ms_to_wait is in milliseconds.
         wake_up_time = Environment.TickCount + ms_to_wait ' Time processor points
         Do While (Environment.TickCount < wake_up_time)
-            ' DoEvents keeps the forms painting and handling input while this loop spins.
-            Application.DoEvents()
+            ' DoEvents keeps the forms painting and handling input while this loop spins; only the UI
+            ' thread (STA) may run it, the ball threads just wait.
+            If Threading.Thread.CurrentThread.GetApartmentState() = Threading.ApartmentState.STA Then Application.DoEvents() Else Threading.Thread.Sleep(1)
         Loop
     End Sub
 

@@ -17,7 +17,7 @@ Public Class Paramètre
 
     End Sub
 
-    Private Sub BtMoins_Click(sender As Object, e As EventArgs)
+    Private Sub BtMoins_Click(sender As Object, e As EventArgs) Handles BtMoins.Click
 
         vitesseEntreBilles = vitesseEntreBilles + 100
 
@@ -27,18 +27,18 @@ Public Class Paramètre
 
     ' Fonctions de modifications pour la vitessse de deplacement d'une seule bille
 
-    Private Sub BtAccBille_Click(sender As Object, e As EventArgs)
+    Private Sub BtAccBille_Click(sender As Object, e As EventArgs) Handles BtAccBille.Click
 
-        vitessePourUneBille = vitessePourUneBille + 10
+        ' Each click removes 10 ms, also with no lower limit.
+        vitessePourUneBille = vitessePourUneBille - 10
 
         LabelUneBille.Text = vitessePourUneBille
 
     End Sub
 
-    Private Sub BtRalBille_Click(sender As Object, e As EventArgs)
+    Private Sub BtRalBille_Click(sender As Object, e As EventArgs) Handles BtRalBille.Click
 
-        ' Each click removes 10 ms, also with no lower limit.
-        vitessePourUneBille = vitessePourUneBille - 10
+        vitessePourUneBille = vitessePourUneBille + 10
 
         LabelUneBille.Text = vitessePourUneBille
 

@@ -150,6 +150,8 @@ Partial Public Class plancheGalton
     ' ----------------------------------------------------------------------------------------------
     Private Sub lancer_balles(ByVal nb As Integer)
         Dim i As Integer
+        ' The demo limit of allActive holds for the keyboard launches too.
+        If (Demo = True) And (nbTotalBall > 14) Then Exit Sub
 
         ' courbe_gauss is reset before PictureBox2 repaints, so the repaint sees 0.
         courbe_gauss = 0
@@ -499,14 +501,14 @@ Partial Public Class plancheGalton
         tab3(23) = pb24tab3
         tab3(24) = pb25tab3
         ' Mettre la bille dans une image
-        imageBall = System.Drawing.Image.FromFile(AppPath(True) + "\images\ButtonBall.gif")
+        imageBall = System.Drawing.Image.FromFile(IO.Path.Combine(AppPath(False), "images", "ButtonBall.gif"))
 
         ' Tableau qui sera rempli par toutes les images déformées
         colBilles = New System.Drawing.Image(36) {}
         Dim i As Int16
 
         For i = 1 To 35
-            colBilles(i - 1) = System.Drawing.Image.FromFile(AppPath(True) + "\images\" & i & "billes.gif")
+            colBilles(i - 1) = System.Drawing.Image.FromFile(IO.Path.Combine(AppPath(False), "images", i & "billes.gif"))
         Next
 
 
@@ -548,8 +550,8 @@ Partial Public Class plancheGalton
     Private Sub changeNails()
         Dim zigzag As Boolean = True
         Dim newPos As Point
-        smallLine = System.Drawing.Image.FromFile(AppPath(True) + "\images\petiteLigneClous.gif")
-        bigLine = System.Drawing.Image.FromFile(AppPath(True) + "\images\grandeLigneClous.gif")
+        smallLine = System.Drawing.Image.FromFile(IO.Path.Combine(AppPath(False), "images", "petiteLigneClous.gif"))
+        bigLine = System.Drawing.Image.FromFile(IO.Path.Combine(AppPath(False), "images", "grandeLigneClous.gif"))
         Dim i As Integer
 
         ' Fourteen rows, matching theNailLines(0) to theNailLines(13).
@@ -590,14 +592,14 @@ Partial Public Class plancheGalton
     ' Remarques : 
     ' ----------------------------------------------------------------------------------------------
     Public Function AppPath(ByVal EndWithBackSlach As Boolean) As String
-        Dim tmp As String = System.Windows.Forms.Application.ExecutablePath
+        Dim tmp As String = New Uri(GetType(plancheGalton).Assembly.CodeBase).LocalPath
 
         If EndWithBackSlach Then
             ' True keeps the trailing backslash: "C:\App\sim.exe" gives "C:\App\", and False gives
             ' "C:\App".
-            Return tmp.Substring(0, tmp.LastIndexOf("\") + 1)
+            Return tmp.Substring(0, tmp.LastIndexOf(IO.Path.DirectorySeparatorChar) + 1)
         Else
-            Return tmp.Substring(0, tmp.LastIndexOf("\"))
+            Return tmp.Substring(0, tmp.LastIndexOf(IO.Path.DirectorySeparatorChar))
         End If
     End Function
 
@@ -875,7 +877,7 @@ Partial Public Class plancheGalton
             ' straight to level 3.
             For i = 0 To 24
                 ' On enlève la première barre et on additionne les billes sur la deuxieme barre
-                H2(i) = H2(i) + H1(i) ' On actualise les tableaux
+                H2(i + 1) = H2(i + 1) + H1(i + 1) ' On actualise les tableaux
                 pictureBox1 = tab1(i) ' On prend chaque colonne de la première barre
                 pictureBox3 = tab2(i)
                 newSize = pictureBox1.Size
@@ -897,7 +899,7 @@ Partial Public Class plancheGalton
                     newSize.Height = newSize.Height + 12 * (tailleTab1)
                     tab2(i).Size = newSize
                     tab2(i).Location = newPos
-                    newpic = System.Drawing.Image.FromFile(AppPath(True) + "\images\" & tailleTab1 + tailleTab2 & "billes.gif")
+                    newpic = colBilles(Math.Min(tailleTab1 + tailleTab2, 35) - 1)
                     tab2(i).BackgroundImage = newpic
                 End If
             Next
@@ -910,7 +912,7 @@ Partial Public Class plancheGalton
         ' Suppression de la première barre avec addition dans la troisième
         If (level = 1 And Barre2.Visible = False) Then
             For i = 0 To 24
-                H3(i) = H3(i) + H1(i) ' On actualise les tableaux
+                H3(i + 1) = H3(i + 1) + H1(i + 1) ' On actualise les tableaux
 
                 pictureBox1 = tab1(i) ' On prend chaque colonne de la première barre
                 pictureBox3 = tab3(i)
@@ -929,7 +931,7 @@ Partial Public Class plancheGalton
                     newSize.Height = newSize.Height + 12 * (tailleTab1)
                     tab3(i).Size = newSize
                     tab3(i).Location = newPos
-                    newpic = System.Drawing.Image.FromFile(AppPath(True) + "\images\" & tailleTab1 + tailleTab3 & "billes.gif")
+                    newpic = colBilles(Math.Min(tailleTab1 + tailleTab3, 35) - 1)
                     tab3(i).BackgroundImage = newpic
                 End If
             Next
@@ -941,7 +943,7 @@ Partial Public Class plancheGalton
         If (level = 2) Then
             ' Level 2 always empties onto level 3.
             For i = 0 To 24
-                H3(i) = H3(i) + H2(i) ' On actualise les tableaux
+                H3(i + 1) = H3(i + 1) + H2(i + 1) ' On actualise les tableaux
 
                 pictureBox1 = tab2(i) ' On prend chaque colonne de la deuxième barre
                 pictureBox3 = tab3(i)
@@ -959,7 +961,7 @@ Partial Public Class plancheGalton
                     newSize.Height = newSize.Height + (12 * tailleTab1)
                     tab3(i).Size = newSize
                     tab3(i).Location = newPos
-                    newpic = System.Drawing.Image.FromFile(AppPath(True) + "\images\" & tailleTab1 + tailleTab3 & "billes.gif")
+                    newpic = colBilles(Math.Min(tailleTab1 + tailleTab3, 35) - 1)
                     tab3(i).BackgroundImage = newpic
                 End If
             Next
@@ -986,27 +988,27 @@ Partial Public Class plancheGalton
             For i = 0 To 24
                 pictureBox1 = tab1(i)
                 ' Each column becomes an empty 12 x 0 box standing on its level's line, at X 110 +
-                ' 18 * i (110 to 542).
-                pictureBox1.Location = New Point(110 + (i * 18), 350)
+                ' 18 * i (110 to 542). Size goes first: under Mono a move first brings the old height back.
                 pictureBox1.Size = New Size(12, 0)
+                pictureBox1.Location = New Point(110 + (i * 18), 350)
                 pictureBox1.BackgroundImage = Nothing
-                H1(i) = 0 ' On reinitialise the histoH1
+                H1(i + 1) = 0 ' On reinitialise the histoH1
             Next i
         ElseIf tabNum = 2 Then
             For i = 0 To 24
                 pictureBox1 = tab2(i)
-                pictureBox1.Location = New Point(110 + (i * 18), 530)
                 pictureBox1.Size = New Size(12, 0)
+                pictureBox1.Location = New Point(110 + (i * 18), 530)
                 pictureBox1.BackgroundImage = Nothing
-                H2(i) = 0 ' On reinitialise the histoH2
+                H2(i + 1) = 0 ' On reinitialise the histoH2
             Next i
         Else
             For i = 0 To 24
                 pictureBox1 = tab3(i)
-                pictureBox1.Location = New Point(110 + (i * 18), 710)
                 pictureBox1.Size = New Size(12, 0)
+                pictureBox1.Location = New Point(110 + (i * 18), 710)
                 pictureBox1.BackgroundImage = Nothing
-                H3(i) = 0 ' On reinitialise the histoH3
+                H3(i + 1) = 0 ' On reinitialise the histoH3
             Next i
         End If
     End Sub
@@ -1303,13 +1305,13 @@ Partial Public Class plancheGalton
             For j = 0 To 24
                 ' L'overflow est à 60 
                 ' Il suffit que la pile croisse de plus de 5 billes
-                If (tab1(j).Size.Height / 12 > 5) Then
+                If (tab1(j).Size.Height \ 12 > 5) Then
                     Dim pictureBox1 As System.Windows.Forms.PictureBox = tab1(j)
                     newSize = pictureBox1.Size
                     newPos = pictureBox1.Location
                     newSize.Height = newSize.Height - 12
                     newPos.Y = newPos.Y + 12
-                    newpic = System.Drawing.Image.FromFile(AppPath(True) + "\images\5billes.gif")
+                    newpic = System.Drawing.Image.FromFile(IO.Path.Combine(AppPath(False), "images", "5billes.gif"))
                     tab1(j).Location = newPos
                     tab1(j).Size = newSize
                     tab1(j).BackgroundImage = newpic
@@ -1328,13 +1330,13 @@ Partial Public Class plancheGalton
         If (posStop = 530) Then  ' Si les billes sont lancées de la 2eme barre
             For j = 0 To 24
                 ' Il suffit que la pile croisse de plus de 20 billes
-                If (tab2(j).Size.Height / 12 > 20) Then
+                If (tab2(j).Size.Height \ 12 > 20) Then
                     Dim pictureBox1 As System.Windows.Forms.PictureBox = tab2(j)
                     newSize = pictureBox1.Size
                     newPos = pictureBox1.Location
                     newSize.Height = newSize.Height - 12
                     newPos.Y = newPos.Y + 12
-                    newpic = System.Drawing.Image.FromFile(AppPath(True) + "\images\20billes.gif")
+                    newpic = System.Drawing.Image.FromFile(IO.Path.Combine(AppPath(False), "images", "20billes.gif"))
                     tab2(j).Location = newPos
                     tab2(j).Size = newSize
                     tab2(j).BackgroundImage = newpic
@@ -1350,13 +1352,13 @@ Partial Public Class plancheGalton
         If (posStop = 710) Then  ' Si les billes sont lancées de la dernière barre
             For j = 0 To 24
                 ' Il suffit que la pile croisse de plus de 35 billes
-                If (tab3(j).Size.Height / 12 > 35) Then
+                If (tab3(j).Size.Height \ 12 > 35) Then
                     Dim pictureBox1 As System.Windows.Forms.PictureBox = tab3(j)
                     newSize = pictureBox1.Size
                     newPos = pictureBox1.Location
                     newSize.Height = newSize.Height - 12
                     newPos.Y = newPos.Y + 12
-                    newpic = System.Drawing.Image.FromFile(AppPath(True) + "\images\35billes.gif")
+                    newpic = System.Drawing.Image.FromFile(IO.Path.Combine(AppPath(False), "images", "35billes.gif"))
                     tab3(j).Location = newPos
                     tab3(j).Size = newSize
                     tab3(j).BackgroundImage = newpic

@@ -105,7 +105,7 @@ Partial Public Class plancheGalton
         st = Format(R.sig, "0.00")
         G.DrawString(": " & st, myfont3, couleurchiffre, 150, i)
         i = i + n
-        st = Format(Math.Sqrt(R.sig ^ 2 + ((R.Moy - 1) ^ 2)), "0.00")
+        st = Format(Math.Sqrt(R.sig ^ 2 + ((R.Moy - (Max_ref + Min_ref) / 2) ^ 2)), "0.00")
         G.DrawString(": " & st, myfont3, couleurchiffre, 150, i)
         i = i + n
         st = Format(6 * R.sig, "0.00")
@@ -125,10 +125,10 @@ Partial Public Class plancheGalton
         i = i + n
 
         'Ecart hors min max
-        st = Format((1.0 - Math_stat.LoiNormalecum((Max_ref - R.Moy) / R.sig)) * 150, "0.00") & "%"
+        st = Format((1.0 - Math_stat.LoiNormalecum((Max_ref - R.Moy) / R.sig)) * 100, "0.00") & "%"
         G.DrawString(": " & st, myfont3, couleurchiffre, 150, i)
         i = i + n
-        st = Format((1.0 - Math_stat.LoiNormalecum((R.Moy - Min_ref) / R.sig)) * 150, "0.00") & "%"
+        st = Format((1.0 - Math_stat.LoiNormalecum((R.Moy - Min_ref) / R.sig)) * 100, "0.00") & "%"
         G.DrawString(": " & st, myfont3, couleurchiffre, 150, i)
         i = i + n
 
@@ -416,14 +416,14 @@ Partial Public Class plancheGalton
         Dim tableau() As Double
 
         total = 0
-        ' The 25 columns become values i - 3, so column 0 is -3 and column 24 is 21.
-        For i = 0 To 24
+        ' The 25 columns become values i - 3, so column 1 is -2 and column 25 is 22.
+        For i = 1 To 25
             total = total + H2(i)
         Next i
         ReDim tableau(total - 1)
         ' k is a Short, so the histogram total must stay at or below 32767.
         k = 0
-        For i = 0 To 24
+        For i = 1 To 25
             For n = 1 To H2(i)
                 tableau(k) = i - 3
                 k = k + 1
@@ -450,12 +450,12 @@ Partial Public Class plancheGalton
         Dim tableau() As Double
 
         total = 0
-        For i = 0 To 24
+        For i = 1 To 25
             total = total + H1(i)
         Next i
         ReDim tableau(total - 1)
         k = 0
-        For i = 0 To 24
+        For i = 1 To 25
             For n = 1 To H1(i)
                 tableau(k) = i - 3
                 k = k + 1
@@ -483,12 +483,12 @@ Partial Public Class plancheGalton
         Dim tableau() As Double
 
         total = 0
-        For i = 0 To 24
+        For i = 1 To 25
             total = total + H3(i)
         Next i
         ReDim tableau(total - 1)
         k = 0
-        For i = 0 To 24
+        For i = 1 To 25
             For n = 1 To H3(i)
                 tableau(k) = i - 3
                 k = k + 1
@@ -624,7 +624,7 @@ Partial Public Class plancheGalton
     End Sub
 
     Private Sub SablierFixe_Click(sender As Object, e As EventArgs) Handles SablierFixe.Click
-
+        Paramètre.ShowDialog() ' le sablier ouvre les réglages de vitesse
     End Sub
 
     Private Sub Button1_KeyUp(sender As Object, e As KeyEventArgs) Handles Button1.KeyUp
@@ -640,7 +640,6 @@ Partial Public Class plancheGalton
         If e.KeyCode = Keys.D3 Then lancer_balles(3)
         If e.KeyCode = Keys.D4 Then lancer_balles(4)
         If e.KeyCode = Keys.D5 Then lancer_balles(5)
-        If e.KeyCode = Keys.D6 Then lancer_balles(6)
         If e.KeyCode = Keys.D6 Then lancer_balles(6)
         If e.KeyCode = Keys.D7 Then lancer_balles(7)
         If e.KeyCode = Keys.D8 Then lancer_balles(8)

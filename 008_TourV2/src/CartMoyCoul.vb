@@ -420,8 +420,8 @@ Friend Class CartMoyCoul
             Tab_Moy(j) = Tab_Moy(j) / Tab_carte.taille(j)
 
             'tri croissant des valeurs
-            For k = 1 To (Taille_ech - 1)
-                For m = k + 1 To Taille_ech
+            For k = 1 To (Tab_carte.taille(j) - 1)
+                For m = k + 1 To Tab_carte.taille(j)
                     If TabMES(m) < TabMES(k) Then
                         swap = TabMES(k)
                         TabMES(k) = TabMES(m)
@@ -430,11 +430,11 @@ Friend Class CartMoyCoul
                 Next
             Next
             'Determination du range
-            Tab_R(j) = TabMES(Taille_ech) - TabMES(1)
+            Tab_R(j) = TabMES(Tab_carte.taille(j)) - TabMES(1)
 
             ' Median by position: for 4 sorted values 1, 2, 4, 9 it is (2 + 4) / 2 = 3. Two values
             ' use the mean, and sizes outside 2 to 6 leave 0.
-            Select Case Taille_ech
+            Select Case Tab_carte.taille(j)
                 Case 2
                     Tab_Med(j) = Tab_Moy(j)
                 Case 3

@@ -187,6 +187,117 @@ Public Class Cartes
     End Sub
 
 
+    ''' <summary>
+    ''' Classic mean/range chart of the samples shown (up to 17 from Position_curseur), drawn as the colour
+    ''' charts draw theirs: the means in the upper two thirds between their control limits, the ranges in
+    ''' the lower third under their upper limit. The grid gets each sample's number, values, mean, range and
+    ''' adjustment mark, and the four labels the limits.
+    ''' </summary>
+    Private Sub dessin_carte_Paint(ByVal sender As Object, ByVal e As PaintEventArgs) Handles dessin_carte.Paint
+        Dim g As Graphics = e.Graphics
+        Dim largeur As Integer = dessin_carte.Width
+        Dim hauteur As Integer = dessin_carte.Height
+        Dim police As New Font("Arial", 8)
+        Dim LimitePen As New Pen(Color.Red, 2)
+        Dim CentrePen As New Pen(Color.Red) With {.DashStyle = Drawing2D.DashStyle.Dot}
+        Dim MoyPen As New Pen(Color.Magenta, 2)
+        Dim EtenduePen As New Pen(Color.Blue, 2)
+        Dim n As Integer = Taille_ech
+        ' No characteristic chosen yet (0) is the diameter, as in the colour charts.
+        If Numcote < 1 Then Numcote = 1
+
+        ' Same limits as the colour charts, in thousandths of mm: mean range R = d2 x Tab_S / Cm, mean limits
+        ' centre +/- A2 x R (plus half the widening), range limit D4 x R.
+        Dim Centre As Double = 0
+        If Numcote = 3 Then Centre = 10 + Tab_S(Numcote) / Cm * 0.1
+        Dim Rmoy As Double = Tab_S(Numcote) * d2(n) / Cm
+        Dim demi As Double = A2(n) * Rmoy + 0.5 * Elargissement(Numcote)
+        Dim LimR As Double = D4(n) * Rmoy
+        LSCX.Text = "LSCX = " & Format(Centre + demi, "0.0")
+        LICX.Text = "LICX = " & Format(Centre - demi, "0.0")
+        Rb.Text = "R moy = " & Format(Rmoy, "0.0")
+        LSCR.Text = "LSCR = " & Format(LimR, "0.0")
+
+        ' Mean zone: the scale of the colour charts (-20 to 20 diameter, -30 to 30 length, 0 to 50 concentricity).
+        Dim haut, bas As Double
+        Select Case Numcote
+            Case 1 : haut = 20 : bas = -20
+            Case 2 : haut = 30 : bas = -30
+            Case Else : haut = 50 : bas = 0
+        End Select
+        Dim zoneX As New Rectangle(50, 5, largeur - 52, CInt(2 * hauteur / 3) - 15)
+        Unité = zoneX.Height / (haut - bas)
+        Dim origineX As Integer = zoneX.Top + CInt(haut * Unité)
+        ' Range zone: 0 to 1.5 times the range limit.
+        Dim zoneR As New Rectangle(50, zoneX.Bottom + 10, largeur - 52, hauteur - zoneX.Bottom - 15)
+        UnitéR = zoneR.Height / (1.5 * LimR)
+        Dim origineR As Integer = zoneR.Bottom
+        g.FillRectangle(Brushes.White, zoneX)
+        g.FillRectangle(Brushes.White, zoneR)
+        g.DrawRectangle(Pens.Black, zoneX)
+        g.DrawRectangle(Pens.Black, zoneR)
+        For Each ligne In {Centre + demi, Centre - demi}
+            g.DrawLine(LimitePen, zoneX.Left, YC(origineX, ligne), zoneX.Right, YC(origineX, ligne))
+        Next
+        g.DrawLine(CentrePen, zoneX.Left, YC(origineX, Centre), zoneX.Right, YC(origineX, Centre))
+        g.DrawLine(LimitePen, zoneR.Left, YC1(origineR, LimR), zoneR.Right, YC1(origineR, LimR))
+        g.DrawLine(CentrePen, zoneR.Left, YC1(origineR, Rmoy), zoneR.Right, YC1(origineR, Rmoy))
+        For Each valeur In {haut, bas, Centre + demi, Centre - demi}
+            g.DrawString(Format(valeur, "0.0"), police, Brushes.Black, 8, YC(origineX, valeur) - 6)
+        Next
+        For Each valeur In {0, Rmoy, LimR}
+            g.DrawString(Format(valeur, "0.0"), police, Brushes.Black, 8, YC1(origineR, valeur) - 6)
+        Next
+
+        If Position_curseur < 1 Then Position_curseur = 1
+        Defil.Value = Position_curseur
+        Dim dernier As Integer = If(nb_echant > 17, Position_curseur + 16, nb_echant)
+        Dim pas As Double = (largeur - 52) / 17
+        Dim precedent, numero As Integer
+        Dim XA, YA, XP, YMP, YRP As Integer
+        For j As Integer = Position_curseur To dernier
+            Dim col As Integer = j + 1 - Position_curseur
+            Dim taille As Integer = Tab_carte.taille(j)
+            Dim valeurs(taille - 1) As Double
+            For k As Integer = 1 To taille
+                valeurs(k - 1) = Tab_carte.valeur(j, k, Numcote)
+            Next
+            Dim moyenne As Double = valeurs.Average()
+            Dim etendue As Double = valeurs.Max() - valeurs.Min()
+
+            ' N°, X1 to X6, Moy, R, and "R" when a part from the previous sample's number (exclusive) to this one
+            ' was made after an adjustment.
+            don(0, col).Value = Format(Tab_carte.valeur(j, 7, Numcote), "000")
+            For k As Integer = 1 To 6
+                don(k, col).Value = If(k <= taille, Format(valeurs(k - 1), "0.0"), "")
+            Next
+            don(7, col).Value = Format(moyenne, "0.0")
+            don(8, col).Value = Format(etendue, "0.0")
+            precedent = numero
+            numero = CInt(Tab_carte.valeur(j, 7, Numcote))
+            don(9, col).Value = ""
+            For k As Integer = precedent + 1 To numero
+                If Tab_regl(k, Numcote) <> 0 Then don(9, col).Value = "R"
+            Next
+
+            ' Values as small points, the mean as a larger one joined to the previous mean, the range likewise;
+            ' a mean or range beyond its limit is drawn red, and off the scale on the zone's edge.
+            XA = CInt(62 + pas * (j - Position_curseur))
+            For Each v In valeurs
+                g.FillEllipse(Brushes.Blue, XA - 2, Math.Max(zoneX.Top, Math.Min(zoneX.Bottom, YC(origineX, v))) - 2, 4, 4)
+            Next
+            YA = Math.Max(zoneX.Top, Math.Min(zoneX.Bottom, YC(origineX, moyenne)))
+            If j > Position_curseur Then g.DrawLine(MoyPen, XP + 6, YMP, XA + 6, YA)
+            g.FillEllipse(If(Math.Abs(moyenne - Centre) > demi, Brushes.Red, Brushes.Magenta), XA + 3, YA - 3, 7, 7)
+            YMP = YA
+            YA = Math.Max(zoneR.Top, YC1(origineR, etendue))
+            If j > Position_curseur Then g.DrawLine(EtenduePen, XP, YRP, XA, YA)
+            g.FillEllipse(If(etendue > LimR, Brushes.Red, Brushes.Blue), XA - 3, YA - 3, 7, 7)
+            YRP = YA
+            XP = XA
+        Next
+    End Sub
+
     Private Sub Cartes_Activated(sender As Object, e As EventArgs) Handles MyBase.Activated
 
         ecrit_tableau()

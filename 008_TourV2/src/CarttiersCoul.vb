@@ -444,8 +444,8 @@ Friend Class CarttiersCoul
             tabMoy(I) = tabMoy(I) / tab_carte.taille(I)
             ' Sorts the sample values in place. Range is the largest minus the smallest, and the
             ' median is taken from the middle for sizes 2 to 6. tabValX holds at most 6 values.
-            For J = 1 To Taille_ech - 1
-                For c = J + 1 To Taille_ech
+            For J = 1 To tab_carte.taille(I) - 1
+                For c = J + 1 To tab_carte.taille(I)
                     If tabValX(c) < tabValX(J) Then
                         temp = tabValX(J)
                         tabValX(J) = tabValX(c)
@@ -453,8 +453,8 @@ Friend Class CarttiersCoul
                     End If
                 Next c
             Next J
-            tabEtenduerelle(I) = tabValX(Taille_ech) - tabValX(1)
-            Select Case Taille_ech
+            tabEtenduerelle(I) = tabValX(tab_carte.taille(I)) - tabValX(1)
+            Select Case tab_carte.taille(I)
                 ' With two values the median equals the mean.
                 Case 2
 

@@ -10,12 +10,6 @@ Public Class ClassImpression
     Inherits System.Drawing.Printing.PrintDocument
 
     Private components As System.ComponentModel.IContainer
-    Private Declare Function StretchBlt Lib "gdi32" (ByVal hdc As IntPtr, ByVal X As Integer, _
-   ByVal Y As Integer, ByVal nWidth As Integer, _
-   ByVal nHeight As Integer, ByVal hSrcDC As IntPtr, _
-   ByVal xSrc As Integer, ByVal ySrc As Integer, _
-   ByVal nSrcWidth As Integer, ByVal nSrcHeight As Integer, _
-   ByVal dwRop As Integer) As Integer
 
     Private buffer As System.Drawing.Bitmap
 
@@ -64,25 +58,13 @@ Public Class ClassImpression
 
     Public Sub SetDocument(ByVal c As Control)
 
-        ' This copies the pixels now on screen, so any part covered by another window is captured
-        ' as that window.
-        Dim destGraphics As System.Drawing.Graphics = c.CreateGraphics()
+        ' The control draws itself and its children into the bitmap, so a part covered by another
+        ' window is still captured as the control.
         Dim h As Integer = c.ClientSize.Height
         Dim w As Integer = c.ClientSize.Width
         ' A zero client width or height, as with a minimized window, makes this constructor throw.
         buffer = New System.Drawing.Bitmap(c.ClientSize.Width, c.ClientSize.Height)
-        Dim imageGraphics As System.Drawing.Graphics = System.Drawing.Graphics.FromImage(buffer)
-
-        Dim destDeviceContext As IntPtr = imageGraphics.GetHdc()
-        Dim srcDeviceContext As IntPtr = destGraphics.GetHdc()
-
-        'Use StretchBlt to copy the image.
-        StretchBlt(destDeviceContext, 0, 0, w, h, srcDeviceContext, 0, 0, _
-            w, h, &HCC0020)
-
-        'Release the device context resources.
-        imageGraphics.ReleaseHdc(destDeviceContext)
-        destGraphics.ReleaseHdc(srcDeviceContext)
+        c.DrawToBitmap(buffer, New System.Drawing.Rectangle(0, 0, w, h))
 
     End Sub
     ''' <summary>

@@ -13,7 +13,6 @@ Public Class class_Protect
         CheckLicence(Me)
         ' NomClient is read after CheckLicence so it gets the name that the check leaves.
         NomClient = licenceName
-        LicenceRecognized()
 
         Me.Hide()
     End Sub

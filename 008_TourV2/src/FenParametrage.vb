@@ -16,6 +16,8 @@ Public Class FenParametrage
     Private Sub butConditions_CheckedChanged(sender As Object, e As EventArgs) Handles butConditions.CheckedChanged
         FenPrincipale.efface()
         If (butConditions.Checked = True) Then
+            ' The page only lends its panels, so its Activated handler (slider update) is run here.
+            FenParametrageConditions.Cond_de_coupe_Activated(Nothing, EventArgs.Empty)
             FenPrincipale.PanelCentral.Controls.Add(FenParametrageConditions.PanelCentral)
             FenPrincipale.PanelButTertiaires.Controls.Add(FenParametrageConditions.PanelButTertiaires)
         End If
@@ -27,6 +29,9 @@ Public Class FenParametrage
             FenPrincipale.PanelButTertiaires.Controls.Add(FenParametrageSimulateur.PanelButTertiaires)
             FenParametrageSimulateur.raffraichit_affichage()
             FenPrincipale.PanelCentral.Controls.Add(FenParametrageSimulateur.PanelCentral)
+        Else
+            ' Leaving the page does the work of its Closed handler: the settings are saved in Param_Tour.
+            ecrit_param()
         End If
     End Sub
 

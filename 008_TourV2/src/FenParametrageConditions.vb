@@ -44,23 +44,27 @@ Public Class FenParametrageConditions
     End Sub
 
     Private Sub TrackBar_Vitesse_Scroll(sender As Object, e As EventArgs) Handles TrackBar_Vitesse.Scroll
-        TextBox_Vitesse.Text = CStr(120 + (TrackBar_Vitesse.Value) * 10)
+        VC = 120 + TrackBar_Vitesse.Value * 10 ' m/min
+        TextBox_Vitesse.Text = CStr(VC)
         calcul_Cm()
     End Sub
 
 
     Private Sub TrackBar_Profondeur_Scroll(sender As Object, e As EventArgs) Handles TrackBar_Profondeur.Scroll
-        TextBox_Profondeur.Text = CStr((TrackBar_Profondeur.Value) / 10)
+        Prof_Passe = TrackBar_Profondeur.Value / 10 ' mm
+        TextBox_Profondeur.Text = CStr(Prof_Passe)
         calcul_Cm()
     End Sub
 
 
     Private Sub TrackBar_Avance_Scroll(sender As Object, e As EventArgs) Handles TrackBar_Avance.Scroll
-        TextBox_Avance.Text = CStr((TrackBar_Avance.Value) / 20)
+        ' Avance is kept in hundredths of mm per revolution: slider 5 gives 25, shown as 0,25.
+        Avance = TrackBar_Avance.Value * 5
+        TextBox_Avance.Text = CStr(Avance / 100)
         calcul_Cm()
     End Sub
 
-    Private Sub Cond_de_coupe_Activated(sender As Object, e As EventArgs) Handles Me.Activated
+    Friend Sub Cond_de_coupe_Activated(sender As Object, e As EventArgs) Handles Me.Activated
         'Mise à jour des curseurs
         'Outil
         TrackBar_Outil.Value = TypeOutil

@@ -191,6 +191,8 @@ lecture_pa:
             TypeCR.Checked = True
             TypeSPC.Checked = False
         End If
+        ' The clock switch shows whether time runs outside the simulation (True at start).
+        FancyStyleToggleSwitch.Checked = horlogehorsSimulation
     End Sub
 
     Private Sub FancyStyleToggleSwitch_CheckedChanged(sender As Object, e As EventArgs) Handles FancyStyleToggleSwitch.CheckedChanged

@@ -1,4 +1,5 @@
 Public Class FenSimulation
+    Dim mesures_initialisees As Boolean = False
 
     ''' <summary>
     ''' CheckedChanged fires on both the button losing and gaining the check, so efface clears the
@@ -29,10 +30,10 @@ Public Class FenSimulation
             arrete_animation()
             FenPrincipale.PanelCentral.Controls.Add(FenSimulationMesures.PanelCentral)
             FenPrincipale.PanelButTertiaires.Controls.Add(FenSimulationMesures.PanelButTertiaires)
+            ' FenSimulationMesures only lends its panels, so its Load (init_mes) is run here, on the first entry.
+            If Not mesures_initialisees Then FenSimulationMesures.init_mes() : mesures_initialisees = True
+            FenSimulationMesures.déclenche_mesure()
         End If
-        ' This call sits outside the test, so it runs both when Mesure is checked and when it is
-        ' unchecked.
-        FenSimulationMesures.déclenche_mesure()
 
     End Sub
 

@@ -6,7 +6,8 @@ Public Class FenSimulationCapa1
     End Sub
     Private Sub butImprimer_Click(sender As Object, e As EventArgs) Handles butImprimer.Click
         Dim Imp As New ClassImpression
-        Imp.SetDocument(Me)
+        ' The form only lends its panel to FenPrincipale: the page shown is PanelCentral.
+        Imp.SetDocument(PanelCentral)
         ' A True result from Imprime is treated as a failure to print.
         If Imp.Imprime(True, False) Then MsgBox("Impossible d'imprimer, verfiez qu'une imprimante est installée !")
     End Sub
@@ -17,11 +18,11 @@ Public Class FenSimulationCapa1
     Public Sub Calcul_capa()
         '************************* Calcul coût du chercheur qualité  ************************
         Dim tempo As Double
-        Dim som_val_diam = 0
-        Dim som_val_long = 0
-        Dim som_val_conc = 0
-        Dim somcar_val_diam = 0
-        Dim somcar_val_long = 0
+        Dim som_val_diam As Double = 0
+        Dim som_val_long As Double = 0
+        Dim som_val_conc As Double = 0
+        Dim somcar_val_diam As Double = 0
+        Dim somcar_val_long As Double = 0
         Dim somcar_val_conc As Double = 0
         Dim Calc_Moy_diam As Object
         Dim Calc_Moy_long As Object

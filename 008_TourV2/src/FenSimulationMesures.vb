@@ -234,11 +234,15 @@ Friend Class FenSimulationMesures
     Private Sub Poubelle_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Poubelle.Click
         If Piece_Aff > 0 AndAlso Total_prod > 0 Then
             ' Shifts every later piece down one slot to remove the last measured piece. The piece
-            ' that followed it now sits at Piece_cont and is measured next.
+            ' that followed it now sits at Piece_cont and is measured next. The adjustment marks move
+            ' with their pieces.
             For i As Short = Piece_Aff To Total_prod - 1
                 Tab_Val(i, 1) = Tab_Val(i + 1, 1)
                 Tab_Val(i, 2) = Tab_Val(i + 1, 2)
                 Tab_Val(i, 3) = Tab_Val(i + 1, 3)
+                Tab_regl(i, 1) = Tab_regl(i + 1, 1)
+                Tab_regl(i, 2) = Tab_regl(i + 1, 2)
+                Tab_regl(i, 3) = Tab_regl(i + 1, 3)
             Next i
             Total_prod = Total_prod - 1
             If Piece_cont > Total_prod Then Piece_cont = Total_prod '' correction du 26-11-2013

@@ -172,8 +172,9 @@ Public Class FenSimulationProd
     End Sub
 
     Private Sub NumericUpDownProdQte_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles NumericUpDownProdQte.KeyPress
-        ' Blocks negative quantities.
-        If e.KeyChar = "-" Or NumericUpDownProdQte.Value = 0 Then e.Handled = True
+        ' Blocks negative quantities. The text is tested, not Value: reading Value while the user types
+        ' makes Mono's NumericUpDown drop the typed number.
+        If e.KeyChar = "-" Or NumericUpDownProdQte.Text = "0" Then e.Handled = True
     End Sub
 
     Private Function Calc_conc(ByRef Num As Short)

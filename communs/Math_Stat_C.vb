@@ -230,8 +230,8 @@ Namespace Math_Stat_C
                     Case type_distrib.loi_weibull2
                         ' Values of 0 have no logarithm: they are fitted as 0.001 × median.
                         Dim mediane As Double = t.Median
-                        Dim w = Weibull.Estimate(valeurs.Select(Function(v) If(v > 0, v, 0.001 * mediane)))
-                        parametre_loi(0) = w.Scale : parametre_loi(1) = w.Shape : parametre_loi(2) = 0
+                        ajuste_weibull(valeurs.Select(Function(v) If(v > 0, v, 0.001 * mediane)).ToArray(), parametre_loi(0), parametre_loi(1))
+                        parametre_loi(2) = 0
                     Case type_distrib.loi_weibull3
                         ajuste_weibull3()
                     Case type_distrib.Kernel
@@ -270,8 +270,9 @@ Namespace Math_Stat_C
             Dim bas As Double = mini - 2 * ecart_type
             Dim ecart As Func(Of Double, Double) =
                 Function(loc)
-                    Dim w = Weibull.Estimate(valeurs.Select(Function(v) v - loc))
-                    Return A2(Function(v) If(v > loc, Weibull.CDF(w.Shape, w.Scale, v - loc), 0.0))
+                    Dim echelle, forme As Double
+                    ajuste_weibull(valeurs.Select(Function(v) v - loc).ToArray(), echelle, forme)
+                    Return A2(Function(v) If(v > loc, weibull_F(forme, echelle, v - loc), 0.0))
                 End Function
             ' Coarse grid, then golden section around the best point.
             Const nb As Integer = 40
@@ -288,29 +289,97 @@ Namespace Math_Stat_C
                 If ecart(c1) < ecart(c2) Then d = c2 Else g = c1
             Next
             Dim c As Double = (g + d) / 2
-            Dim wb = Weibull.Estimate(valeurs.Select(Function(v) v - c))
-            parametre_loi(0) = wb.Scale : parametre_loi(1) = wb.Shape : parametre_loi(2) = c
+            ajuste_weibull(valeurs.Select(Function(v) v - c).ToArray(), parametre_loi(0), parametre_loi(1))
+            parametre_loi(2) = c
         End Sub
 
         ''' <summary>
-        ''' Folded normal |X|, X ~ N(μ, σ), by the moments: m1² / m2 fixes θ = μ / σ (2/π at θ = 0,
-        ''' rising to 1), then σ² = m2 / (1 + θ²).
+        ''' Maximum-likelihood Weibull fit of values &gt; 0. The shape k is the root of
+        ''' g(k) = Σ w·u / Σ w − 1/k − mean(u), with u = ln x − max ln x and w = e^(k·u) (the likelihood
+        ''' equation, unchanged by the scale of the data, and free of overflow as w ≤ 1); g rises from −∞
+        ''' to −mean(u) &gt; 0, so the root is bracketed and found by Newton steps kept inside the bracket.
+        ''' Then scale = max x · (Σ w / n)^(1/k). Data far from 0 (shape of thousands) fit as well.
+        ''' </summary>
+        Private Shared Sub ajuste_weibull(x() As Double, ByRef echelle As Double, ByRef forme As Double)
+            If x.Length < 2 OrElse x.Any(Function(v) Not v > 0) Then Throw New ArgumentException("Weibull")
+            Dim lmax As Double = x.Max(Function(v) Math.Log(v))
+            Dim u() As Double = x.Select(Function(v) Math.Log(v) - lmax).ToArray()
+            Dim um As Double = u.Average()
+            If Not um < 0 Then Throw New ArithmeticException("Weibull: equal values")
+            ' g(k) and its derivative g'(k) = weighted variance of u + 1/k²; somme_w = Σ w at the last k.
+            Dim somme_w As Double, derivee As Double
+            Dim g = Function(kk As Double) As Double
+                        Dim sw As Double = 0, swu As Double = 0, swu2 As Double = 0
+                        For Each ui In u
+                            Dim w As Double = Math.Exp(kk * ui)
+                            sw += w : swu += w * ui : swu2 += w * ui * ui
+                        Next
+                        somme_w = sw
+                        Dim moy_w As Double = swu / sw
+                        derivee = Math.Max(swu2 / sw - moy_w * moy_w, 0) + 1 / (kk * kk)
+                        Return moy_w - 1 / kk - um
+                    End Function
+            ' Start from the spread of ln x (its s.d. is π / (k √6)), then bracket the root.
+            Dim k As Double = Math.PI / Math.Sqrt(6 * u.Average(Function(v) (v - um) ^ 2))
+            Dim bas As Double = k, haut As Double = k
+            Do While g(bas) > 0
+                bas /= 2
+            Loop
+            Do While g(haut) < 0
+                haut *= 2
+            Loop
+            For iter As Integer = 1 To 200
+                Dim gk As Double = g(k)
+                If gk = 0 Then Exit For
+                If gk < 0 Then bas = k Else haut = k
+                Dim suivant As Double = k - gk / derivee
+                If Not (suivant > bas AndAlso suivant < haut) Then suivant = (bas + haut) / 2
+                Dim fini As Boolean = Math.Abs(suivant - k) <= 0.000000000001 * k
+                k = suivant
+                If fini Then Exit For
+            Next
+            g(k)
+            forme = k
+            echelle = Math.Exp(lmax + Math.Log(somme_w / x.Length) / k)
+        End Sub
+
+        ''' <summary>
+        ''' Weibull distribution function 1 − e^(−z), z = (x / scale)^shape taken through its logarithm
+        ''' (MathNet's Weibull.CDF overflows to NaN for shapes of thousands); small z by its series.
+        ''' </summary>
+        Private Shared Function weibull_F(forme As Double, echelle As Double, x As Double) As Double
+            If x <= 0 Then Return 0
+            Dim z As Double = Math.Exp(forme * Math.Log(x / echelle))
+            If z < 0.00001 Then Return z * (1 - z / 2 * (1 - z / 3))
+            Return 1 - Math.Exp(-z)
+        End Function
+
+        ''' <summary>
+        ''' Folded normal |X|, X ~ N(μ, σ), by the moments. With θ = μ / σ, h(θ) = θ (1 − 2 Φ(−θ)) + 2 φ(θ)
+        ''' and d(θ) = h(θ) − θ = 2 φ(θ) − 2 θ Φ(−θ): mean = σ h, variance = σ² (1 − d (h + θ)), so
+        ''' mean² / s² = h² / (1 − d (h + θ)) fixes θ (1.752 at θ = 0, then rising, as θ² once the fold no
+        ''' longer shows); then σ = mean / h and μ = θ σ. Far from 0 this is the normal law: μ = mean, σ = s.
         ''' </summary>
         Private Sub ajuste_normale_repliee()
-            Dim m1 As Double = moyenne
-            Dim m2 As Double = valeurs.Average(Function(v) v * v)
-            Dim r As Double = m1 * m1 / m2
-            Dim rapport As Func(Of Double, Double) =
-                Function(th) (Math.Sqrt(2 / Math.PI) * Math.Exp(-th * th / 2) + th * (1 - 2 * Normal.CDF(0.0, 1.0, -th))) ^ 2 / (1 + th * th)
+            Dim h = Function(th As Double) th * (1 - 2 * Normal.CDF(0.0, 1.0, -th)) + 2 * Normal.PDF(0.0, 1.0, th)
+            Dim rapport = Function(th As Double)
+                              Dim d As Double = 2 * Normal.PDF(0.0, 1.0, th) - 2 * th * Normal.CDF(0.0, 1.0, -th)
+                              Return h(th) ^ 2 / (1 - d * (h(th) + th))
+                          End Function
+            Dim r As Double = moyenne * moyenne / (ecart_type * ecart_type)
             Dim theta As Double = 0
-            If r > 2 / Math.PI Then
-                Dim g As Double = 0, d As Double = 50
-                For i = 1 To 100
+            If r > rapport(0) Then
+                Dim g As Double = 0, d As Double = 1
+                Do While rapport(d) < r
+                    g = d : d *= 2
+                Loop
+                For i = 1 To 200
                     theta = (g + d) / 2
+                    If theta <= g OrElse theta >= d Then Exit For
                     If rapport(theta) < r Then g = theta Else d = theta
                 Next
             End If
-            Dim sigma As Double = Math.Sqrt(m2 / (1 + theta * theta))
+            Dim sigma As Double = moyenne / h(theta)
             parametre_loi(0) = theta * sigma
             parametre_loi(1) = sigma
         End Sub
@@ -320,7 +389,7 @@ Namespace Math_Stat_C
             Select Case loi
                 Case type_distrib.loi_weibull2, type_distrib.loi_weibull3
                     If x <= parametre_loi(2) Then Return 0
-                    Return Weibull.CDF(parametre_loi(1), parametre_loi(0), x - parametre_loi(2))
+                    Return weibull_F(parametre_loi(1), parametre_loi(0), x - parametre_loi(2))
                 Case type_distrib.Kernel
                     Dim h As Double = parametre_loi(0)
                     Return valeurs.Average(Function(v) Normal.CDF(0.0, 1.0, (x - v) / h))
@@ -342,7 +411,9 @@ Namespace Math_Stat_C
             Select Case loi
                 Case type_distrib.loi_weibull2, type_distrib.loi_weibull3
                     If x <= parametre_loi(2) Then Return 0
-                    Return Weibull.PDF(parametre_loi(1), parametre_loi(0), x - parametre_loi(2))
+                    Dim z As Double = Math.Exp(parametre_loi(1) * Math.Log((x - parametre_loi(2)) / parametre_loi(0)))
+                    If Double.IsInfinity(z) Then Return 0
+                    Return parametre_loi(1) / (x - parametre_loi(2)) * z * Math.Exp(-z)
                 Case type_distrib.Kernel
                     Dim h As Double = parametre_loi(0)
                     Return valeurs.Average(Function(v) Normal.PDF(0.0, 1.0, (x - v) / h)) / h

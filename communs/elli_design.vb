@@ -3,8 +3,9 @@ Namespace elli_design
 
     ''' <summary>
     ''' Colours and font of the charts and result tables. palette_color gives the series colours,
-    ''' okCol and warningCol colour what is within or out of limits, gris0 (lightest) to gris5
-    ''' (darkest) the backgrounds, headers and grid lines.
+    ''' okCol and warningCol colour what is within or out of limits, gris0, gris2, gris3 (light to
+    ''' darker) the backgrounds and grid lines, gris1 the table headers (white text on it, so it is a
+    ''' dark grey) and gris5 the darkest lines.
     ''' </summary>
     Public Class Design
 
@@ -15,7 +16,7 @@ Namespace elli_design
         Public okCol As Color = Color.FromArgb(146, 208, 146)
         Public warningCol As Color = Color.FromArgb(232, 92, 80)
         Public gris0 As Color = Color.FromArgb(245, 245, 245)
-        Public gris1 As Color = Color.FromArgb(226, 226, 226)
+        Public gris1 As Color = Color.FromArgb(105, 105, 105)
         Public gris2 As Color = Color.FromArgb(208, 208, 208)
         Public gris3 As Color = Color.FromArgb(184, 184, 184)
         Public gris5 As Color = Color.FromArgb(96, 96, 96)

@@ -3,8 +3,8 @@ Namespace ralredor_design
 
     ''' <summary>
     ''' Colours and font of the charts and result tables. palette_color gives the series colours,
-    ''' okCol and warningCol colour what is within or out of limits, gris0 to gris3 the backgrounds
-    ''' and grid lines.
+    ''' okCol and warningCol colour what is within or out of limits, gris0 and gris3 the backgrounds
+    ''' and grid lines, gris2 the table headers (white text on it, so it is a dark grey).
     ''' </summary>
     Public Class Design
 
@@ -14,7 +14,7 @@ Namespace ralredor_design
         Public okCol As Color = Color.FromArgb(169, 208, 142)
         Public warningCol As Color = Color.FromArgb(240, 96, 96)
         Public gris0 As Color = Color.FromArgb(242, 242, 242)
-        Public gris2 As Color = Color.FromArgb(217, 217, 217)
+        Public gris2 As Color = Color.FromArgb(105, 105, 105)
         Public gris3 As Color = Color.FromArgb(191, 191, 191)
         ''' <summary>Font family name of titles, legends and labels.</summary>
         Public font As String = "Verdana"

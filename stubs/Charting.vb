@@ -1,6 +1,6 @@
 ' Stand-in for System.Windows.Forms.DataVisualization.Charting (Mono's copy is an unimplemented stub that throws),
 ' written from its callers (002 statdes_2015, 007 Synth_capa): it keeps what the code gives it and draws each chart
-' area with its axes, the columns, lines and points of its series, the annotation text and the legend.
+' area with its axes, the columns, lines and points of its series, the annotation text, the legend and the titles.
 Imports System.Collections.ObjectModel
 Imports System.ComponentModel
 Imports System.Drawing.Drawing2D
@@ -345,7 +345,7 @@ Namespace System.Windows.Forms.DataVisualization.Charting
         End Sub
     End Class
 
-    ''' <summary>A chart title (kept, not drawn).</summary>
+    ''' <summary>A chart title, drawn centred at the top of the chart in its font.</summary>
     Public Class Title
         Inherits ChartElement
         Public Property Text As String = ""
@@ -432,6 +432,15 @@ Namespace System.Windows.Forms.DataVisualization.Charting
             Dim zone As Rectangle = ClientRectangle
             If zone.Width < 10 OrElse zone.Height < 10 Then Return
 
+            ' Titles are docked at the top, one under the other.
+            Dim haut As Single = zone.Top
+            Dim cadresTitre As New Dictionary(Of Title, RectangleF)
+            For Each t As Title In Titles
+                If String.IsNullOrEmpty(t.Text) Then Continue For
+                Dim h As Single = g.MeasureString(t.Text, t.Font, zone.Width).Height + 4
+                cadresTitre(t) = New RectangleF(zone.Left, haut, zone.Width, h)
+                haut += h
+            Next
             ' A legend left in automatic position is docked at the bottom; automatic areas share the rest.
             Dim bas As Single = zone.Bottom
             Dim cadresLegende As New Dictionary(Of Legend, RectangleF)
@@ -447,8 +456,8 @@ Namespace System.Windows.Forms.DataVisualization.Charting
             Dim automatiques As List(Of ChartArea) = ChartAreas.Where(Function(a) a.Position.Auto).ToList()
             For Each a As ChartArea In ChartAreas
                 If a.Position.Auto Then
-                    Dim h As Single = (bas - zone.Top) / automatiques.Count
-                    a.cadre = New RectangleF(zone.Left, zone.Top + automatiques.IndexOf(a) * h, zone.Width, h)
+                    Dim h As Single = Math.Max(1, bas - haut) / automatiques.Count
+                    a.cadre = New RectangleF(zone.Left, haut + automatiques.IndexOf(a) * h, zone.Width, h)
                 Else
                     a.cadre = a.Position.EnPixels(zone)
                 End If
@@ -469,6 +478,11 @@ Namespace System.Windows.Forms.DataVisualization.Charting
             For Each l As Legend In cadresLegende.Keys
                 DessineLegende(g, l, cadresLegende(l))
             Next
+            Using b As New SolidBrush(ForeColor), f As New StringFormat With {.Alignment = StringAlignment.Center, .LineAlignment = StringAlignment.Center}
+                For Each t As Title In cadresTitre.Keys
+                    g.DrawString(t.Text, t.Font, b, cadresTitre(t), f)
+                Next
+            End Using
         End Sub
 
         Private Function SeriesDe(a As ChartArea) As List(Of Series)

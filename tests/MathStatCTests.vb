@@ -53,6 +53,39 @@ Public Class MathStatCTests
         Assert.Equal(2.820948, resultat.CY(100), 5)
     End Sub
 
+    ' 007 trace with the folded normal or Weibull 2P law chosen, on measurements far from 0 (the
+    ' normal test's data / 100 + 9.9): each fit must give the law's own parameters, not a fallback.
+    <Fact>
+    Public Sub Capabilite_normale_repliee_et_Weibull2_loin_de_zero()
+        Dim don As Capabilite.Hist_A_donner
+        ' Mean 10, s = √(18E-6) = 0.00424264.
+        don.Tableau = New Sample({9.994, 9.997, 10.0, 10.0, 10.003, 10.006})
+        don.LSI = 9.995
+        don.LSS = 10.008
+        don.type_de_cote = Capabilite.TCote.Bilat
+
+        ' Folded normal: μ/σ = 2357, the fold is nothing, so it is the normal law: Pp = 0.013 / 6 s.
+        don.type_de_distrib = Capabilite.type_distrib.loi_FoldedNormal
+        Dim replie As New Capabilite(don, True, True, True)
+        Assert.Equal(10.0, replie.parametre_loi(0), 6)
+        Assert.Equal(Math.Sqrt(0.000018), replie.parametre_loi(1), 8)
+        Assert.Equal(0.510688, (don.LSS - don.LSI) / (replie.Q99865 - replie.Q0013499), 5)
+        Assert.Equal(0.119296, replie.p_H_Min, 5)
+
+        ' Weibull 2P by maximum likelihood: the shape k solves Σ x^k ln x / Σ x^k − 1/k = mean(ln x),
+        ' k = 2802.91 (by bisection), scale (Σ x^k / n)^(1/k) = 10.001931; quantiles
+        ' scale·(−ln(1 − p))^(1/k): 9.978382 and 10.008671, Pp = 0.013 / 0.030289 = 0.429196;
+        ' 1 − e^(−(9.995 / scale)^k) = 0.133493 below LSI.
+        don.type_de_distrib = Capabilite.type_distrib.loi_weibull2
+        Dim weibull As New Capabilite(don, True, True, True)
+        Assert.Equal(10.001931, weibull.parametre_loi(0), 6)
+        Assert.Equal(2802.91, weibull.parametre_loi(1), 2)
+        Assert.Equal(0.429196, (don.LSS - don.LSI) / (weibull.Q99865 - weibull.Q0013499), 5)
+        Assert.Equal(0.133493, weibull.p_H_Min, 5)
+        Assert.Equal(0.004187, weibull.p_H_Max, 5)
+        Assert.InRange(weibull.p_value, 0.0, 1.0)
+    End Sub
+
     ' 007 EnabledDistribAllowed greys out the laws not in the list (compared with getString(type.ToString)).
     <Fact>
     Public Sub GetDistribAllowed_refuse_Weibull2_normale_repliee_et_Rayleigh_pour_valeurs_negatives()

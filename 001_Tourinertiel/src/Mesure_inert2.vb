@@ -96,7 +96,7 @@ Partial Public Class Mesure_inert2
                 GridView1(1, c).Value = texte
                 GridView1(2, c).Value = .cotes_plan(c).Cible
                 GridView1(3, c).Value = .cotes_plan(c).Nom
-                For c1 = 1 To 5
+                For c1 = 1 To 9
                     GridView1(3 + c1, c).Value = ""
                 Next
             Next

@@ -341,7 +341,7 @@ Namespace Meta.Numerics.Statistics.Distributions
         Public Function LeftProbability(x As Double) As Double
             If x <= 0.0 Then Return 0.0
             ' Written out: MathNet's Weibull.CDF gives NaN for the very large shapes of data far from 0.
-            Return -Math.Expm1(-Math.Exp(_forme * Math.Log(x / _echelle)))
+            Return -MathNet.Numerics.SpecialFunctions.ExponentialMinusOne(-Math.Exp(_forme * Math.Log(x / _echelle)))
         End Function
 
         Public Function InverseLeftProbability(p As Double) As Double

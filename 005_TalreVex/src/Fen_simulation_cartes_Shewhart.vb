@@ -3,8 +3,6 @@ Option Explicit On
 Partial Public Class Fen_simulation_cartes_Shewhart
 
     Dim numcote As Short = 1
-    ''' <summary>First sample shown (this chart's own; the EWMA view keeps the module's Position_curseur).</summary>
-    Dim Position_curseur As Short
     Private Sub Defil_Change(ByVal newScrollValue As Integer)
 
         Position_curseur = newScrollValue

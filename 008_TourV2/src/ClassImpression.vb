@@ -58,13 +58,15 @@ Public Class ClassImpression
 
     Public Sub SetDocument(ByVal c As Control)
 
-        ' The control draws itself and its children into the bitmap, so a part covered by another
-        ' window is still captured as the control.
+        ' This copies the pixels now on screen, so any part covered by another window is captured
+        ' as that window.
         Dim h As Integer = c.ClientSize.Height
         Dim w As Integer = c.ClientSize.Width
         ' A zero client width or height, as with a minimized window, makes this constructor throw.
         buffer = New System.Drawing.Bitmap(c.ClientSize.Width, c.ClientSize.Height)
-        c.DrawToBitmap(buffer, New System.Drawing.Rectangle(0, 0, w, h))
+        Dim imageGraphics As System.Drawing.Graphics = System.Drawing.Graphics.FromImage(buffer)
+        imageGraphics.CopyFromScreen(c.PointToScreen(System.Drawing.Point.Empty), System.Drawing.Point.Empty, New System.Drawing.Size(w, h))
+        imageGraphics.Dispose()
 
     End Sub
     ''' <summary>

@@ -233,7 +233,7 @@ Public Class TalreVexTests
         Assert.Equal(CInt(Total_prod), capa.don.Tableau.Count)
         Assert.Equal({5.0, 9.0}, {capa.don.LSI, capa.don.LSS})
         Assert.Equal("Epaisseur", capa.don.Titre)
-        Assert.Equal(Tab_val.Average(), CDbl(capa.RetrieveData()("average")), 3)
+        Assert.Equal(Tab_val.Average(), CDbl(capa.RetrieveData()("average")), 0.0001)
     End Sub
 
     <Fact>

@@ -1,6 +1,6 @@
 ''' <summary>
 ''' One ball on the board: moves its PictureBox down the nail rows and adds its column to the
-''' plancheGalton count. The ball threads change the controls through planche.Invoke, on the UI thread.
+''' plancheGalton count.
 ''' </summary>
 Public Class Ball
     Private theBall As PictureBox
@@ -56,7 +56,7 @@ Public Class Ball
 
             pos.Y = 278
             pos.X = curX
-            planche.Invoke(Sub() theBall.Location = pos)
+            theBall.Location = pos
         Else ' Method 2 : animations
 
 
@@ -83,7 +83,7 @@ Public Class Ball
         ' When the ball arrives on the last row, display it behind a case.
         ' Example : if the ball is placed on the 3rd case, find the next case available
         goDownColumn()
-        planche.Invoke(Sub() theBall.Visible = False)
+        theBall.Visible = False
     End Sub
 
     ' *** ***************************************************************
@@ -104,7 +104,7 @@ Public Class Ball
         tabPos(1) = New Point(curX, 20)
 
         For j = 0 To 1
-            planche.Invoke(Sub() theBall.Location = tabPos(j))
+            theBall.Location = tabPos(j)
             wait(vitessePourUneBille)
         Next j
     End Function
@@ -123,7 +123,7 @@ Public Class Ball
         tabPos(1) = New Point(curX - 9, curY + 8)
         tabPos(2) = New Point(curX - 9, curY + 18)
         For j = 0 To 2
-            planche.Invoke(Sub() theBall.Location = tabPos(j))
+            theBall.Location = tabPos(j)
             wait(vitessePourUneBille)
         Next j
     End Function
@@ -141,7 +141,7 @@ Public Class Ball
         tabPos(1) = New Point(curX + 9, curY + 8)
         tabPos(2) = New Point(curX + 9, curY + 18)
         For j = 0 To 2
-            planche.Invoke(Sub() theBall.Location = tabPos(j))
+            theBall.Location = tabPos(j)
             wait(vitessePourUneBille)
         Next j
     End Function
@@ -157,20 +157,20 @@ Public Class Ball
         Dim iColumn As Integer = CInt((theBall.Location.X - 110) / 18 + 1) ' in which column is the ball ?
         ' With Cache2 and Cache3 both shown, the ball is counted without the drop animation.
         If planche.Cache2.Visible And planche.Cache3.Visible Then
-            planche.Invoke(Sub() planche.addBall(iColumn))
+            planche.addBall(iColumn)
         Else
             ' The drop moves in 40-pixel steps plus a remainder and stops 40 pixels above
             ' posStopBall.
             nb = planche.posStopBall(iColumn) - theBall.Location.Y - pas
             While nb > pas
                 curY = theBall.Location.Y + pas
-                planche.Invoke(Sub() theBall.Location = New Point(theBall.Location.X, curY))
+                theBall.Location = New Point(theBall.Location.X, curY)
                 wait(20)
                 nb -= pas
             End While
             curY = theBall.Location.Y + nb
-            planche.Invoke(Sub() theBall.Location = New Point(theBall.Location.X, curY))
-            planche.Invoke(Sub() planche.addBall(iColumn))
+            theBall.Location = New Point(theBall.Location.X, curY)
+            planche.addBall(iColumn)
         End If
     End Sub
 

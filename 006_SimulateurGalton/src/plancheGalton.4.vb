@@ -49,10 +49,6 @@ Partial Public Class plancheGalton
 
     End Sub
 
-    Private Sub plancheGalton_FormClosing(sender As Object, e As FormClosingEventArgs) Handles MyBase.FormClosing
-        stopRun() ' the ball threads work through the board: they end with it
-    End Sub
-
     ' ----------------------------------------------------------------------------------------------
     ' Nom : StopButton_Click
     ' Inputs :

@@ -272,7 +272,7 @@ Namespace Math_Stat_C
                 Function(loc)
                     Dim echelle, forme As Double
                     ajuste_weibull(valeurs.Select(Function(v) v - loc).ToArray(), echelle, forme)
-                    Return A2(Function(v) If(v > loc, weibull_F(forme, echelle, v - loc), 0.0))
+                    Return math_stat.Math_stat.A2_Anderson(valeurs, Function(v) If(v > loc, weibull_F(forme, echelle, v - loc), 0.0))
                 End Function
             ' Coarse grid, then golden section around the best point.
             Const nb As Integer = 40
@@ -461,30 +461,13 @@ Namespace Math_Stat_C
             End Select
         End Function
 
-        ''' <summary>Anderson-Darling distance A² between the sorted values and the distribution function F.</summary>
-        Private Function A2(F As Func(Of Double, Double)) As Double
-            Dim n As Integer = valeurs.Length
-            Dim somme As Double = 0
-            For i = 1 To n
-                Dim bas As Double = Math.Max(F(valeurs(i - 1)), 1.0E-300)
-                Dim haut As Double = Math.Max(1 - F(valeurs(n - i)), 1.0E-300)
-                somme += (2 * i - 1) * (Math.Log(bas) + Math.Log(haut))
-            Next
-            Return -n - somme / n
-        End Function
-
         ''' <summary>
         ''' Anderson-Darling p-value of the fitted Weibull (or Rayleigh) law: A² against the fitted F,
         ''' A* = A²(1 + 0.2/√n) (Stephens' modification for the Weibull / extreme-value case), and the
         ''' D'Agostino-Stephens curve, whose 10 %, 5 % and 1 % points (0.637, 0.757, 1.038) it follows.
         ''' </summary>
         Private Function p_Anderson_Weibull() As Double
-            Dim a As Double = A2(AddressOf Repartition) * (1 + 0.2 / Math.Sqrt(valeurs.Length))
-            If a < 0.2 Then Return 1 - Math.Exp(-13.436 + 101.14 * a - 223.73 * a ^ 2)
-            If a < 0.34 Then Return 1 - Math.Exp(-8.318 + 42.796 * a - 59.938 * a ^ 2)
-            If a < 0.6 Then Return Math.Exp(0.9177 - 4.279 * a - 1.38 * a ^ 2)
-            If a < 13 Then Return Math.Exp(1.2937 - 5.709 * a + 0.0186 * a ^ 2)
-            Return 0
+            Return math_stat.Math_stat.p_Anderson(math_stat.Math_stat.A2_Anderson(valeurs, AddressOf Repartition) * (1 + 0.2 / Math.Sqrt(valeurs.Length)))
         End Function
 
         ''' <summary>

@@ -270,22 +270,29 @@ Namespace math_stat
             Dim moy As Double = x.Average()
             Dim s As Double = ecart_type(x, moy)
             If s = 0 Then Exit Sub
-            Dim a As Double = 0
-            For i As Integer = 0 To n - 1
-                a += (2 * i + 1) * (Math.Log(LoiNormalecum((x(i) - moy) / s)) + Math.Log(1 - LoiNormalecum((x(n - 1 - i) - moy) / s)))
-            Next
-            a = -n - a / n
-            Dim aa As Double = a * (1 + 0.75 / n + 2.25 / n ^ 2)
-            If aa < 0.2 Then
-                p = 1 - Math.Exp(-13.436 + 101.14 * aa - 223.73 * aa ^ 2)
-            ElseIf aa < 0.34 Then
-                p = 1 - Math.Exp(-8.318 + 42.796 * aa - 59.938 * aa ^ 2)
-            ElseIf aa < 0.6 Then
-                p = Math.Exp(0.9177 - 4.279 * aa - 1.38 * aa ^ 2)
-            ElseIf aa < 13 Then
-                p = Math.Exp(1.2937 - 5.709 * aa + 0.0186 * aa ^ 2)
-            End If
+            p = p_Anderson(A2_Anderson(x, Function(v) LoiNormalecum((v - moy) / s)) * (1 + 0.75 / n + 2.25 / n ^ 2))
         End Sub
+
+        ''' <summary>Anderson-Darling distance A² between the sorted values x and the distribution function F.</summary>
+        Friend Function A2_Anderson(x As IList(Of Double), F As Func(Of Double, Double)) As Double
+            Dim n As Integer = x.Count
+            Dim somme As Double = 0
+            For i = 1 To n
+                Dim bas As Double = Math.Max(F(x(i - 1)), 1.0E-300)
+                Dim haut As Double = Math.Max(1 - F(x(n - i)), 1.0E-300)
+                somme += (2 * i - 1) * (Math.Log(bas) + Math.Log(haut))
+            Next
+            Return -n - somme / n
+        End Function
+
+        ''' <summary>p-value of an adjusted Anderson-Darling statistic A* (D'Agostino-Stephens curve).</summary>
+        Friend Function p_Anderson(aa As Double) As Double
+            If aa < 0.2 Then Return 1 - Math.Exp(-13.436 + 101.14 * aa - 223.73 * aa ^ 2)
+            If aa < 0.34 Then Return 1 - Math.Exp(-8.318 + 42.796 * aa - 59.938 * aa ^ 2)
+            If aa < 0.6 Then Return Math.Exp(0.9177 - 4.279 * aa - 1.38 * aa ^ 2)
+            If aa < 13 Then Return Math.Exp(1.2937 - 5.709 * aa + 0.0186 * aa ^ 2)
+            Return 0
+        End Function
 
         ''' <summary>Rayleigh law fitted to a sample (maximum likelihood scale: σ² = Σx²/2n).</summary>
         Public Class Rayleight

@@ -58,13 +58,15 @@ Public Class Synthèse_capabilite
                     nbr = nbr + 1
                 Next
 
-                ' ts gets one squared value per cart. After the cart loop, E_z is the root of
-                ' their stat_des result, e.g. per-cart 0.01 and 0.03 give √((0.0001+0.0009)/2) ≈
-                ' 0.022.
+                ' ts gets one squared value per cart of more than one part (one part has no spread).
+                ' After the cart loop, E_z is the root of their stat_des result, e.g. per-cart 0.01
+                ' and 0.03 give √((0.0001+0.0009)/2) ≈ 0.022.
                 stat_des(Vect, E_x, V_x, P_min, P_max)
-                ReDim Preserve ts(nbt)
-                ts(nbt) = V_x * V_x
-                nbt = nbt + 1
+                If nbr > 1 Then
+                    ReDim Preserve ts(nbt)
+                    ts(nbt) = V_x * V_x
+                    nbt = nbt + 1
+                End If
             Next
             ' This must run after the cart loop because it overwrites E_x and V_x, which still
             ' hold the last cart's values, with figures over every sample of this dimension.

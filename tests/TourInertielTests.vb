@@ -213,6 +213,7 @@ Public Class TourInertielTests
         Assert.Equal(Format(0.03, "0.000"), m.GridView1(11, 0).Value)
         ' Inside the dead band 3·σ/√3 = 0.0385: no correction asked.
         Assert.Equal(Format(0.0, "0.000"), m.GridView1(12, 0).Value)
+        Assert.IsAssignableFrom(Of Image)(m.GridView1(13, 0).Value)         ' the "carte" column's picture
         Assert.Equal({"Mesure"}, Messages(Sub() m.Mesure.PerformClick()))
 
         m.Newec.PerformClick()

@@ -5,7 +5,8 @@ Namespace My.Resources
 
     ''' <summary>
     ''' Strongly typed access to My Project/Resources.resx. The art is not in the checkout: each image returns
-    ''' Nothing (blank) until it is added to the .resx under the same key ("cartes.gif" is read by key, Mesure_inert2).
+    ''' Nothing (blank) until it is added to the .resx under the same key. "cartes.gif", read by key (Mesure_inert2),
+    ''' holds a plain placeholder picture (My Project/cartes.gif).
     ''' </summary>
     <Global.Microsoft.VisualBasic.HideModuleNameAttribute()>
     Friend Module Resources

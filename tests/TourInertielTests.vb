@@ -136,29 +136,6 @@ Public Class TourInertielTests
         s.Button1.PerformClick()
     End Sub
 
-    ''' <summary>
-    ''' Makes one part per value, L a of each given that value in the order the bench measures them, measures them in
-    ''' samples of the sizes given (a new sample after each but the last) and opens the Synthèse from the bench.
-    ''' </summary>
-    Private Shared Function Synthese(valeurs() As Double, ParamArray tailles() As Integer) As Synthèse_capabilite
-        Demarre()
-        Produit(valeurs.Length)
-        SurCible()
-        For k = 0 To valeurs.Length - 1
-            Tab_Val(valeurs.Length - k).x(0) = valeurs(k)
-        Next
-        Dim m = Banc()
-        Dim premiere = valeurs.Length
-        For Each t In tailles
-            If premiere < valeurs.Length Then m.Newec.PerformClick()
-            Mesure(premiere, t)
-            premiere -= t
-        Next
-        m.capa.PerformClick()
-        Active(F.Synthèse_capabilite)
-        Return F.Synthèse_capabilite
-    End Function
-
 #End Region
 
     <Fact>
@@ -371,23 +348,29 @@ Public Class TourInertielTests
 
     <Fact>
     Public Sub Synthese_des_capabilites_sur_les_echantillons_dont_un_incomplet()
-        Dim s = Synthese({5.41, 5.43, 5.45, 5.4, 5.42, 5.44, 5.42, 5.44, 5.46, 5.43}, 3, 3, 3, 1)
-        ' Ten values: mean 5.43, s = √(0.003/9); Inertie = √(s² + 0.03²), Pp = 0.2/6s, Ppk = 0.07/3s, Ppi = IMax/Inertie.
-        Dim sd = Math.Sqrt(0.003 / 9)
-        Dim inertie = Math.Sqrt(sd * sd + 0.0009)
+        Demarre()
+        Produit(7)
+        SurCible()
+        Dim valeurs = {5.41, 5.43, 5.45, 5.4, 5.41, 5.42, 5.42}
+        For k = 0 To 6
+            Tab_Val(7 - k).x(0) = valeurs(k)
+        Next
+        Dim m = Banc()
+        Mesure(7, 3) : m.Newec.PerformClick()
+        Mesure(4, 3) : m.Newec.PerformClick()
+        Mesure(1, 1)
+        m.capa.PerformClick()
+        Dim s = F.Synthèse_capabilite
+        Active(s)
+        ' Cp from the two samples of 3 only (s 0.02 and 0.01; a single part has no spread): 0.2/(6·√(0.0005/2)).
+        Assert.Equal(Format(0.2 / (6 * Math.Sqrt(0.00025)), "0.00"), s.GridView1(5, 0).Value)
+        ' Seven values: mean 5.42, s = √(0.0016/6); Inertie = √(s² + 0.02²), Pp = 0.2/6s, Ppk = 0.08/3s, Ppi = IMax/Inertie.
+        Dim sd = Math.Sqrt(0.0016 / 6)
+        Dim inertie = Math.Sqrt(sd * sd + 0.0004)
         Assert.Equal(Format(inertie, "0.000"), s.GridView1(4, 0).Value)
         Assert.Equal(Format(0.2 / (6 * sd), "0.00"), s.GridView1(6, 0).Value)
-        Assert.Equal(Format(0.07 / (3 * sd), "0.00"), s.GridView1(7, 0).Value)
+        Assert.Equal(Format(0.08 / (3 * sd), "0.00"), s.GridView1(7, 0).Value)
         Assert.Equal(Format(piece.cotes_plan(0).IMax / inertie, "0.00"), s.GridView1(8, 0).Value)
-    End Sub
-
-    <Fact>
-    Public Sub Synthese_Cp_sans_l_echantillon_d_une_piece()
-        Dim s = Synthese({5.41, 5.43, 5.45, 5.4, 5.41, 5.42, 5.42}, 3, 3, 1)
-        ' Cp from the two samples of 3 (s 0.02 and 0.01): 0.2 / (6·√((0.0004 + 0.0001)/2)) = 2.11, not 2.58 with
-        ' the one-part sample's 0; Pp keeps all 7 parts: mean 5.42, s = √(0.0016/6).
-        Assert.Equal(Format(0.2 / (6 * Math.Sqrt(0.00025)), "0.00"), s.GridView1(5, 0).Value)
-        Assert.Equal(Format(0.2 / (6 * Math.Sqrt(0.0016 / 6)), "0.00"), s.GridView1(6, 0).Value)
     End Sub
 
     <Fact>

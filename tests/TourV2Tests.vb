@@ -300,6 +300,10 @@ Public Class TourV2Tests
         Dim capa = Fenetre("Statistiques pour le diamètre").Controls.OfType(Of Synth_capa2014.Synth_capa)().Single()
         Assert.Equal(5, capa.don.Tableau.Count)
         Assert.Equal(10 + v(0) / 1000, capa.don.Tableau(0), 9)
+        ' Inertia about the nominal 10: √(s² + (mean − 10)²).
+        Dim x = v.Select(Function(y) 10 + y / 1000).ToArray()
+        Dim s As Double = Math.Sqrt(x.Sum(Function(y) (y - x.Average()) ^ 2) / 4)
+        Assert.Equal(Format(Math.Sqrt(s ^ 2 + (x.Average() - 10) ^ 2), "0.0000"), capa.RetrieveData()("inertia"))
     End Sub
 
     <Fact>
@@ -334,7 +338,7 @@ Public Class TourV2Tests
         Dim t = Fen.CarttiersCoul
         Assert.True(t.Visible)
         Assert.False(c.Visible)
-        Evenement(t, "OnActivated", EventArgs.Empty)
+        ' Under Mono the window may paint before it is activated.
         t.dessin_carte.DrawToBitmap(New Bitmap(t.dessin_carte.Width, t.dessin_carte.Height), t.dessin_carte.ClientRectangle)
         Assert.Equal("Cartes de contrôle au tiers central", t.Text)
         Assert.Equal(c.don(2, 2).Value, t.don(2, 2).Value)
@@ -384,6 +388,9 @@ Public Class TourV2Tests
         Dim detail = Fenetre("Statistiques pour le diamètre").Controls.OfType(Of Synth_capa2014.Synth_capa)().Single()
         Assert.Equal(d, detail.don.Tableau.ToArray())
         Assert.Equal({9.98, 10.02}, {detail.don.LSI, detail.don.LSS})
+        ' Inertia about the nominal 10 (s with n − 1).
+        Dim sd As Double = Math.Sqrt(d.Sum(Function(x) (x - m) ^ 2) / 19)
+        Assert.Equal(Format(Math.Sqrt(sd ^ 2 + (m - 10) ^ 2), "0.0000"), detail.RetrieveData()("inertia"))
 
         Tab_regl(7, 1) = 1
         Clic(capa.butFilmProd)
@@ -568,6 +575,23 @@ Public Class TourV2Tests
         Assert.Equal("0004", Fen.FenSimulationProd.TextBox_Production.Text)
         Assert.True(Fen.FenSimulation.Capa.Enabled)
         Assert.True(Affiche(Fen.FenSimulationProd.PanelCentral))
+    End Sub
+
+    <Fact>
+    Public Sub Ouvrir_un_fichier_illisible_puis_enregistrer()
+        Produire(2)
+        Dim mauvais As String = IO.Path.Combine(dossier, "illisible.sdi")
+        IO.File.WriteAllText(mauvais, "pas un fichier de pièces")
+        Clic(principale.butFichier)
+        RepondDialogue(mauvais)
+        Clic(Fen.FenFichier.butOuvrir)
+        Assert.Equal(2, CInt(Total_prod))
+        ' The unread file is closed: the next save writes.
+        Dim fichier As String = IO.Path.Combine(dossier, "apres.sdi")
+        IO.File.Delete(fichier)
+        RepondDialogue(fichier)
+        Clic(Fen.FenFichier.butEnregistrer)
+        Assert.Equal(1 + 2 * 2, IO.File.ReadAllLines(fichier).Length)
     End Sub
 
     <Fact>

@@ -82,9 +82,10 @@ Friend Class CarttiersCoul
     End Sub
 
     ''' <summary>
-    ''' The form is hidden rather than closed, so the grid is rebuilt each time it is shown again.
+    ''' The form is hidden rather than closed, so the grid is rebuilt each time it is shown again;
+    ''' also on Load, since under Mono the chart may paint before the form is activated.
     ''' </summary>
-    Private Sub CartMoyCoul_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Activated
+    Private Sub CartMoyCoul_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Activated, MyBase.Load
         ecrit_tableau()
 
         don.Refresh()

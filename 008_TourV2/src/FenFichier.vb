@@ -87,9 +87,11 @@ Public Class FenFichier
             ChDir(dir_général)
             redirectionProd()
         End If
+        Exit Sub
 
 Err_butOuvrir_Click:
-
+        FileClose(1)
+        ChDir(dir_général)
     End Sub
 
     'Procédure associée au choix d'enregistrer la simulation actuelle

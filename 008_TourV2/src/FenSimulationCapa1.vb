@@ -225,6 +225,7 @@ Public Class FenSimulationCapa1
         capa_diam.don.pas_de_perte = True
         capa_diam.don.LSI = 9.98
         capa_diam.don.LSS = 10.02
+        capa_diam.don.cible = 10
         capa_diam.don.Nom = "Diamètre"
         capa_diam.don.Titre = "Diamètre"
         capa_diam.don.type_de_cote = Math_Stat_C.Capabilite.TCote.type_I
@@ -254,6 +255,7 @@ Public Class FenSimulationCapa1
         capa_long.don.pas_de_perte = True
         capa_long.don.LSI = 14.97
         capa_long.don.LSS = 15.03
+        capa_long.don.cible = 15
         capa_long.don.Nom = "Longueur"
         capa_long.don.Titre = "Longueur"
         capa_long.don.type_de_cote = Math_Stat_C.Capabilite.TCote.type_I

@@ -534,6 +534,7 @@ L_Fin:
                 don.don.pas_de_perte = True
                 don.don.LSI = 9.98
                 don.don.LSS = 10.02
+                don.don.cible = 10
                 don.don.Nom = "Diamètre"
                 don.don.Titre = "Diamètre"
                 don.don.type_de_cote = Math_Stat_C.Capabilite.TCote.cible
@@ -559,6 +560,7 @@ L_Fin:
                 don.don.pas_de_perte = True
                 don.don.LSI = 14.97
                 don.don.LSS = 15.03
+                don.don.cible = 15
                 don.don.Nom = "Longueur"
                 don.don.Titre = "Longueur"
                 don.don.type_de_cote = Math_Stat_C.Capabilite.TCote.cible

@@ -109,6 +109,11 @@ Public Class GaltonTests
         Attendre(Function() Ctl(Of PictureBox)("SablierFixe").Visible)
         Assert.Equal(5, H(3).Sum())
         Assert.True(Ctl(Of Button)("BtLancer").Enabled)
+        ' Each pile is 12 px a ball and stands on its floor, y 710 (Mono keeps an empty box 1 px high).
+        For c = 1 To 25
+            Dim pile = Ctl(Of PictureBox)("pb" & c & "tab3")
+            Assert.Equal({H(3)(c), 710 - 12 * H(3)(c)}, {pile.Height \ 12, pile.Top})
+        Next
     End Sub
 
     <Fact>

@@ -7,12 +7,25 @@ Public Class Ball
     Private bThread As Boolean
     Private planche As plancheGalton
     Private index As Integer
+    Private ici As Point ' where the ball is, kept by its own thread
 
     Public Sub New(aBall As PictureBox, p As plancheGalton, anIndex As Integer)
         theBall = aBall
         bThread = True
         planche = p
         index = anIndex
+        ici = aBall.Location
+    End Sub
+
+    ' A ball thread hands its display changes to the board's thread without waiting (BeginInvoke); a ball
+    ' that stopRun has hidden takes no more, so a stop leaves no count pending.
+    Private Sub surPlanche(action As MethodInvoker)
+        If Not planche.InvokeRequired Then action() Else planche.BeginInvoke(New MethodInvoker(Sub() If theBall.Visible Then action()))
+    End Sub
+
+    Private Sub placer(pos As Point)
+        ici = pos
+        surPlanche(Sub() theBall.Location = pos)
     End Sub
 
     Public Sub setbThread(abThread As Boolean)
@@ -31,7 +44,7 @@ Public Class Ball
         ' straight to the last row.
         If planche.Cache1.Visible Then ' Method 0 : passage rapide
 
-            Dim pos As Point = theBall.Location
+            Dim pos As Point = ici
             curX = pos.X
             ' Each pass is one nail row, 9 pixels left or right.
             While i < nb
@@ -56,7 +69,7 @@ Public Class Ball
 
             pos.Y = 278
             pos.X = curX
-            theBall.Location = pos
+            placer(pos)
         Else ' Method 2 : animations
 
 
@@ -69,11 +82,11 @@ Public Class Ball
             ' Rand returns a whole Long, so this is true only when it returns 1.
             While i < nb : If Rand(0, 1) > 0.5 Then
                     ' This branch normally goes left and is forced right at or left of X 119.
-                    If theBall.Location.X <= 119 Then : moveBallRight() : Else : moveBallLeft()
+                    If ici.X <= 119 Then : moveBallRight() : Else : moveBallLeft()
                     End If
                 Else
                     ' This branch normally goes right and is forced left at or beyond X 542.
-                    If theBall.Location.X >= 542 Then : moveBallLeft() : Else : moveBallRight()
+                    If ici.X >= 542 Then : moveBallLeft() : Else : moveBallRight()
                     End If
                 End If
                 i += 1
@@ -83,7 +96,7 @@ Public Class Ball
         ' When the ball arrives on the last row, display it behind a case.
         ' Example : if the ball is placed on the 3rd case, find the next case available
         goDownColumn()
-        theBall.Visible = False
+        surPlanche(Sub() theBall.Visible = False)
     End Sub
 
     ' *** ***************************************************************
@@ -97,14 +110,14 @@ Public Class Ball
         Dim curY As Integer
         Dim curX As Integer
 
-        ' This is a shared setting, so Location can be set from any thread without an exception.
+        ' A shared setting; the ball's Location itself is set on the board's thread (placer).
         Control.CheckForIllegalCrossThreadCalls = False
-        curX = theBall.Location.X
+        curX = ici.X
         tabPos(0) = New Point(curX, 6)
         tabPos(1) = New Point(curX, 20)
 
         For j = 0 To 1
-            theBall.Location = tabPos(j)
+            placer(tabPos(j))
             wait(vitessePourUneBille)
         Next j
     End Function
@@ -116,14 +129,14 @@ Public Class Ball
         Dim curX As Integer
 
         Control.CheckForIllegalCrossThreadCalls = False
-        curX = theBall.Location.X
-        curY = theBall.Location.Y
+        curX = ici.X
+        curY = ici.Y
         ' Per row the frames go (0,+6), (-9,+8), (-9,+18), a net move of 9 across and 18 down.
         tabPos(0) = New Point(curX, curY + 6)
         tabPos(1) = New Point(curX - 9, curY + 8)
         tabPos(2) = New Point(curX - 9, curY + 18)
         For j = 0 To 2
-            theBall.Location = tabPos(j)
+            placer(tabPos(j))
             wait(vitessePourUneBille)
         Next j
     End Function
@@ -135,13 +148,13 @@ Public Class Ball
         Dim curX As Integer
 
         Control.CheckForIllegalCrossThreadCalls = False
-        curX = theBall.Location.X
-        curY = theBall.Location.Y
+        curX = ici.X
+        curY = ici.Y
         tabPos(0) = New Point(curX, curY + 6)
         tabPos(1) = New Point(curX + 9, curY + 8)
         tabPos(2) = New Point(curX + 9, curY + 18)
         For j = 0 To 2
-            theBall.Location = tabPos(j)
+            placer(tabPos(j))
             wait(vitessePourUneBille)
         Next j
     End Function
@@ -154,23 +167,23 @@ Public Class Ball
         Dim pas As Short = 40
         ' Columns are 18 pixels wide from X 110. X 128 gives 2; X 119 gives 1.5, which CInt rounds
         ' to even, giving 2.
-        Dim iColumn As Integer = CInt((theBall.Location.X - 110) / 18 + 1) ' in which column is the ball ?
+        Dim iColumn As Integer = CInt((ici.X - 110) / 18 + 1) ' in which column is the ball ?
         ' With Cache2 and Cache3 both shown, the ball is counted without the drop animation.
         If planche.Cache2.Visible And planche.Cache3.Visible Then
-            planche.addBall(iColumn)
+            surPlanche(Sub() planche.addBall(iColumn))
         Else
             ' The drop moves in 40-pixel steps plus a remainder and stops 40 pixels above
             ' posStopBall.
-            nb = planche.posStopBall(iColumn) - theBall.Location.Y - pas
+            nb = planche.posStopBall(iColumn) - ici.Y - pas
             While nb > pas
-                curY = theBall.Location.Y + pas
-                theBall.Location = New Point(theBall.Location.X, curY)
+                curY = ici.Y + pas
+                placer(New Point(ici.X, curY))
                 wait(20)
                 nb -= pas
             End While
-            curY = theBall.Location.Y + nb
-            theBall.Location = New Point(theBall.Location.X, curY)
-            planche.addBall(iColumn)
+            curY = ici.Y + nb
+            placer(New Point(ici.X, curY))
+            surPlanche(Sub() planche.addBall(iColumn))
         End If
     End Sub
 

@@ -135,8 +135,12 @@ Public Class GaltonTests
     <Fact>
     Public Sub Demo_limit_holds_on_the_keyboard_launches()
         Couvrir()
+        Touche(Keys.D9)
+        FinDuLancer()
+        Touche(Keys.D5)
+        FinDuLancer()
         Ctl(Of TextBox)("NbBalls").Text = "15"
-        Clic("BtLancer")
+        Clic("BtLancer")   ' 14 down: this launch is cut to the one ball left
         FinDuLancer()
         Assert.False(Ctl(Of Button)("BtLancer").Enabled)
         Assert.Equal("Mode démonstration : Limité à 15 billes", Ctl(Of Label)("demons").Text)

@@ -188,6 +188,8 @@ Partial Public Class plancheGalton
                 ' A positive nb overrides the text box; BtLancer passes 0, so the typed count is
                 ' used.
                 If nb > 0 Then nbBall = nb
+                ' In demo mode a launch is cut to what remains of the 15 balls.
+                If (Demo = True) And (nbTotalBall + nbBall > 15) Then nbBall = 15 - nbTotalBall
 
                 ' posStop donne l'endroit a lequel la balle va s'arreter ( selon quel niveau ).
                 Dim j As Integer = 0

@@ -212,6 +212,20 @@ Public Class GaltonTests
         Assert.Equal(40, CInt(Fonctions.GetField("vitessePourUneBille").GetValue(Nothing)))
     End Sub
 
+    <Fact>
+    Public Sub Accelerating_keeps_a_valid_interval_between_balls()
+        AuDialogue("Paramètres",
+                   Sub(d)
+                       For k = 1 To 7 : CType(d.Controls.Find("BtPlus", True)(0), Button).PerformClick() : Next
+                       d.Close()
+                   End Sub,
+                   Sub() Appel("SablierFixe_Click", Ctl(Of PictureBox)("SablierFixe"), EventArgs.Empty))
+        Assert.Equal(100, CInt(Fonctions.GetField("vitesseEntreBilles").GetValue(Nothing)))
+        Clic("BtLancer")
+        FinDuLancer()
+        Assert.Equal(5, H(3).Sum())
+    End Sub
+
     ' ---- Latches and flush ---------------------------------------------------------------------------
 
     <Fact>

@@ -8,9 +8,9 @@ Public Class Paramètre
 
     Private Sub BtPlus_Click_1(sender As Object, e As EventArgs) Handles BtPlus.Click
 
-        ' A shorter interval drops balls faster. Each click removes 100 ms, and no lower limit is
-        ' checked here, so repeated clicks can reach zero or below.
-        vitesseEntreBilles = vitesseEntreBilles - 100
+        ' A shorter interval drops balls faster. Each click removes 100 ms, down to 100 ms: a Timer
+        ' interval must stay above 0.
+        If vitesseEntreBilles > 100 Then vitesseEntreBilles = vitesseEntreBilles - 100
 
         ' The number is converted to text implicitly and shown in milliseconds.
         LabelVitesse.Text = vitesseEntreBilles
@@ -29,7 +29,7 @@ Public Class Paramètre
 
     Private Sub BtAccBille_Click(sender As Object, e As EventArgs) Handles BtAccBille.Click
 
-        ' Each click removes 10 ms, also with no lower limit.
+        ' Each click removes 10 ms, with no lower limit (a wait of 0 or less is no wait).
         vitessePourUneBille = vitessePourUneBille - 10
 
         LabelUneBille.Text = vitessePourUneBille

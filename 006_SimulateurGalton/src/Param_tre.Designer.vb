@@ -47,9 +47,9 @@ Partial Class Paramètre
         '
         Me.Label16.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(192, Byte), Integer))
         Me.Label16.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label16.Location = New System.Drawing.Point(92, 135)
+        Me.Label16.Location = New System.Drawing.Point(44, 135)
         Me.Label16.Name = "Label16"
-        Me.Label16.Size = New System.Drawing.Size(248, 16)
+        Me.Label16.Size = New System.Drawing.Size(296, 20)
         Me.Label16.TabIndex = 229
         Me.Label16.Text = "Intervalle entre chaque ligne de clous :"
         Me.Label16.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -60,7 +60,7 @@ Partial Class Paramètre
         Me.Label12.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label12.Location = New System.Drawing.Point(388, 135)
         Me.Label12.Name = "Label12"
-        Me.Label12.Size = New System.Drawing.Size(40, 16)
+        Me.Label12.Size = New System.Drawing.Size(40, 20)
         Me.Label12.TabIndex = 228
         Me.Label12.Text = "ms"
         Me.Label12.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -71,7 +71,7 @@ Partial Class Paramètre
         Me.LabelUneBille.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LabelUneBille.Location = New System.Drawing.Point(356, 135)
         Me.LabelUneBille.Name = "LabelUneBille"
-        Me.LabelUneBille.Size = New System.Drawing.Size(32, 16)
+        Me.LabelUneBille.Size = New System.Drawing.Size(32, 20)
         Me.LabelUneBille.TabIndex = 227
         Me.LabelUneBille.Text = "50"
         Me.LabelUneBille.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -100,9 +100,9 @@ Partial Class Paramètre
         '
         Me.Label15.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(192, Byte), Integer))
         Me.Label15.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label15.Location = New System.Drawing.Point(196, 111)
+        Me.Label15.Location = New System.Drawing.Point(176, 111)
         Me.Label15.Name = "Label15"
-        Me.Label15.Size = New System.Drawing.Size(224, 16)
+        Me.Label15.Size = New System.Drawing.Size(272, 20)
         Me.Label15.TabIndex = 224
         Me.Label15.Text = "Vitesse de déplacement d'une bille."
         Me.Label15.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -113,7 +113,7 @@ Partial Class Paramètre
         Me.Label13.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label13.Location = New System.Drawing.Point(388, 31)
         Me.Label13.Name = "Label13"
-        Me.Label13.Size = New System.Drawing.Size(40, 16)
+        Me.Label13.Size = New System.Drawing.Size(40, 20)
         Me.Label13.TabIndex = 223
         Me.Label13.Text = "ms"
         Me.Label13.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -124,7 +124,7 @@ Partial Class Paramètre
         Me.LabelVitesse.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LabelVitesse.Location = New System.Drawing.Point(348, 31)
         Me.LabelVitesse.Name = "LabelVitesse"
-        Me.LabelVitesse.Size = New System.Drawing.Size(40, 16)
+        Me.LabelVitesse.Size = New System.Drawing.Size(40, 20)
         Me.LabelVitesse.TabIndex = 222
         Me.LabelVitesse.Text = "600"
         Me.LabelVitesse.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -153,9 +153,9 @@ Partial Class Paramètre
         '
         Me.Label11.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(192, Byte), Integer))
         Me.Label11.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label11.Location = New System.Drawing.Point(172, 31)
+        Me.Label11.Location = New System.Drawing.Point(140, 31)
         Me.Label11.Name = "Label11"
-        Me.Label11.Size = New System.Drawing.Size(168, 16)
+        Me.Label11.Size = New System.Drawing.Size(200, 20)
         Me.Label11.TabIndex = 219
         Me.Label11.Text = "Intervalle entre les billes :"
         Me.Label11.TextAlign = System.Drawing.ContentAlignment.MiddleCenter

@@ -1660,7 +1660,7 @@ Partial Public Class plancheGalton
         Me.Label6.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label6.Location = New System.Drawing.Point(752, 205)
         Me.Label6.Name = "Label6"
-        Me.Label6.Size = New System.Drawing.Size(114, 16)
+        Me.Label6.Size = New System.Drawing.Size(114, 20)
         Me.Label6.TabIndex = 199
         Me.Label6.Text = "Cible 10"
         Me.Label6.TextAlign = System.Drawing.ContentAlignment.MiddleCenter

@@ -54,6 +54,21 @@ Public Class TalreVexTests
         Tic(Fen.Fen_simulation_production.Horloge2, 7)
     End Sub
 
+    ''' <summary>A day's run, n pH checks, then in Mesures pièces k samples of 2 parts.</summary>
+    Private Shared Sub JourneeControlesEchantillons(n As Integer, k As Integer)
+        Journee()
+        For i As Integer = 1 To n
+            ControlePH()
+        Next
+        Fen.Fen_simulation.Mesure.Checked = True
+        Dim m = Fen.Fen_simulation_mesure
+        For i As Integer = 1 To k
+            m.Mesures.PerformClick()
+            m.Mesures.PerformClick()
+            m.Nouv_ech.PerformClick()
+        Next
+    End Sub
+
     ''' <summary>Paramétrage › Cartes de contrôle: show or hide the charts, λ and the sample size.</summary>
     Private Sub Cartes(voir As Boolean, lambda As Decimal, taille As Decimal)
         principale.butParametrage.Checked = True
@@ -389,17 +404,7 @@ Public Class TalreVexTests
         principale.butSimulation.Checked = True
         Fen.Fen_simulation.Aff_cartes.Checked = True
         Fen.Fen_simulation.butProduction.Checked = True
-        Journee()
-        For k As Integer = 1 To 30
-            ControlePH()
-        Next
-        Fen.Fen_simulation.Mesure.Checked = True
-        Dim m = Fen.Fen_simulation_mesure
-        For k As Integer = 1 To 18
-            m.Mesures.PerformClick()
-            m.Mesures.PerformClick()
-            m.Nouv_ech.PerformClick()
-        Next
+        JourneeControlesEchantillons(30, 18)
         Assert.Equal(18, nb_echant)
         Fen.Fen_simulation.Aff_cartes.Checked = True
         Fen.Fen_simulation_carte_EWMA.Image.Refresh()
@@ -411,6 +416,35 @@ Public Class TalreVexTests
         Assert.Equal(2, sh.Defil.Value)
         Assert.Equal(Format(Tab_carte(2, 7, 1), "000"), sh.Don(0, 1).Value)
         Assert.Equal(Format(Tab_carte(18, 7, 1), "000"), sh.Don(0, 17).Value)
+    End Sub
+
+    <Fact>
+    Public Sub Shewhart_puis_EWMA_puis_Shewhart_apres_20_controles_PH()
+        ' Unchecking Carte Shewhart ran its handler too: its image then painted after the EWMA view had set the
+        ' shared cursor to 4, past its scrollbar's maximum of 1, and the program ended.
+        Cartes(True, 0.15D, 2D)
+        principale.butSimulation.Checked = True
+        JourneeControlesEchantillons(20, 3)
+        Fen.Fen_simulation.Aff_cartes.Checked = True
+        Dim sh = Fen.Fen_simulation_cartes_Shewhart, ewma = Fen.Fen_simulation_carte_EWMA
+        sh.Carte_XR.Checked = True
+        Application.DoEvents()
+        sh.Carte_EW.Checked = True
+        Application.DoEvents()
+        Assert.True(Affiche(ewma.PanelCentral))
+        Assert.Equal(4, ewma.Defil.Value)
+        sh.Carte_XR.Checked = True
+        Application.DoEvents()
+        Assert.True(Affiche(sh.PanelCentral))
+        Assert.Equal(1, sh.Defil.Value)
+        Assert.Equal(Format(Tab_carte(3, 7, 1), "000"), sh.Don(0, 3).Value)
+        ' Capabilité opens its own window; leaving the charts put the EWMA panel (and its cursor) under the Shewhart one.
+        Fen.Fen_simulation.Capabilité.Checked = True
+        Assert.False(Affiche(ewma.PanelCentral))
+        ' Back to the charts (EWMA first): Carte Shewhart had stayed checked, so a click on it did nothing.
+        Fen.Fen_simulation.Aff_cartes.Checked = True
+        sh.Carte_XR.Checked = True
+        Assert.True(Affiche(sh.PanelCentral))
     End Sub
 
 End Class

@@ -68,11 +68,12 @@ Public Class Fen_simulation
     ''' <param name="sender"></param>
     ''' <param name="e"></param>
     Private Sub Aff_cartes_CheckedChanged(sender As Object, e As EventArgs) Handles Aff_cartes.CheckedChanged
+        If Not Aff_cartes.Checked Then Exit Sub
         FenPrincipale.efface()
         Fen_simulation_carte_EWMA.EWMA_init()
         FenPrincipale.PanelCentral.Controls.Add(Fen_simulation_carte_EWMA.PanelCentral)
         FenPrincipale.PanelButTertiaires.Controls.Add(Fen_simulation_cartes_Shewhart.PanelButTertiaires)
-        Fen_simulation_cartes_Shewhart.Carte_EW.Select()
+        Fen_simulation_cartes_Shewhart.Carte_EW.Checked = True
     End Sub
 #End Region
 End Class

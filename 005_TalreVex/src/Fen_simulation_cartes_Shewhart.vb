@@ -385,6 +385,7 @@ Partial Public Class Fen_simulation_cartes_Shewhart
     ''' CheckedChanged is raised on uncheck as well as check.
     ''' </summary>
     Private Sub Carte_XR_CheckedChanged(sender As Object, e As EventArgs) Handles Carte_XR.CheckedChanged
+        If Not Carte_XR.Checked Then Exit Sub
         FenPrincipale.efface()
 
         ' A control has a single parent, so adding it here moves the panel out of this form.

@@ -249,6 +249,9 @@ Public Class TalreVexTests
         Assert.Equal({5.0, 9.0}, {capa.don.LSI, capa.don.LSS})
         Assert.Equal("Epaisseur", capa.don.Titre)
         Assert.Equal(Tab_val.Average(), CDbl(capa.RetrieveData()("average")), 0.0001)
+        ' Inertia about the target 7 (it was measured about 0): √(s² + (mean − 7)²).
+        Dim m As Double = Tab_val.Average(), s2 As Double = Tab_val.Sum(Function(v) (v - m) ^ 2) / (Tab_val.Length - 1)
+        Assert.Equal(Math.Sqrt(s2 + (m - 7) ^ 2), CDbl(capa.RetrieveData()("inertia")), 0.0001)
     End Sub
 
     <Fact>

@@ -12,6 +12,7 @@ Public Class Fen_simulation_capabilité
             ' both.
             capa.don.LSI = 5
             capa.don.LSS = 9
+            capa.don.cible = 7
             capa.don.Nom = "Epaisseur"
             capa.don.Titre = "Epaisseur"
             capa.don.type_de_cote = Math_Stat_C.Capabilite.TCote.Bilateral

@@ -161,8 +161,12 @@ Public Class TourV2Tests
         Return page
     End Function
 
-    ''' <summary>Lets the windows paint themselves on the screen.</summary>
-    Private Shared Sub AfficherALEcran()
+    ''' <summary>
+    ''' Lets the windows paint themselves on the screen, the window of c at its top left: without a window manager
+    ''' each new window opens further down, and Imprimer copies what lies on the screen.
+    ''' </summary>
+    Private Shared Sub AfficherALEcran(c As Control)
+        c.FindForm().Location = Point.Empty
         For i As Integer = 1 To 30
             Application.DoEvents()
             Threading.Thread.Sleep(20)
@@ -353,7 +357,7 @@ Public Class TourV2Tests
         Clic(Fen.FenSimulation.aff_cartes)
         Dim c = Fen.CartMoyCoul
         ' The page Imprimer prints: the window as on screen, followed here without a printer.
-        AfficherALEcran()
+        AfficherALEcran(c)
         Dim impression As New ClassImpression
         impression.SetDocument(c)
         Dim bmp As Bitmap = PageImprimee(impression)
@@ -407,7 +411,7 @@ Public Class TourV2Tests
         For Each f In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Text.StartsWith("Statistiques pour")).ToList()
             f.Close()
         Next
-        AfficherALEcran()
+        AfficherALEcran(capa.PanelCentral)
         Dim impression As New ClassImpression
         impression.SetDocument(capa.PanelCentral)
         ' The first histogram's fitted curve (dark blue) is on the page.

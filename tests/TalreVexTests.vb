@@ -444,6 +444,13 @@ Public Class TalreVexTests
         ' Capabilité opens its own window; leaving the charts put the EWMA panel (and its cursor) under the Shewhart one.
         Fen.Fen_simulation.Capabilité.Checked = True
         Assert.False(Affiche(ewma.PanelCentral))
+        ' Capabilité stays checked and efface then clears nothing: each chart button still shows its chart alone.
+        sh.Carte_EW.Checked = True
+        Application.DoEvents()
+        Assert.Equal({True, False}, {Affiche(ewma.PanelCentral), Affiche(sh.PanelCentral)})
+        sh.Carte_XR.Checked = True
+        Application.DoEvents()
+        Assert.Equal({False, True}, {Affiche(ewma.PanelCentral), Affiche(sh.PanelCentral)})
         ' Back to the charts (EWMA first): Carte Shewhart had stayed checked, so a click on it did nothing.
         Fen.Fen_simulation.Aff_cartes.Checked = True
         sh.Carte_XR.Checked = True

@@ -387,6 +387,8 @@ Partial Public Class Fen_simulation_cartes_Shewhart
     Private Sub Carte_XR_CheckedChanged(sender As Object, e As EventArgs) Handles Carte_XR.CheckedChanged
         If Not Carte_XR.Checked Then Exit Sub
         FenPrincipale.efface()
+        ' efface leaves the panels while Capabilité is checked: the other chart goes here.
+        FenPrincipale.PanelCentral.Controls.Remove(Fen_simulation_carte_EWMA.PanelCentral)
 
         ' A control has a single parent, so adding it here moves the panel out of this form.
         FenPrincipale.PanelCentral.Controls.Add(Me.PanelCentral)
@@ -397,6 +399,7 @@ Partial Public Class Fen_simulation_cartes_Shewhart
 
     Private Sub Carte_EW_CheckedChanged(sender As Object, e As EventArgs) Handles Carte_EW.CheckedChanged
         FenPrincipale.efface()
+        FenPrincipale.PanelCentral.Controls.Remove(Me.PanelCentral)
 
         Fen_simulation_carte_EWMA.EWMA_init()
         FenPrincipale.PanelCentral.Controls.Add(Fen_simulation_carte_EWMA.PanelCentral)

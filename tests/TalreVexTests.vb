@@ -18,6 +18,9 @@ Public Class TalreVexTests
             If GetType(Form).IsAssignableFrom(p.PropertyType) Then p.SetValue(Fen, Nothing)
         Next
         Tab_val = Nothing : Tab_regl = Nothing : productionfaites = False : Nb_ds_ech = 0 : dir_sauvegarde = ""
+        ' Mono's file dialog opens on the Desktop when the folder it last used is gone, and where there is no
+        ' Desktop either it stops on a notice at each Open: give it a Desktop that exists.
+        Environment.SetEnvironmentVariable("XDG_DESKTOP_DIR", IO.Path.GetTempPath())
         ' Bain1.rtf and Bain2.rtf are read from the current directory: the program's folder.
         Environment.CurrentDirectory = IO.Path.GetDirectoryName(New Uri(GetType(FenPrincipale).Assembly.CodeBase).LocalPath)
         principale = Fen.FenPrincipale

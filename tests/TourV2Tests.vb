@@ -22,6 +22,9 @@ Public Class TourV2Tests
         ' The program writes and reads decimal commas.
         Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("fr-FR")
         IO.Directory.CreateDirectory(dossier)
+        ' Mono's file dialog opens on the Desktop when the folder it last used is gone, and where there is no
+        ' Desktop either it stops on a notice at each Open: give it a Desktop that exists.
+        Environment.SetEnvironmentVariable("XDG_DESKTOP_DIR", dossier)
         IO.File.Delete(IO.Path.Combine(dossier, "Param_Tour"))
         For Each rtf In IO.Directory.GetFiles(AppDomain.CurrentDomain.BaseDirectory, "*.rtf")
             IO.File.Copy(rtf, IO.Path.Combine(dossier, IO.Path.GetFileName(rtf)), True)

@@ -19,6 +19,9 @@ Public Class TourInertielTests
         F.Mesure_inert2 = Nothing : F.saisie_de_la_matrice = Nothing : F.Correcteurs = Nothing
         F.Form_cartes2 = Nothing : F.Synthèse_capabilite = Nothing : F.capabilitévb = Nothing
         F.Dereglage_lpp = Nothing : F.affiche_matrice = Nothing
+        ' Mono's file dialog opens on the Desktop when the folder it last used is gone, and where there is no
+        ' Desktop either it stops on a notice at each Open: give it a Desktop that exists.
+        Environment.SetEnvironmentVariable("XDG_DESKTOP_DIR", Path.GetTempPath())
         If Not F.Form_principale.Visible Then F.Form_principale.Show()
         Initialisation()
         Init_param()

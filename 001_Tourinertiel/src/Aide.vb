@@ -26,7 +26,7 @@ L0:
         Dim chemin As String = ""
         OpenFileDialog1.Title = "Ficher " & Chr(34) & "Tour1.rtf" & Chr(34) & " introuvable, préciser le chemin"
         OpenFileDialog1.Filter = "(*.rtf)|*.rtf"
-        OpenFileDialog1.ShowDialog()
+        If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
         ' An empty file name means nothing was chosen, and the text box keeps its current content.
         If OpenFileDialog1.FileName = "" Then Exit Sub
         chemin = OpenFileDialog1.FileName
@@ -34,7 +34,7 @@ L0:
             ' An error from here on is not caught by L0, because the handler is already running,
             ' so it goes to the caller.
             titre = extrait_nom_fichier(chemin)
-            Texte.LoadFile(CStr(titre))
+            Texte.LoadFile(chemin)
         End If
     End Sub
 
@@ -51,12 +51,12 @@ L0:
         Dim chemin As String = ""
         OpenFileDialog1.Title = "Ficher " & Chr(34) & "Tour2.rtf" & Chr(34) & " introuvable, préciser le chemin"
         OpenFileDialog1.Filter = "(*.rtf)|*.rtf"
-        OpenFileDialog1.ShowDialog()
+        If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
         If OpenFileDialog1.FileName = "" Then Exit Sub
         chemin = OpenFileDialog1.FileName
         If chemin <> "" Then
             titre = extrait_nom_fichier(chemin)
-            Texte.LoadFile(CStr(titre))
+            Texte.LoadFile(chemin)
         End If
     End Sub
 
@@ -73,12 +73,12 @@ L0:
         Dim chemin As String = ""
         OpenFileDialog1.Title = "Ficher " & Chr(34) & "Tour3.rtf" & Chr(34) & " introuvable, préciser le chemin"
         OpenFileDialog1.Filter = "(*.rtf)|*.rtf"
-        OpenFileDialog1.ShowDialog()
+        If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
         If OpenFileDialog1.FileName = "" Then Exit Sub
         chemin = OpenFileDialog1.FileName
         If chemin <> "" Then
             titre = extrait_nom_fichier(chemin)
-            Texte.LoadFile(CStr(titre))
+            Texte.LoadFile(chemin)
         End If
     End Sub
 
@@ -94,12 +94,12 @@ L0:
         Dim chemin As String = ""
         OpenFileDialog1.Title = "Ficher " & Chr(34) & "Tour2.rtf" & Chr(34) & " introuvable, préciser le chemin"
         OpenFileDialog1.Filter = "(*.rtf)|*.rtf"
-        OpenFileDialog1.ShowDialog()
+        If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
         If OpenFileDialog1.FileName = "" Then Exit Sub
         chemin = OpenFileDialog1.FileName
         If chemin <> "" Then
             titre = extrait_nom_fichier(chemin)
-            Texte.LoadFile(CStr(titre))
+            Texte.LoadFile(chemin)
         End If
 
     End Sub

@@ -28,7 +28,9 @@ Public Class ClassImpression
 
         ' A zero width or height, as for a minimized control, makes the Bitmap constructor throw.
         Dim sz As Size = c.ClientSize
+        Dim ancien As Bitmap = buffer
         buffer = New Bitmap(sz.Width, sz.Height)
+        If ancien IsNot Nothing Then ancien.Dispose()
 
         Dim G2 As Graphics = Graphics.FromImage(buffer)
 
@@ -42,6 +44,8 @@ Public Class ClassImpression
         StretchBlt(dc1, 0, 0, sz.Width, sz.Height, dc2, 0, 0, sz.Width, sz.Height, &HCC0020)
         G2.ReleaseHdc(dc1)
         g.ReleaseHdc(dc2)
+        G2.Dispose()
+        g.Dispose()
     End Sub
 
     'routine d'impression du controle transfere
@@ -53,18 +57,20 @@ Public Class ClassImpression
         End If
 
         If dialog Then
-            Dim PD As New PrintDialog
-            ' Binding the document makes the chosen printer apply to the later Print call.
-            PD.Document = Me
-            If PD.ShowDialog <> DialogResult.OK Then
-                Return 0 '>> Annulation
-            End If
+            Using PD As New PrintDialog
+                ' Binding the document makes the chosen printer apply to the later Print call.
+                PD.Document = Me
+                If PD.ShowDialog <> DialogResult.OK Then
+                    Return 0 '>> Annulation
+                End If
+            End Using
         End If
 
         If preview Then
-            Dim pp As New PrintPreviewDialog
-            pp.Document = Me
-            pp.ShowDialog()
+            Using pp As New PrintPreviewDialog
+                pp.Document = Me
+                pp.ShowDialog()
+            End Using
         Else
             Me.Print()
         End If

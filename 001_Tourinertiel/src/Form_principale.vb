@@ -34,7 +34,7 @@ Partial Public Class Form_principale
         Taille = PointVirgule(Taille)
         Try
             Lot = Val(Taille)
-            If Lot = 0 Then
+            If Lot <= 0 Then
                 Lot = 1
             End If
             ' The scrollbar's reachable maximum is 309 - 10 + 1 = 300 with the default
@@ -42,8 +42,8 @@ Partial Public Class Form_principale
             If Lot > 300 Then Lot = 300
             Aff_lot.Text = Lot
             ' Setting Value raises ValueChanged, which writes Aff_lot.Text back; the round trip
-            ' ends once the text no longer changes. Values the scrollbar rejects, such as
-            ' negatives, throw here and are absorbed by the empty Catch.
+            ' ends once the text no longer changes. Values the scrollbar rejects throw here
+            ' and are absorbed by the empty Catch.
             lot_cmd.Value = Lot
         Catch
         End Try
@@ -308,6 +308,8 @@ Partial Public Class Form_principale
         ln = y - (largeur / 4 + 10) * Math.Cos(a)
 
         gr.DrawLine(ppen, x, y, cl, ln)
+        ppen.Dispose()
+        ft.Dispose()
     End Sub
 
     Private Sub Im4_Click(sender As Object, e As EventArgs)
@@ -382,7 +384,7 @@ Partial Public Class Form_principale
             .Filter = "(*.sdi)|*.sdi"
             .ShowDialog()
         End With
-        If SaveFileDialog.FileName = "" Then Exit Sub
+        If SaveFileDialog.FileName = "" Then ChDir(dir_général) : Exit Sub
 
         Dim sav As String
         Dim i As Short
@@ -409,6 +411,7 @@ Partial Public Class Form_principale
         Dim Heure2 As Short
         Dim Minute2 As Short
         Dim Total_prod2 As Short
+        Dim Cout2 As Double
         Jour2 = ""
 
         If dir_sauvegarde <> "" Then ChDir(dir_sauvegarde)
@@ -421,20 +424,21 @@ Partial Public Class Form_principale
             .Filter = "(*.sdi)|*.sdi"
             .ShowDialog()
         End With
-        If OpenFileDialog.FileName = "" Then Exit Sub
+        If OpenFileDialog.FileName = "" Then ChDir(dir_général) : Exit Sub
         fich = OpenFileDialog.FileName
         FileOpen(1, fich, OpenMode.Input)
         Input(1, Heure2)
         Input(1, Minute2)
         Input(1, Jour2)
-        ' Cout is read straight into the running value; an error on a later field jumps to ici
-        ' with Cout already replaced.
-        Input(1, Cout)
+        ' Cout is read into a temporary value and only replaces the running value once the
+        ' whole file has been read.
+        Input(1, Cout2)
         Input(1, Total_prod2)
         For i = 1 To Total_prod2
         Next i
         FileClose(1)
         Total_prod = Total_prod2
+        Cout = Cout2
         Compteur_prod.Text = Format(Total_prod, "0000")
         Heures = Heure2
         Minutes = Minute2
@@ -443,13 +447,15 @@ Partial Public Class Form_principale
         ' Passing 0 only normalises and redraws the loaded time without advancing it.
         Affiche_heure(0)
         If Total_prod > 3 Then
-            Capa.Enabled = True
+            If Total_prod > 5 Then Capa.Enabled = True
             Mesure.Enabled = True
         End If
         dir_sauvegarde = CurDir()
         ChDir(dir_général)
         Exit Sub
 ici:
+        FileClose(1)
+        MsgBox("Erreur de lecture du fichier", vbOKOnly, "Message SPC")
     End Sub
 
     Private Sub InitialisationGénéraleToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles InitialisationGénéraleToolStripMenuItem.Click

@@ -521,7 +521,7 @@ Module Init
 
     'procedure ecriture des parametres dans un fichier
     Sub ecrit_param()
-        ' Any error jumps to fin with no message, so a failed save goes unnoticed. The file name
+        ' Any error jumps to fin, which reports the failure and closes the file. The file name
         ' is relative to the current directory.
         On Error GoTo fin
         FileOpen(1, "Param_Tour", OpenMode.Output)
@@ -532,7 +532,10 @@ Module Init
         WriteLine(1, type_evolution)
         WriteLine(1, SimSPC)
         FileClose(1)
+        Exit Sub
 fin:
+        MsgBox("Erreur d'écriture du fichier Param_Tour : " & Err.Description)
+        FileClose(1)
 
     End Sub
 
@@ -618,22 +621,22 @@ fin:
             rang_q3 = 0.75 * (.nb_valeur + 1)
             ent_q3 = Int(rang_q3)
             frac_q3 = rang_q3 - ent_q3
-            .Q1 = SD1tri(rang_q1 - 1) + (SD1tri(rang_q1) - SD1tri(rang_q1 - 1)) * frac_q1
-            .Q2 = SD1tri(rang_q2 - 1) + (SD1tri(rang_q2) - SD1tri(rang_q2 - 1)) * frac_q2
-            .Q3 = SD1tri(rang_q3 - 1) + (SD1tri(rang_q3) - SD1tri(rang_q3 - 1)) * frac_q3
+            .Q1 = SD1tri(ent_q1 - 1) + (SD1tri(ent_q1) - SD1tri(ent_q1 - 1)) * frac_q1
+            .Q2 = SD1tri(ent_q2 - 1) + (SD1tri(ent_q2) - SD1tri(ent_q2 - 1)) * frac_q2
+            .Q3 = SD1tri(ent_q3 - 1) + (SD1tri(ent_q3) - SD1tri(ent_q3 - 1)) * frac_q3
 
             'Calcul des différences
             For J = 1 To .nb_valeur - 1
                 tab_diff(J - 1) = Math.Abs(SD1tri(J) - SD1tri(J - 1))
             Next J
-            Array.Sort(tab_diff)
+            Array.Sort(tab_diff, 0, Math.Max(0, .nb_valeur - 1))
 
             ' Calcul de la définition pour l'histogramme
             .définition = SD1tri(0)
             For J = 1 To .nb_valeur - 2
                 tab_def(J - 1) = Math.Abs(tab_diff(J) - tab_diff(J - 1))
             Next J
-            Array.Sort(tab_def)
+            Array.Sort(tab_def, 0, Math.Max(0, .nb_valeur - 2))
             If tab_def(0) < .définition Then .définition = tab_def(0)
 
             ' nb classe 
@@ -660,12 +663,12 @@ fin:
                 .His(.nb_classe).Milieu = moy
 
                 .nb_classe = .nb_classe + 1
-            Loop Until (.His(.nb_classe - 1).Milieu + (.Largeur / 2) > .Max)
+            Loop Until (.His(.nb_classe - 1).Milieu + (.Largeur / 2) > .Max) OrElse .nb_classe > UBound(.His)
             For I = .de To .à
                 For J = 0 To .nb_classe - 1
                     borne_inferieure = .His(J).Milieu - .Largeur / 2
                     borne_sup = .His(J).Milieu + .Largeur / 2
-                    If moy > borne_inferieure And moy < borne_sup Then _
+                    If moy >= borne_inferieure And moy < borne_sup Then _
                     .His(J).Nb = .His(J).Nb + 1
                 Next J
             Next I

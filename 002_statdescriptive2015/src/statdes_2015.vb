@@ -261,23 +261,25 @@ L0:
                 .skewness = don.Tableau.CentralMoment(3) / (don.Tableau.CentralMoment(2) ^ 3) ^ 0.5
                 .Kurtosis = don.Tableau.CentralMoment(4) / (don.Tableau.CentralMoment(2)) ^ 2
 
-                ' Student's T distribution for number of degrees of freedom.
-                Dim distribution As TDistribution = New TDistribution(.nb_valeur - 1)
-                ' Chi2 distribution for number of degrees of freedom.
-                Dim distribution2 As ChiSquareDistribution = New ChiSquareDistribution(.nb_valeur - 1)
-                ' 95 % two-sided interval on the mean from Student's t with n − 1 df. E.g. n = 10,
-                ' t = 2.262, sig = 1 gives ±0.715.
-                .MoyMin = .Moy - distribution.InverseDistributionFunction(0.975) * .sig / .nb_valeur ^ 0.5
-                .MoyMax = .Moy + distribution.InverseDistributionFunction(0.975) * .sig / .nb_valeur ^ 0.5
-                '***
-                .SigMin = .sig * (((.nb_valeur - 1) / distribution2.InverseDistributionFunction(0.975)) ^ 0.5)
-                .sigMax = .sig * (((.nb_valeur - 1) / distribution2.InverseDistributionFunction(0.025)) ^ 0.5)
+                If .nb_valeur > 1 Then
+                    ' Student's T distribution for number of degrees of freedom.
+                    Dim distribution As TDistribution = New TDistribution(.nb_valeur - 1)
+                    ' Chi2 distribution for number of degrees of freedom.
+                    Dim distribution2 As ChiSquareDistribution = New ChiSquareDistribution(.nb_valeur - 1)
+                    ' 95 % two-sided interval on the mean from Student's t with n − 1 df. E.g. n = 10,
+                    ' t = 2.262, sig = 1 gives ±0.715.
+                    .MoyMin = .Moy - distribution.InverseDistributionFunction(0.975) * .sig / .nb_valeur ^ 0.5
+                    .MoyMax = .Moy + distribution.InverseDistributionFunction(0.975) * .sig / .nb_valeur ^ 0.5
+                    '***
+                    .SigMin = .sig * (((.nb_valeur - 1) / distribution2.InverseDistributionFunction(0.975)) ^ 0.5)
+                    .sigMax = .sig * (((.nb_valeur - 1) / distribution2.InverseDistributionFunction(0.025)) ^ 0.5)
+                End If
                 ' Recomputes Sigi and ddl_sigi, which the chi² interval just below needs.
                 sigma_ct()
 
-                Dim Sigidistribution2 As ChiSquareDistribution = New ChiSquareDistribution(.ddl_sigi)
 
-                If .Sigi > 0 Then
+                If .Sigi > 0 And .ddl_sigi > 0 Then
+                    Dim Sigidistribution2 As ChiSquareDistribution = New ChiSquareDistribution(.ddl_sigi)
                     .SigiMin = .Sigi * ((.ddl_sigi / Sigidistribution2.InverseDistributionFunction(0.975)) ^ 0.5)
                     .SigiMax = .Sigi * ((.ddl_sigi / Sigidistribution2.InverseDistributionFunction(0.025)) ^ 0.5)
                     If .Sigi > 0 Then
@@ -287,9 +289,13 @@ L0:
                 .Min = don.Tableau.Min()
                 .Max = don.Tableau.Max()
                 .Q2 = don.Tableau.Median
-                Dim interquartile As Meta.Numerics.Interval = don.Tableau.InterquartileRange
-                .Q1 = interquartile.LeftEndpoint
-                .Q3 = interquartile.RightEndpoint
+                If .nb_valeur > 1 Then
+                    Dim interquartile As Meta.Numerics.Interval = don.Tableau.InterquartileRange
+                    .Q1 = interquartile.LeftEndpoint
+                    .Q3 = interquartile.RightEndpoint
+                Else
+                    .Q1 = .Q2 : .Q3 = .Q2
+                End If
                 MyStat.CopyTo(V, 0)
                 Array.Sort(V)
                 ' Starts at Double.MaxValue so the first Math.Min takes the first pass's smallest
@@ -478,7 +484,7 @@ L0:
                     .khi2 += (((1 - P_Ech) * .nb_valeur - N(d)) ^ 2) / ((1 - P_Ech) * .nb_valeur)
                     ' The upper-tail p-value is 1 minus the chi² CDF; 3 df are removed from the
                     ' class count.
-                    .p_khi2 = 1 - khi2(.khi2, CInt(.nb_classe) - 3)
+                    .p_khi2 = 1 - khi2(.khi2, CInt(d - s + 1) - 3)
                 Else
                     .p_khi2 = Double.MinValue
                 End If
@@ -627,7 +633,7 @@ L0:
                     Next
                     Dim Min_GR, max_GR As Double
                     Dim NbMin_GR, NbMax_GR As Integer
-                    If Ntol > 4 Then
+                    If Ntol > 2 Then
                         Grubb(v, Min_GR, max_GR, NbMax_GR, NbMin_GR)
                     End If
                     ' Vertical jitter of the dot strip grows with the count up to 0.15 at 20
@@ -806,6 +812,8 @@ L0:
                     annot.Text = "p value = " & z.ToString("0.000")
                     annot.ClipToChartArea = "Proba"
                 End If
+            Else
+                init_tableau_resultat()
             End If
         End If
 L2:

@@ -14,12 +14,11 @@ L0:
         OpenFileDialog1.Title = "Ficher ""Bain2.rtf"" introuvable, préciser le chemin"
         ' LoadFile(path) accepts only RTF content, so the dialog offers .rtf files only.
         OpenFileDialog1.Filter = "(*.rtf)|*.rtf"
-        OpenFileDialog1.ShowDialog()
-        If OpenFileDialog1.FileName <> "" Then
+        If OpenFileDialog1.ShowDialog() = System.Windows.Forms.DialogResult.OK AndAlso OpenFileDialog1.FileName <> "" Then
             chemin = OpenFileDialog1.FileName
             If chemin <> "" Then
                 fichier_sans_chemin = extrait_nom_fichier(chemin)
-                Texte.LoadFile(CStr(fichier_sans_chemin))
+                Texte.LoadFile(chemin)
             End If
         End If
 
@@ -38,12 +37,11 @@ L0:
         Dim chemin As String = ""
         OpenFileDialog1.Title = "Ficher ""Bain1.rtf"" introuvable, préciser le chemin"
         OpenFileDialog1.Filter = "(*.rtf)|*.rtf"
-        OpenFileDialog1.ShowDialog()
-        If OpenFileDialog1.FileName <> "" Then
+        If OpenFileDialog1.ShowDialog() = System.Windows.Forms.DialogResult.OK AndAlso OpenFileDialog1.FileName <> "" Then
             chemin = OpenFileDialog1.FileName
             If chemin <> "" Then
                 fichier_sans_chemin = extrait_nom_fichier(chemin)
-                Texte.LoadFile(CStr(fichier_sans_chemin))
+                Texte.LoadFile(chemin)
             End If
         End If
     End Sub

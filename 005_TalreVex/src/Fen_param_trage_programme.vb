@@ -60,7 +60,7 @@ Public Class Fen_paramétrage_programme
         With SaveFileDialog1
             .Title = "Choisir le nom du fichier"
             .Filter = "(*.tts)|*.tts"
-            If .ShowDialog() <> DialogResult.OK Then Exit Sub
+            If .ShowDialog() <> DialogResult.OK Then ChDir(Dir_général) : Exit Sub
         End With
         If SaveFileDialog1.FileName = "" Then Exit Sub
         Dim Nom_fich As String = SaveFileDialog1.FileName
@@ -91,7 +91,7 @@ Public Class Fen_paramétrage_programme
         With OpenFileDialog1
             .Title = "Choisir le nom du fichier"
             .Filter = "(*.tts)|*.tts"
-            If .ShowDialog() <> DialogResult.OK Then Exit Sub
+            If .ShowDialog() <> DialogResult.OK Then ChDir(Dir_général) : Exit Sub
         End With
         Dim i, qté As Int16
         If OpenFileDialog1.FileName = "" Then Exit Sub
@@ -99,12 +99,18 @@ Public Class Fen_paramétrage_programme
         Dim Nom_fich As String = OpenFileDialog1.FileName
 
         FileOpen(1, Nom_fich, OpenMode.Input)
-        Input(1, qté)
+        Try
+            Input(1, qté)
+            If qté > UBound(List_Prod) Then ReDim Preserve List_Prod(qté)
 
-        For i = 0 To qté
-            Input(1, List_Prod(i))
-        Next
-        FileClose(1)
+            For i = 0 To qté
+                Input(1, List_Prod(i))
+            Next
+        Catch ex As Exception
+            MsgBox("Erreur de lecture du fichier : " & ex.Message, vbOKOnly)
+        Finally
+            FileClose(1)
+        End Try
 
         dir_sauvegarde = CurDir()
         ChDir(Dir_général)

@@ -156,7 +156,7 @@ Public Class Fen_simulation_carte_EWMA
         h = Image.Height
 
         ' numcote is 0 until a bath is set, and nothing is drawn before then.
-        If numcote = 0 Then Exit Sub
+        If numcote = 0 Then Liberer(la_police, la_police2, la_police3, campinceau, campinceau2, campinceau3, structureau, structureau2, bleu, rouge, vert, orange2, orange, beige, bleu_fonce, rose, pink, my_pen, my_pen2, my_pen3, pen_jaune, pen_noir) : Exit Sub
 
         Don1.Refresh()
 
@@ -262,16 +262,16 @@ Public Class Fen_simulation_carte_EWMA
 
         premiere_colonne = 50
 
-        premiere_ligne = 20 + HauteurCarte + (HauteurCarte / 2) - (coef2 * lim_df)
+        premiere_ligne = 15 + HauteurCarte + (HauteurCarte / 2) - (coef2 * lim_df)
 
         a2 = 2 * coef2 * lim_df
 
         g.FillRectangle(vert, premiere_colonne, premiere_ligne, w - 52, a2)
 
         premiere_colonne = 50
-        Mx = 20 + HauteurCarte + (HauteurCarte / 2)
+        Mx = 15 + HauteurCarte + (HauteurCarte / 2)
         premiere_ligne = w - 2
-        My = 20 + HauteurCarte + (HauteurCarte / 2)
+        My = 15 + HauteurCarte + (HauteurCarte / 2)
 
         g.DrawLine(pen_jaune, premiere_colonne, Mx, premiere_ligne, My)
 
@@ -322,9 +322,9 @@ Public Class Fen_simulation_carte_EWMA
         g.FillRectangle(vert, premiere_colonne, premiere_ligne, w - 52, Ry)
 
         premiere_colonne = 50
-        Mx = 5 + (HauteurCarte * 2) + 20 + HauteurCarte - (HauteurCarte / 3)
+        Mx = 5 + (HauteurCarte * 2) + 20 + HauteurCarte - (Sigma * 1.128 * lim_r)
         premiere_ligne = w - 2
-        My = 5 + (HauteurCarte * 2) + 20 + HauteurCarte - (HauteurCarte / 3)
+        My = 5 + (HauteurCarte * 2) + 20 + HauteurCarte - (Sigma * 1.128 * lim_r)
 
         g.DrawLine(pen_jaune, premiere_colonne, Mx, premiere_ligne, My)
 
@@ -366,6 +366,8 @@ Public Class Fen_simulation_carte_EWMA
             Don1(3, R3).Value = Format(CarteEWMA(numcote).M(Rx), "0.00")
             If CarteEWMA(numcote).CalcRi(Rx) = True Then
                 Don1(4, R3).Value = Format(CarteEWMA(numcote).R(Rx), "0.00")
+            Else
+                Don1(4, R3).Value = ""
             End If
             Don1(5, R3).Value = CarteEWMA(numcote).Intervention(Rx)
 
@@ -413,6 +415,13 @@ Public Class Fen_simulation_carte_EWMA
 
 
         Next Rx
+        Liberer(la_police, la_police2, la_police3, campinceau, campinceau2, campinceau3, structureau, structureau2, bleu, rouge, vert, orange2, orange, beige, bleu_fonce, rose, pink, my_pen, my_pen2, my_pen3, pen_jaune, pen_noir)
+    End Sub
+
+    Private Shared Sub Liberer(ByVal ParamArray objets() As IDisposable)
+        For Each o As IDisposable In objets
+            o.Dispose()
+        Next
     End Sub
 
     Public Sub EWMA_init()

@@ -139,13 +139,16 @@ Partial Public Class Fen_simulation_cartes_Shewhart
         sf = New StringFormat()
         sf1 = New StringFormat()
 
+        Color_fonte.Dispose()
         Color_fonte = New SolidBrush(Color.Black)
         Color_color_rouge = New SolidBrush(Color.Red)
         Color_color_vert = New SolidBrush(Color.LightGreen)
         Color_color_gris = New SolidBrush(Color.OrangeRed)
         Color_color_rose = New SolidBrush(Color.Orange)
         Color_color_cremeclair = New SolidBrush(Color.LightYellow)
+        Color_color_bleu.Dispose()
         Color_color_bleu = New SolidBrush(Color.Blue)
+        Color_color.Dispose()
         Color_color = New SolidBrush(Color.Magenta)
         Dim Color_couleur_capa As New SolidBrush(Color.Bisque)
 
@@ -349,6 +352,26 @@ Partial Public Class Fen_simulation_cartes_Shewhart
             If ancienx0 > 0 Then g.DrawLine(Color_color_bleu_fonce, x_pos, ancienx0, X1, Y1)
             ancienx0 = Y1
         Next
+
+        fontlibelle.Dispose()
+        fontlecture.Dispose()
+        FontTitre.Dispose()
+        sf.Dispose()
+        sf1.Dispose()
+        Color_fonte.Dispose()
+        Color_color.Dispose()
+        Color_color_bleu.Dispose()
+        Color_color_rouge.Dispose()
+        Color_color_vert.Dispose()
+        Color_color_gris.Dispose()
+        Color_color_rose.Dispose()
+        Color_color_cremeclair.Dispose()
+        Color_couleur_capa.Dispose()
+        Color_color_bleu_fonce.Dispose()
+        Color_color_vert_fonce.Dispose()
+        Color_color_rouge_fonce.Dispose()
+        Color_color_jaune.Dispose()
+        Color_color_noir.Dispose()
 
     End Sub
 

@@ -190,7 +190,7 @@ Public Class Fen_simulation_production
             pos3.Visible = False
             pos2.Visible = True
         End If
-        If t = 30 Then
+        If t = 31 Then
             pos2.Visible = False
             pos1.Visible = True
         End If

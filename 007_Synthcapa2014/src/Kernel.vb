@@ -29,6 +29,7 @@ Public Class Kernel
         If Mean - 5 * Sigma > xcible Then
             Return 0
         End If
+        If Sigma = 0 Then Return 1
 
         ' Trapezoid rule from Mean - 5 Sigma up to xcible with step Sigma/1000, so a full 10 Sigma
         ' span takes 10,000 steps; with Sigma = 2 each step is 0.002. The last point is the last
@@ -48,6 +49,7 @@ Public Class Kernel
         If Mean + 5 * Sigma < xcible Then
             Return 0
         End If
+        If Sigma = 0 Then Return 1
 
         ' The negative step walks down from Mean + 5 Sigma toward xcible.
         For x = Mean + 5 * Sigma To xcible Step -(Sigma / 1000)
@@ -65,13 +67,14 @@ Public Class Kernel
         Dim integrale = y1 * Sigma
         Dim x = Mean - 5 * Sigma
         If pcible = 0 Then Return Mean - 5 * Sigma
-        ' Returns the first grid point where the accumulated area reaches pcible.
+        If Sigma = 0 Then Return Mean
+        ' Returns the first grid point where the accumulated area reaches pcible, or where the density has vanished past Mean + 5 Sigma.
         Do
             x += Sigma / 1000
             Dim y2 = dist.ProbabilityDensityFunction(x)
             integrale += (Sigma / 1000) * (y1 + y2) / 2
             y1 = y2
-        Loop Until (integrale >= pcible)
+        Loop Until (integrale >= pcible) Or (y1 = 0 And x > Mean + 5 * Sigma)
 
         Return x
     End Function

@@ -504,6 +504,11 @@ Friend Class CartMoyCoul
                 End If
             End If
         Next 'fin du remplissage de la grille
+        Font9.Dispose() : Font8.Dispose() : Font10B.Dispose()
+        Brush1.Dispose() : Brush2.Dispose() : ejelibre.Dispose() : ejeregl.Dispose() : ejeinact.Dispose()
+        prise_mesurebrush.Dispose() : Brush_Med.Dispose() : Brush_etape.Dispose() : sf.Dispose() : sf1.Dispose()
+        prise_mesurePen.Dispose() : InfSupPen.Dispose() : PtTinactPen.Dispose() : RefPen.Dispose() : IsoPen.Dispose()
+        EtalPen.Dispose() : RegPen.Dispose() : PenMed.Dispose() : PenL.Dispose()
 
     End Sub
     Private Sub CartMoyCoul_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing

@@ -87,6 +87,10 @@ Public Class Cartes
     ''' </summary>
     Private Sub Cartes_Closing(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
 
+        Dim fe As FormClosingEventArgs = TryCast(e, FormClosingEventArgs)
+        If fe IsNot Nothing AndAlso fe.CloseReason <> System.Windows.Forms.CloseReason.UserClosing Then
+            Return
+        End If
         e.Cancel = True
         Me.Hide()
 

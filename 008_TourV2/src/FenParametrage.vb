@@ -37,6 +37,8 @@ Public Class FenParametrage
 
     Private Sub RadioButton1_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton1.CheckedChanged
         FenPrincipale.efface()
-        FenPrincipale.PanelCentral.Controls.Add(Fen_installation.Panel1)
+        If (RadioButton1.Checked = True) Then
+            FenPrincipale.PanelCentral.Controls.Add(Fen_installation.Panel1)
+        End If
     End Sub
 End Class

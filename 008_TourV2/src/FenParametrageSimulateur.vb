@@ -59,8 +59,8 @@ Partial Public Class FenParametrageSimulateur
         Cm = Cm0
         Input(1, type_evolution)
         Input(1, SimSPC)
-        FileClose(1)
 lecture_pa:
+        FileClose(1)
     End Sub
     '-------------------------------------------------------------------------------------------
     Private Sub parametresGene_Closed(ByVal eventSender As Object, ByVal eventArgs As EventArgs) Handles MyBase.Closed

@@ -166,7 +166,7 @@ Partial Class FenSimulation
         Me.CommandCmc.Name = "CommandCmc"
         Me.CommandCmc.Size = New System.Drawing.Size(150, 123)
         Me.CommandCmc.TabIndex = 12
-        Me.CommandCmc.Text = "Capabilité R&R"
+        Me.CommandCmc.Text = "Capabilité R&&R"
         Me.CommandCmc.TextAlign = System.Drawing.ContentAlignment.TopCenter
         Me.CommandCmc.UseVisualStyleBackColor = True
         '

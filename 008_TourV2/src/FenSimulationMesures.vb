@@ -274,14 +274,17 @@ Friend Class FenSimulationMesures
         If Not Masque_carte Then
             For i = 1 To Taille_ech
                 ' Slots are 15 px apart starting at x = 25, so slot 5 is drawn at x = 85.
-                gx.DrawEllipse(New Pen(Color.BlueViolet), 10 + i * 15, h - 15, 10, 10)
-                gx.FillEllipse(New SolidBrush(Color.LightGray), 10 + i * 15, h - 15, 10, 10)
+                gx.DrawEllipse(Pens.BlueViolet, 10 + i * 15, h - 15, 10, 10)
+                gx.FillEllipse(Brushes.LightGray, 10 + i * 15, h - 15, 10, 10)
                 gx.DrawString("Echantillonnage", myFont, myBrush, 10, h - 35, myFormat)
             Next
             For i = 1 To Nb_ds_ech
-                gx.FillEllipse(New SolidBrush(Color.Indigo), 10 + i * 15, h - 15, 10, 10)
+                gx.FillEllipse(Brushes.Indigo, 10 + i * 15, h - 15, 10, 10)
             Next
         End If
+        myFormat.Dispose()
+        myBrush.Dispose()
+        myFont.Dispose()
     End Sub
 
     Private Sub PictureBox3_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles PictureBox3.Paint

@@ -54,6 +54,8 @@ Public Class FenSimulationMethode
         If eventSender.Checked Then
             NumeroCote = 1
             init_case()
+            ' This also runs while the form is being built, before any calculation window is open.
+            If FenCalculs.Visible Then FenCalculs.Close()
             OK1 = False
             OK2 = 0
             Me.Button_Calculs.Enabled = False
@@ -243,7 +245,7 @@ Public Class FenSimulationMethode
             Me.Button_Calculs.Visible = False
         Else
             Me.Button_Calculs.Visible = True
-            Me.Button_Calculs.Enabled = True
+            Me.Button_Calculs.Enabled = False
         End If
 
     End Sub

@@ -123,11 +123,14 @@ Public Class FenSimulationProd
         Else
             TextBoxProdDiam.MaxLength = 6
         End If
-        ' Double.MaxValue is treated as the failure value. Otherwise the text is rewritten with
-        ' three decimals.
-        If PointVirgule(TextBoxProdDiam.Text) <> Double.MaxValue Then
-            ReglageDiam = PointVirgule(TextBoxProdDiam.Text)
-            TextBoxProdDiam.Text = Format(ReglageDiam, "0.000")
+        ' Double.MaxValue is treated as the failure value. Otherwise the value is kept, and the
+        ' text is rewritten with three decimals when the box is not being typed in.
+        ' PointVirgule works on a copy: given the Text property itself, it would write the padded
+        ' text back into the box at each keystroke.
+        Dim texte As String = TextBoxProdDiam.Text
+        If PointVirgule(texte) <> Double.MaxValue Then
+            ReglageDiam = PointVirgule(texte)
+            If Not TextBoxProdDiam.Focused Then TextBoxProdDiam.Text = Format(ReglageDiam, "0.000")
         End If
     End Sub
 
@@ -137,9 +140,10 @@ Public Class FenSimulationProd
         Else
             TextBoxProdLong.MaxLength = 6
         End If
-        If PointVirgule(TextBoxProdLong.Text) <> Double.MaxValue Then
-            ReglageLong = PointVirgule(TextBoxProdLong.Text)
-            TextBoxProdLong.Text = Format(ReglageLong, "0.000")
+        Dim texte As String = TextBoxProdLong.Text
+        If PointVirgule(texte) <> Double.MaxValue Then
+            ReglageLong = PointVirgule(texte)
+            If Not TextBoxProdLong.Focused Then TextBoxProdLong.Text = Format(ReglageLong, "0.000")
         End If
     End Sub
 
@@ -515,7 +519,7 @@ Public Class FenSimulationProd
 
         If Total_prod > 1 Then
 
-            FenSimulation.Capa.Enabled = True
+            If Total_prod > 5 Then FenSimulation.Capa.Enabled = True
             FenSimulation.Mesure.Enabled = True
         End If
         If TypedeCarte = "Shainin" Then

@@ -329,6 +329,13 @@ L_Fin:
 
     End Sub
 
+    Private Function Interpole_quartile(ByVal X() As Double, ByVal g As Double, ByVal d As Double) As Double
+        ' Interpolates between the sorted values at positions g and g + 1 (1-based), kept inside X.
+        Dim bas As Integer = Math.Min(Math.Max(CInt(g) - 1, 0), X.Length - 1)
+        Dim haut As Integer = Math.Min(Math.Max(CInt(g), 0), X.Length - 1)
+        Return X(bas) + ((X(haut) - X(bas)) * d)
+    End Function
+
     Sub calcul_stat()
         Dim i, j, k As Integer
         Dim min As Double
@@ -353,7 +360,7 @@ L_Fin:
         With SD1
             .de = 1 : .à = Total_prod
             .nb_valeur = .à - .de + 1
-            Dim X(.nb_valeur) As Double
+            Dim X(.nb_valeur - 1) As Double
             .Pièce = "Axe"
             .Comp = 0
 
@@ -395,7 +402,7 @@ L_Fin:
             X(0) = Tab_Val(.de, Numcote)
             sai = 0
             For i = (.de + 1) To .à
-                X(i - .de - 1) = Tab_Val(i, Numcote)
+                X(i - .de) = Tab_Val(i, Numcote)
                 moy = Tab_Val(i, Numcote) - .Moy
                 min += moy
                 sa += moy ^ 2
@@ -431,9 +438,9 @@ L_Fin:
             ' third-quartile position. For n = 10 the positions are 2.75, 5.5 and 8.25, and the
             ' fractions used to interpolate between neighbouring sorted values are 0.75, 0.5 and
             ' 0.25.
-            .Q1 = X(Q3 - 1) + ((X(Q3) - X(Q3 - 1)) * d_Q1)
-            .Q2 = X(Q2 - 1) + ((X(Q2) - X(Q2 - 1)) * d_Q2)
-            .Q3 = X(Q1 - 1) + ((X(Q1) - X(Q1 - 1)) * d_Q3)
+            .Q1 = Interpole_quartile(X, g_Q1, d_Q1)
+            .Q2 = Interpole_quartile(X, g_Q2, d_Q2)
+            .Q3 = Interpole_quartile(X, g_Q3, d_Q3)
 
             'Calcul la définition
             For i = 1 To .nb_valeur - 1 Step 1
@@ -452,7 +459,9 @@ L_Fin:
             Array.Sort(arrondi_defi)
             ' The resolution starts at the smallest sorted value and can only be lowered here,
             ' never raised.
-            If arrondi_defi(0) < .définition Then .définition = arrondi_defi(0)
+            For i = 0 To arrondi_defi.Length - 1
+                If arrondi_defi(i) <> 0 AndAlso arrondi_defi(i) < .définition Then .définition = arrondi_defi(i)
+            Next
 
             'Calcul le nombre de classe
             .nb_classe = Math.Sqrt(.nb_valeur)
@@ -485,7 +494,7 @@ L_Fin:
                 moy = S2 + (.Largeur / 2) + (.Largeur * .nb_classe)
                 .His(.nb_classe).Milieu = moy
                 .nb_classe += 1
-            Loop While (.His(.nb_classe - 1).Milieu + .Largeur / 2) <= (.Max)
+            Loop While .nb_classe < .His.Length AndAlso (.His(.nb_classe - 1).Milieu + .Largeur / 2) <= (.Max)
             Dim X_sup, X_inf As Double
             'Graduation of the hystogramme
             For i = .de To .à
@@ -493,9 +502,9 @@ L_Fin:
                 For k = 0 To .nb_classe - 1
                     X_inf = (.His(k).Milieu - (.Largeur / 2))
                     X_sup = (.His(k).Milieu + (.Largeur / 2))
-                    ' Both bounds are strict, so a value lying exactly on a class edge is counted
-                    ' in no class.
-                    If moy > X_inf And moy < X_sup Then .His(k).Nb = .His(k).Nb + 1
+                    ' The lower bound is inclusive, so a value lying exactly on a class edge is
+                    ' counted in the class above it.
+                    If moy >= X_inf And moy < X_sup Then .His(k).Nb = .His(k).Nb + 1
                 Next
             Next
         End With

@@ -82,17 +82,19 @@ Public Class ClassImpression
         End If
 
         If dialog Then
-            Dim d As New PrintDialog
-            ' The choices made in the dialog go into this document's PrinterSettings, which Print
-            ' then uses.
-            d.Document = Me
-            If d.ShowDialog() <> DialogResult.OK Then Exit Function
+            Using d As New PrintDialog
+                ' The choices made in the dialog go into this document's PrinterSettings, which Print
+                ' then uses.
+                d.Document = Me
+                If d.ShowDialog() <> DialogResult.OK Then Exit Function
+            End Using
         End If
 
         If preview Then
-            Dim pview = New PrintPreviewDialog
-            pview.Document = Me
-            pview.ShowDialog()
+            Using pview = New PrintPreviewDialog
+                pview.Document = Me
+                pview.ShowDialog()
+            End Using
             ' Skipping Print here avoids printing twice, since the preview window has its own
             ' print button.
             Exit Function

@@ -25,6 +25,7 @@ Partial Public Class Mesure_inert2
     ''' Closing only hides the form, so its grid and state survive until the next Show.
     ''' </summary>
     Private Sub Mesure_inert2_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
+        If e.CloseReason <> CloseReason.UserClosing Then Return
         e.Cancel = True
         Me.Hide()
     End Sub

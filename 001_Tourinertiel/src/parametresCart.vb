@@ -22,6 +22,10 @@ Friend Class parametresCart
     ''' button's Close also ends up here.
     ''' </summary>
     Private Sub parametresCart_Closing(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
+        Dim fe As FormClosingEventArgs = TryCast(e, FormClosingEventArgs)
+        If fe IsNot Nothing AndAlso fe.CloseReason <> System.Windows.Forms.CloseReason.UserClosing Then
+            Return
+        End If
         e.Cancel = True
         Me.Hide()
     End Sub

@@ -162,6 +162,7 @@ Public Class saisie_de_la_matrice
     Private Sub Saisie_des_résultats_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         ' Closing is cancelled and the form hidden, so the instance and its grid survive and Load
         ' does not run again when it is shown next.
+        If e.CloseReason <> CloseReason.UserClosing Then Return
         e.Cancel = True
         Me.Hide()
     End Sub

@@ -513,6 +513,10 @@ Friend Class CartMoyCoul
     End Sub
     Private Sub CartMoyCoul_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
         ' The instance is reused, so OK (which calls Close) also just hides it.
+        Dim fe As FormClosingEventArgs = TryCast(e, FormClosingEventArgs)
+        If fe IsNot Nothing AndAlso fe.CloseReason <> System.Windows.Forms.CloseReason.UserClosing Then
+            Return
+        End If
         e.Cancel = True 'annule la fermeture du form
         Me.Hide()
     End Sub

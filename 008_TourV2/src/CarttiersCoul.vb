@@ -532,6 +532,10 @@ Friend Class CarttiersCoul
     End Sub
     Private Sub CartMoyCoul_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
         ' Closing is cancelled and the form hidden, so the same instance and its state are reused.
+        Dim fe As FormClosingEventArgs = TryCast(e, FormClosingEventArgs)
+        If fe IsNot Nothing AndAlso fe.CloseReason <> System.Windows.Forms.CloseReason.UserClosing Then
+            Return
+        End If
         e.Cancel = True
         Hide()
     End Sub

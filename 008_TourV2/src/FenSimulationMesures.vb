@@ -203,6 +203,10 @@ Friend Class FenSimulationMesures
     Private Sub formMesure_Closing(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing                        '////////////////////////////// l300
         ' The form is hidden rather than closed, so its sample state survives for the next
         ' opening.
+        Dim fe As FormClosingEventArgs = TryCast(e, FormClosingEventArgs)
+        If fe IsNot Nothing AndAlso fe.CloseReason <> System.Windows.Forms.CloseReason.UserClosing Then
+            Return
+        End If
         e.Cancel = True
         Me.Hide()
     End Sub

@@ -303,7 +303,10 @@ Module FonctionsGenerales
         WriteLine(1, SimSPC)
 
         FileClose(1)
+        Exit Sub
 L_Fin:
+        MsgBox("Erreur d'écriture du fichier Param_Tour : " & Err.Description)
+        FileClose(1)
     End Sub
 
     Public Sub Lit_param()
@@ -324,8 +327,8 @@ L_Fin:
         Input(1, SimSPC)
 
 
-        FileClose(1)
 L_Fin:
+        FileClose(1)
 
     End Sub
 

@@ -161,12 +161,8 @@ Public Class FenSimulation
 
             End With
 
-            ' When Masque_carte is True, the calculations cannot be started from this grid.
-            If Masque_carte = True Then
-                FenSimulationMethode.Button_Calculs.Enabled = False
-            Else
-                FenSimulationMethode.Button_Calculs.Enabled = True
-            End If
+            ' The calculations wait until both operators have measured twice.
+            FenSimulationMethode.Button_Calculs.Enabled = False
 
         End If
     End Sub

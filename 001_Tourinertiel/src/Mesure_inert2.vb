@@ -323,7 +323,7 @@ Partial Public Class Mesure_inert2
         ' Any failure jumps to the end and leaves the chart partly drawn.
         On Error GoTo err
 
-        If Tab_cart Is Nothing Then Exit Sub
+        If Tab_cart Is Nothing Then GoTo err
         Dim moyenne(UBound(Tab_cart(echantillon_actuel).ech)) As Double
 
         x0 = 10 'le trait commence à 10 pixels du bord de l'écran
@@ -344,8 +344,8 @@ Partial Public Class Mesure_inert2
         For ic = 0 To UBound(piece.cotes_plan)
             ' y_fin_cote is used as the height, so each strip is 19 px tall. The light green fill
             ' leaves 10 px of red at each end.
-            grTouteColonne.FillRectangle(New SolidBrush(Color.Red), 0, y_debut_cote, w, y_fin_cote)
-            grTouteColonne.FillRectangle(New SolidBrush(Color.LightGreen), x0, y_debut_cote, X - x0, y_fin_cote)
+            grTouteColonne.FillRectangle(Brushes.Red, 0, y_debut_cote, w, y_fin_cote)
+            grTouteColonne.FillRectangle(Brushes.LightGreen, x0, y_debut_cote, X - x0, y_fin_cote)
 
             Dim ecartbetaI, t_beta, ecartinf As Double
             nb_mesures = UBound(Tab_cart(echantillon_actuel).ech) + 1
@@ -358,14 +358,14 @@ Partial Public Class Mesure_inert2
             ligne_min = Int(XC - ((XC - x0) / ecartinf))
             taille_cote = Int(2 * (XC - x0) / ecartinf)
             If filtre_beta And Filtrage_écarts Then
-                grTouteColonne.FillRectangle(New SolidBrush(Color.Yellow), ligne_min, y_debut_cote, taille_cote, y_fin_cote)
+                grTouteColonne.FillRectangle(Brushes.Yellow, ligne_min, y_debut_cote, taille_cote, y_fin_cote)
             End If
             ' On the same scale this is the 3·SigCT/√N dead band.
             ecartinf = piece.cotes_plan(ic).IMax / piece.cotes_plan(ic).SigCT
             ligne_min = Int(XC - ((XC - x0) / (ecartinf * Math.Sqrt(nb_mesures))))
             taille_cote = Int(2 * (XC - x0) / (ecartinf * Math.Sqrt(nb_mesures)))
             If Filtrage_écarts Then
-                grTouteColonne.FillRectangle(New SolidBrush(Color.Green), ligne_min, y_debut_cote, taille_cote, y_fin_cote)
+                grTouteColonne.FillRectangle(Brushes.Green, ligne_min, y_debut_cote, taille_cote, y_fin_cote)
             End If
             ' Dots use another scale, on which the width X − x0 spans USL − LSL, centred on the
             ' target. DX is an Integer, so the value is truncated. With 176 px and a tolerance of
@@ -388,6 +388,13 @@ Partial Public Class Mesure_inert2
         y_fin_cote = y_debut_cote + GridView1.Rows(1).Height * (UBound(piece.cotes_plan) + 1)
         grTouteColonne.DrawLine(critererouge, X, y_debut_cote, X, y_fin_cote)
 err:
+        Police10.Dispose()
+        police8.Dispose()
+        Attributs.Dispose()
+        pinceauRouge.Dispose()
+        Forma.Dispose()
+        critereverti.Dispose()
+        critererouge.Dispose()
     End Sub
     ''' <summary>
     ''' Resyncs the option boxes with the shared settings, which other windows may change. Where a

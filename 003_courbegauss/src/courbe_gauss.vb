@@ -339,6 +339,8 @@ Public Class courbe_gauss
 
             g.DrawString(Langue(3), police1, plume1, affx - 20, Pantaz)
             g.DrawString(.cible.ToString(.formattol), police1, plume2, affx - 20, Pantaz + 15)
+            police1.Dispose() : police2.Dispose() : police3.Dispose() : plume1.Dispose() : plume2.Dispose()
+            myStringFormat.Dispose() : ligne1.Dispose() : ligne2.Dispose() : polo.Dispose() : ligne_cible.Dispose()
 
         End With
 

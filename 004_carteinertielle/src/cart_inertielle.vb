@@ -469,6 +469,7 @@ Public Class cart_inertielle
         chainefor = Format(donnnees_carte.cible, chainefor2)
         g.DrawString(chainefor, petite_police, traitN, 14, hauteurLI - 5)
 L0:
+        sf.Dispose()
     End Sub
 
     Private Sub carte_inertielle_Paint(sender As Object, e As PaintEventArgs) Handles Carte_inert.Paint
@@ -617,8 +618,9 @@ L0:
             Next
 
 
-        End If
 L0:
+            sf.Dispose()
+        End If
     End Sub
 
     Private Sub Carte_sigma_Paint(sender As Object, e As PaintEventArgs) Handles Cart_sigma.Paint
@@ -767,6 +769,8 @@ L0:
             Next
         End With
 L0:
+        sf.Dispose()
+        sf2.Dispose()
     End Sub
 
     Private Sub cart_inertielle_Load(sender As Object, e As EventArgs) Handles MyBase.Load

@@ -168,6 +168,11 @@ Partial Public Class plancheGalton
         st = Format(R.maxGR, "0.00")
         G.DrawString(": " & st, myfont3, couleurchiffre, 150, i)
         i = i + n
+        MyFont.Dispose()
+        myfont3.Dispose()
+        blacktextbrush.Dispose()
+        couleurchiffre.Dispose()
+        myformat3.Dispose()
 
     End Sub
     Private Sub PictureBox2_Paint(sender As Object, e As PaintEventArgs) Handles PictureBox2.Paint
@@ -178,7 +183,7 @@ Partial Public Class plancheGalton
 
         affichage.Width = 3
         ' Exits before sig is used as a divisor in the scaling below.
-        If sd1.sig = 0 Then Exit Sub
+        If sd1.sig = 0 Then affichage.Dispose() : Exit Sub
         Dim Hauteur_pictbox2, largeur_pictbox As Integer
         Dim Nx_gauss As Integer
         Hauteur_pictbox2 = PictureBox2.Height
@@ -190,6 +195,7 @@ Partial Public Class plancheGalton
         Dim i0 As Integer
         Select Case courbe_gauss
             Case 0
+                affichage.Dispose()
                 Exit Sub
             Case 1
                 ' Each histogram has its own baseline y, taken from the box height.
@@ -236,6 +242,7 @@ Partial Public Class plancheGalton
             G.DrawLine(affichage, P1, P2)
             P1 = P2
         Next
+        affichage.Dispose()
     End Sub
     Public Sub statistiques_descriptives(ByVal tableau() As Double)
         '-------------------------------------------  Statistiques descriptives  -------------------------------------------

@@ -528,6 +528,10 @@ Friend Class CarttiersCoul
             End If
 
         Next I
+        tahoma10.Dispose() : tahoma8.Dispose() : tahomaG.Dispose() : format.Dispose() : formatD.Dispose()
+        Black.Dispose() : Rouge.Dispose() : Vert.Dispose() : Orangered.Dispose() : Orange.Dispose() : BSeth.Dispose() : Magenta.Dispose() : Bei.Dispose()
+        CroixPen.Dispose() : Carrepen.Dispose() : encaastrait.Dispose() : moyennePen.Dispose() : etenduePen.Dispose()
+        DefautdrapeauPen.Dispose() : Limitepen.Dispose() : etenduePenmagenta.Dispose() : ReglagePen.Dispose()
 
     End Sub
     Private Sub CartMoyCoul_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing

@@ -300,6 +300,7 @@ Public Class Cartes
             YRP = YA
             XP = XA
         Next
+        police.Dispose() : LimitePen.Dispose() : CentrePen.Dispose() : MoyPen.Dispose() : EtenduePen.Dispose()
     End Sub
 
     Private Sub Cartes_Activated(sender As Object, e As EventArgs) Handles MyBase.Activated

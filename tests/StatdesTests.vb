@@ -32,6 +32,14 @@ Public Class StatdesTests
             Assert.Equal((3.5355).ToString("0.0000"), g(1, 4).Value)
             ' Row labels come from the traductions resource.
             Assert.False(String.IsNullOrEmpty(CStr(g(0, 3).Value)))
+
+            ' A single value analysed next gets its own histogram bar, and the table no longer shows the five values.
+            stat.don.Tableau = New Sample()
+            stat.don.Tableau.Add(7.0)
+            stat.affiche()
+            Dim graphique = stat.Controls.Find("chart1", True).OfType(Of DataVisualization.Charting.Chart)().First()
+            Assert.Contains(graphique.Series("x").Points, Function(p) p.YValues(0) = 1)
+            Assert.NotEqual("5", CStr(g(1, 1).Value))
         End Using
     End Sub
 End Class

@@ -86,14 +86,14 @@ Public Class TalreVexTests
         Return principale.PanelCentral.Controls.Contains(panneau)
     End Function
 
-    ''' <summary>Closes each modal box that opens (the program's MsgBox) and keeps its title.</summary>
+    ''' <summary>Closes each message box that opens (the program's MsgBox) and keeps its title.</summary>
     Private Function FermeMessages() As List(Of String)
         Dim vus As New List(Of String)
         Dim t As New Timer With {.Interval = 50}
         minuteries.Add(t)
         AddHandler t.Tick, Sub()
                                For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                                   If f.Modal Then vus.Add(f.Text) : f.Close()
+                                   If f.GetType().Name.Contains("MessageBox") Then vus.Add(f.Text) : f.Close()
                                Next
                            End Sub
         t.Start()
@@ -314,6 +314,22 @@ Public Class TalreVexTests
         prog.But_ouvrir.PerformClick()
         Assert.Equal(111, List_Prod(5))
         Assert.Equal(111, CInt(prog.grid1(1, 4).Value))
+
+        ' A programme of more days than the table holds is read whole; a file cut short is reported and closed again.
+        IO.File.WriteAllLines(fichier, {"120"}.Concat(Enumerable.Repeat("200", 121)))
+        RepondDialogue(prog.OpenFileDialog1, fichier)
+        prog.But_ouvrir.PerformClick()
+        Assert.Equal(200, List_Prod(120))
+        ReDim Preserve List_Prod(99)
+        IO.File.WriteAllLines(fichier, {"99", "0"})
+        RepondDialogue(prog.OpenFileDialog1, fichier)
+        Dim messages = FermeMessages()
+        prog.But_ouvrir.PerformClick()
+        Assert.Single(messages)
+        IO.File.Delete(fichier)
+        RepondDialogue(prog.SaveFileDialog1, fichier)
+        prog.But_enregistrer.PerformClick()
+        Assert.Equal(101, IO.File.ReadAllLines(fichier).Length)
     End Sub
 
     <Fact>

@@ -157,6 +157,9 @@ Public Class TourInertielTests
         ' L a = target + drift 5 + noise of σ 0.022: the mean of the lot lies near target + drift.
         Dim moyenne = Enumerable.Range(1, 10).Average(Function(i) Tab_Val(i).x(0))
         Assert.InRange(moyenne - piece.cotes_plan(0).Cible - valeurs_théo(5), -0.03, 0.03)
+        ' A negative lot typed in the box counts as 1.
+        p.Aff_lot.Text = "-5"
+        Assert.Equal(1, Lot)
     End Sub
 
     <Fact>

@@ -431,8 +431,11 @@ Public Class TourV2Tests
     <Fact>
     Public Sub Etude_R_et_R_deux_operateurs_et_calculs()
         Produire(20)
+        ' With the chart shown, as without it, Calcul waits for both operators' measurements.
+        Masque_carte = False
         Clic(Fen.FenSimulation.CommandCmc)
         Dim rr = Fen.FenSimulationMethode
+        Assert.False(rr.Button_Calculs.Enabled)
         Assert.Equal("20", rr.tableau(1, 0).Value)
         Assert.Equal("2", rr.tableau(10, 0).Value)
         Clic(rr.Homme2) : Clic(rr.Homme2)
@@ -456,6 +459,14 @@ Public Class TourV2Tests
         Dim cpc As Double = 0.04 / (6 * CDbl(sigma))
         Assert.Equal(Format(cpc, "0.00"), calc.Cmm.Text)
         Assert.StartsWith(If(cpc > 4, "Cpc > 4", "Cpc < 4"), calc.Res.Text)
+
+        ' Calculations made on the length close when the diameter is chosen again.
+        rr.lo.Checked = True
+        Clic(rr.Homme2) : Clic(rr.Homme2) : Clic(rr.Image1) : Clic(rr.Image1)
+        Clic(rr.Button_Calculs)
+        Assert.True(Fen.FenCalculs.Visible)
+        rr.di.Checked = True
+        Assert.False(Fen.FenCalculs.Visible)
     End Sub
 
     <Fact>

@@ -24,6 +24,7 @@ Public Class Fen_simulation
     ''' <param name="sender"></param>
     ''' <param name="e"></param>
     Private Sub Mesure_CheckedChanged(sender As Object, e As EventArgs) Handles Mesure.CheckedChanged
+        If Not Mesure.Checked Then Exit Sub
         FenPrincipale.efface()
         FenPrincipale.PanelCentral.Controls.Add(Fen_simulation_mesure.PanelCentral)
         FenPrincipale.PanelButTertiaires.Controls.Add(Fen_simulation_mesure.PanelButTertiaires)
@@ -49,6 +50,7 @@ Public Class Fen_simulation
     ''' <param name="sender"></param>
     ''' <param name="e"></param>
     Private Sub CommandCmc_CheckedChanged(sender As Object, e As EventArgs) Handles aff_film.CheckedChanged
+        If Not aff_film.Checked Then Exit Sub
         FenPrincipale.efface()
         FenPrincipale.PanelCentral.Controls.Add(Fen_simulation_film.PanelCentral)
         Fen_simulation_film.Film_production1.Valeurs = Tab_val

@@ -428,19 +428,18 @@ L_Fin:
             Array.Sort(X) ' On tri le tableau par ordre croissant
 
             ' Calcul des quartiles
-            Q3 = 0.25 * (.nb_valeur + 1)
-            g_Q1 = Int(Q3)
-            d_Q1 = Q3 - g_Q1
+            Q1 = 0.25 * (.nb_valeur + 1)
+            g_Q1 = Int(Q1)
+            d_Q1 = Q1 - g_Q1
             Q2 = 0.5 * (.nb_valeur + 1)
             g_Q2 = Int(Q2)
             d_Q2 = Q2 - g_Q2
-            Q1 = 0.75 * (.nb_valeur + 1)
-            g_Q3 = Int(Q1)
-            d_Q3 = Q1 - g_Q3
-            ' Local Q3 holds the first-quartile position 0.25*(n+1) and local Q1 the
-            ' third-quartile position. For n = 10 the positions are 2.75, 5.5 and 8.25, and the
-            ' fractions used to interpolate between neighbouring sorted values are 0.75, 0.5 and
-            ' 0.25.
+            Q3 = 0.75 * (.nb_valeur + 1)
+            g_Q3 = Int(Q3)
+            d_Q3 = Q3 - g_Q3
+            ' Local Q1, Q2 and Q3 hold the quartile positions 0.25, 0.5 and 0.75 × (n+1). For
+            ' n = 10 the positions are 2.75, 5.5 and 8.25, and the fractions used to interpolate
+            ' between neighbouring sorted values are 0.75, 0.5 and 0.25.
             .Q1 = Interpole_quartile(X, g_Q1, d_Q1)
             .Q2 = Interpole_quartile(X, g_Q2, d_Q2)
             .Q3 = Interpole_quartile(X, g_Q3, d_Q3)

@@ -21,7 +21,6 @@ Friend Class Aide
         ' A relative name resolves against the current working directory, not the program folder.
         Texte.LoadFile("Tour1.rtf")
         Exit Sub
-        Dim titre As Object
 L0:
         Dim chemin As String = ""
         OpenFileDialog1.Title = "Ficher " & Chr(34) & "Tour1.rtf" & Chr(34) & " introuvable, préciser le chemin"
@@ -33,7 +32,6 @@ L0:
         If chemin <> "" Then
             ' An error from here on is not caught by L0, because the handler is already running,
             ' so it goes to the caller.
-            titre = extrait_nom_fichier(chemin)
             Texte.LoadFile(chemin)
         End If
     End Sub
@@ -46,7 +44,6 @@ L0:
         On Error GoTo L0
         Texte.LoadFile("Tour2.rtf")
         Exit Sub
-        Dim titre As Object
 L0:
         Dim chemin As String = ""
         OpenFileDialog1.Title = "Ficher " & Chr(34) & "Tour2.rtf" & Chr(34) & " introuvable, préciser le chemin"
@@ -55,7 +52,6 @@ L0:
         If OpenFileDialog1.FileName = "" Then Exit Sub
         chemin = OpenFileDialog1.FileName
         If chemin <> "" Then
-            titre = extrait_nom_fichier(chemin)
             Texte.LoadFile(chemin)
         End If
     End Sub
@@ -68,7 +64,6 @@ L0:
         On Error GoTo L0
         Texte.LoadFile("Tour3.rtf")
         Exit Sub
-        Dim titre As Object
 L0:
         Dim chemin As String = ""
         OpenFileDialog1.Title = "Ficher " & Chr(34) & "Tour3.rtf" & Chr(34) & " introuvable, préciser le chemin"
@@ -77,7 +72,6 @@ L0:
         If OpenFileDialog1.FileName = "" Then Exit Sub
         chemin = OpenFileDialog1.FileName
         If chemin <> "" Then
-            titre = extrait_nom_fichier(chemin)
             Texte.LoadFile(chemin)
         End If
     End Sub
@@ -89,7 +83,6 @@ L0:
         On Error GoTo L0
         Texte.LoadFile("Tour2.rtf")
         Exit Sub
-        Dim titre As Object
 L0:
         Dim chemin As String = ""
         OpenFileDialog1.Title = "Ficher " & Chr(34) & "Tour2.rtf" & Chr(34) & " introuvable, préciser le chemin"
@@ -98,7 +91,6 @@ L0:
         If OpenFileDialog1.FileName = "" Then Exit Sub
         chemin = OpenFileDialog1.FileName
         If chemin <> "" Then
-            titre = extrait_nom_fichier(chemin)
             Texte.LoadFile(chemin)
         End If
 

@@ -9,7 +9,6 @@ Public Class Fen_misesES
         Exit Sub
 L0:
 
-        Dim fichier_sans_chemin
         Dim chemin As String = ""
         OpenFileDialog1.Title = "Ficher ""Bain2.rtf"" introuvable, préciser le chemin"
         ' LoadFile(path) accepts only RTF content, so the dialog offers .rtf files only.
@@ -17,7 +16,6 @@ L0:
         If OpenFileDialog1.ShowDialog() = System.Windows.Forms.DialogResult.OK AndAlso OpenFileDialog1.FileName <> "" Then
             chemin = OpenFileDialog1.FileName
             If chemin <> "" Then
-                fichier_sans_chemin = extrait_nom_fichier(chemin)
                 Texte.LoadFile(chemin)
             End If
         End If
@@ -33,14 +31,12 @@ L0:
         Exit Sub
 L0:
 
-        Dim fichier_sans_chemin
         Dim chemin As String = ""
         OpenFileDialog1.Title = "Ficher ""Bain1.rtf"" introuvable, préciser le chemin"
         OpenFileDialog1.Filter = "(*.rtf)|*.rtf"
         If OpenFileDialog1.ShowDialog() = System.Windows.Forms.DialogResult.OK AndAlso OpenFileDialog1.FileName <> "" Then
             chemin = OpenFileDialog1.FileName
             If chemin <> "" Then
-                fichier_sans_chemin = extrait_nom_fichier(chemin)
                 Texte.LoadFile(chemin)
             End If
         End If

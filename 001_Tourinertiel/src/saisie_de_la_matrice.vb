@@ -159,7 +159,7 @@ Public Class saisie_de_la_matrice
 
     End Sub
 
-    Private Sub Saisie_des_résultats_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub saisie_de_la_matrice_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         ' Closing is cancelled and the form hidden, so the instance and its grid survive and Load
         ' does not run again when it is shown next.
         If e.CloseReason <> CloseReason.UserClosing Then Return
@@ -167,7 +167,7 @@ Public Class saisie_de_la_matrice
         Me.Hide()
     End Sub
 
-    Private Sub Saisie_des_résultats_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub saisie_de_la_matrice_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ok = False
         Grid1.ClipboardMode = ClipboardMode.Copy Or ClipboardMode.Paste Or ClipboardMode.Cut Or ClipboardMode.Delete
 

@@ -230,7 +230,7 @@ L0:
     End Sub
 
 
-    Private Sub Control_histo_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub statdes_2015_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         affiche()
     End Sub
     Public Sub statistique_descriptive()

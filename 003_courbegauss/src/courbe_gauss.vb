@@ -348,7 +348,7 @@ Public Class courbe_gauss
         RaiseEvent modification()
     End Sub
 
-    Private Sub Form1_Resize(sender As Object, e As EventArgs) Handles MyBase.Resize
+    Private Sub courbe_gauss_Resize(sender As Object, e As EventArgs) Handles MyBase.Resize
         Histo1.Refresh()
     End Sub
 

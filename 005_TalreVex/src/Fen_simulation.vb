@@ -49,7 +49,7 @@ Public Class Fen_simulation
     ''' </summary>
     ''' <param name="sender"></param>
     ''' <param name="e"></param>
-    Private Sub CommandCmc_CheckedChanged(sender As Object, e As EventArgs) Handles aff_film.CheckedChanged
+    Private Sub aff_film_CheckedChanged(sender As Object, e As EventArgs) Handles aff_film.CheckedChanged
         If Not aff_film.Checked Then Exit Sub
         FenPrincipale.efface()
         FenPrincipale.PanelCentral.Controls.Add(Fen_simulation_film.PanelCentral)

@@ -312,7 +312,7 @@ Public Class Synth_capa
         trace()
     End Sub
 
-    Private Sub Control_histo_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub Synth_capa_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Forces the target band on before the first display.
         don.pas_de_cible = False
         Affiche()
@@ -2920,7 +2920,7 @@ Public Class Synth_capa
         ThrowDistribEvent(sender)
     End Sub
 
-    Private Sub RadioButton5_Gamma_Click(sender As Object, e As EventArgs) Handles RadioButton5_Kernel.Click
+    Private Sub RadioButton5_Kernel_Click(sender As Object, e As EventArgs) Handles RadioButton5_Kernel.Click
         don.type_de_distrib = Math_Stat_C.Capabilite.type_distrib.Kernel
         trace()
         ThrowDistribEvent(sender)

@@ -85,7 +85,7 @@ Friend Class CarttiersCoul
     ''' The form is hidden rather than closed, so the grid is rebuilt each time it is shown again;
     ''' also on Load, since under Mono the chart may paint before the form is activated.
     ''' </summary>
-    Private Sub CartMoyCoul_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Activated, MyBase.Load
+    Private Sub CarttiersCoul_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Activated, MyBase.Load
         ecrit_tableau()
 
         don.Refresh()
@@ -534,7 +534,7 @@ Friend Class CarttiersCoul
         DefautdrapeauPen.Dispose() : Limitepen.Dispose() : etenduePenmagenta.Dispose() : ReglagePen.Dispose()
 
     End Sub
-    Private Sub CartMoyCoul_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
+    Private Sub CarttiersCoul_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
         ' Closing is cancelled and the form hidden, so the same instance and its state are reused.
         Dim fe As FormClosingEventArgs = TryCast(e, FormClosingEventArgs)
         If fe IsNot Nothing AndAlso fe.CloseReason <> System.Windows.Forms.CloseReason.UserClosing Then
@@ -543,7 +543,7 @@ Friend Class CarttiersCoul
         e.Cancel = True
         Hide()
     End Sub
-    Private Sub CartMoyCoul_SizeChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.SizeChanged
+    Private Sub CarttiersCoul_SizeChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.SizeChanged
         dessin_carte.Refresh()
     End Sub
 

@@ -21,11 +21,8 @@ Friend Class parametresCart
     ''' Cancelling the close keeps this instance and its controls alive for later showings; the OK
     ''' button's Close also ends up here.
     ''' </summary>
-    Private Sub parametresCart_Closing(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
-        Dim fe As FormClosingEventArgs = TryCast(e, FormClosingEventArgs)
-        If fe IsNot Nothing AndAlso fe.CloseReason <> System.Windows.Forms.CloseReason.UserClosing Then
-            Return
-        End If
+    Private Sub parametresCart_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
+        If e.CloseReason <> CloseReason.UserClosing Then Return
         e.Cancel = True
         Me.Hide()
     End Sub

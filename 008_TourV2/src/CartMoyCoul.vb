@@ -511,12 +511,9 @@ Friend Class CartMoyCoul
         EtalPen.Dispose() : RegPen.Dispose() : PenMed.Dispose() : PenL.Dispose()
 
     End Sub
-    Private Sub CartMoyCoul_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
+    Private Sub CartMoyCoul_FormClosing(ByVal sender As Object, ByVal e As FormClosingEventArgs) Handles MyBase.FormClosing
         ' The instance is reused, so OK (which calls Close) also just hides it.
-        Dim fe As FormClosingEventArgs = TryCast(e, FormClosingEventArgs)
-        If fe IsNot Nothing AndAlso fe.CloseReason <> System.Windows.Forms.CloseReason.UserClosing Then
-            Return
-        End If
+        If e.CloseReason <> CloseReason.UserClosing Then Return
         e.Cancel = True 'annule la fermeture du form
         Me.Hide()
     End Sub

@@ -85,12 +85,9 @@ Public Class Cartes
     ''' Closing is cancelled and the window hidden instead, so Quitter and Close only hide it and
     ''' the same instance can be shown again.
     ''' </summary>
-    Private Sub Cartes_Closing(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
+    Private Sub Cartes_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
 
-        Dim fe As FormClosingEventArgs = TryCast(e, FormClosingEventArgs)
-        If fe IsNot Nothing AndAlso fe.CloseReason <> System.Windows.Forms.CloseReason.UserClosing Then
-            Return
-        End If
+        If e.CloseReason <> CloseReason.UserClosing Then Return
         e.Cancel = True
         Me.Hide()
 

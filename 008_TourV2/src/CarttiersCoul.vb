@@ -534,12 +534,9 @@ Friend Class CarttiersCoul
         DefautdrapeauPen.Dispose() : Limitepen.Dispose() : etenduePenmagenta.Dispose() : ReglagePen.Dispose()
 
     End Sub
-    Private Sub CarttiersCoul_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
+    Private Sub CarttiersCoul_FormClosing(ByVal sender As Object, ByVal e As FormClosingEventArgs) Handles MyBase.FormClosing
         ' Closing is cancelled and the form hidden, so the same instance and its state are reused.
-        Dim fe As FormClosingEventArgs = TryCast(e, FormClosingEventArgs)
-        If fe IsNot Nothing AndAlso fe.CloseReason <> System.Windows.Forms.CloseReason.UserClosing Then
-            Return
-        End If
+        If e.CloseReason <> CloseReason.UserClosing Then Return
         e.Cancel = True
         Hide()
     End Sub

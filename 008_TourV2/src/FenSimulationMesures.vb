@@ -200,13 +200,10 @@ Friend Class FenSimulationMesures
         End Select
     End Sub
 
-    Private Sub formMesure_Closing(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing                        '////////////////////////////// l300
+    Private Sub formMesure_FormClosing(ByVal sender As System.Object, ByVal e As FormClosingEventArgs) Handles Me.FormClosing                        '////////////////////////////// l300
         ' The form is hidden rather than closed, so its sample state survives for the next
         ' opening.
-        Dim fe As FormClosingEventArgs = TryCast(e, FormClosingEventArgs)
-        If fe IsNot Nothing AndAlso fe.CloseReason <> System.Windows.Forms.CloseReason.UserClosing Then
-            Return
-        End If
+        If e.CloseReason <> CloseReason.UserClosing Then Return
         e.Cancel = True
         Me.Hide()
     End Sub

@@ -28,6 +28,7 @@ Public Class TourInertielTests
         Tab_Val = Nothing : Tab_cart = Nothing : echantillon_actuel = 0 : Piece_cont = 0
         Array.Clear(tab_correcteur, 0, tab_correcteur.Length)
         Filtrage_écarts = True : correction_complete = True : filtre_beta = False : pondération_réglage = False
+        filtrage_sur_correcteurs = False
         beta = 0.1 : Type_de_correction = 0
         F.Form_principale.Horloge.Interval = 1          ' the lathe animation, shortened
         Pompe()
@@ -273,6 +274,45 @@ Public Class TourInertielTests
         Assert.Equal(avant(9) + 0.003, valeurs_théo(9), 10)
         Assert.Equal(coutAvant + 4, Cout)
         Assert.All(tab_correcteur, Sub(v) Assert.Equal(0.0, v))
+    End Sub
+
+    <Fact>
+    Public Sub Filtrage_sur_correction_ecarte_les_correcteurs_dans_leur_incertitude()
+        Demarre()
+        Produit(3)
+        SurCible()
+        For i = 1 To 3
+            Tab_Val(i).x(0) = 5.45           ' L a: 0.05 lies within 3·SigCT = 0.067
+            Tab_Val(i).x(1) = 3.73           ' L b: 0.01 lies beyond 3·SigCT = 0.005
+        Next
+        SaisitMatrice()
+        filtrage_sur_correcteurs = True
+        Banc()
+        Mesure(3, 3)
+        ' Weighted steering: the offsets are divided by IMax, and their variances by IMax² with them.
+        Assert.Equal(0.0, tab_correcteur(0))
+        Assert.Equal(-0.01, tab_correcteur(1), 10)
+    End Sub
+
+    <Fact>
+    Public Sub Mot_de_passe_du_simulateur_lu_dans_les_reglages()
+        Demarre()
+        Dim reglages = Tour_inertiel.My.MySettings.Default
+        F.passe.Show()
+        Try
+            F.passe.TextBox1.Text = "brirenex"
+            Assert.True(F.paramètre_tour.Visible)
+            F.paramètre_tour.Hide()
+            reglages("Mot_de_passe") = "Atelier"
+            F.passe.TextBox1.Text = "BRIRENEX"
+            Assert.False(F.paramètre_tour.Visible)
+            F.passe.TextBox1.Text = "Atelier"
+            Assert.True(F.paramètre_tour.Visible)
+        Finally
+            reglages("Mot_de_passe") = "BRIRENEX"
+            F.paramètre_tour.Hide()
+            F.passe.Hide()
+        End Try
     End Sub
 
     Private Shared Iterator Function Descendants(c As Control) As IEnumerable(Of Control)

@@ -661,8 +661,10 @@ fin:
 
         If pondération_inertielle Then
             For c = 1 To 12
-                ' Offsets are scaled by the same IMax so they match the scaled incidence rows.
+                ' Offsets, and so their variances, are scaled by the same IMax so they match the
+                ' scaled incidence rows.
                 cmi2(c) = mesure_moy(c) / piece.cotes_plan(c - 1).IMax
+                matricedeCovariances(c, c) /= Math.Pow(piece.cotes_plan(c - 1).IMax, 2)
             Next
             MAT_VECT_MUL(matrice_pilotage_ponderee, cmi2, correction)
             MAT_MUL(matrice_pilotage_ponderee, matricedeCovariances, matricedeCovariances_correcteurs)

@@ -16,7 +16,7 @@ Public Class passe
     ''' </summary>
     Private Sub TextBox1_TextChanged(sender As Object, e As EventArgs) Handles TextBox1.TextChanged
         MOT = TextBox1.Text
-        If MOT = "BRIRENEX" Or MOT = "brirenex" Then
+        If MOT = My.Settings.Mot_de_passe Or MOT = LCase(My.Settings.Mot_de_passe) Then
             paramètre_tour.Show()
             Me.Hide()
         End If

@@ -316,11 +316,11 @@ Public Class cart_inertielle
         Dim sf As New StringFormat
         Dim wpic As Integer = Cart_Moy.Width
         Dim hpic = Cart_Moy.Height
-        Dim Xb, S, Xmax, Xmin As Double
+        Dim Xb, S, Xmax, Xmin, hauteur As Double
 
         Dim i, j As Int16
         Dim x_graf As Double
-        Dim larg, hauteur, hauteurLS, hauteurLI, x, y_prec As Integer
+        Dim larg, hauteurLS, hauteurLI, x, y_prec As Integer
         Dim chainefor, chainefor2 As String
         Dim xtitre As Integer
         sf.Alignment = StringAlignment.Center
@@ -370,7 +370,7 @@ Public Class cart_inertielle
         Next
 
         ' calcul des conversions
-        hauteur = CInt((Ly_min - Ly_max) / (ct.MaxXb - ct.MinXb))
+        hauteur = (Ly_min - Ly_max) / (ct.MaxXb - ct.MinXb)
 
         ' calcul de x
         x_graf = Int(largcadre / 3)
@@ -478,13 +478,13 @@ L0:
             Dim sf As New StringFormat
             Dim wpic As Integer = Carte_inert.Width
             Dim hpic = Carte_inert.Height
-            Dim Inertie As Double
+            Dim Inertie, hauteur As Double
 
             Dim i As Int16
             Dim j As Integer
 
             Dim x_graf As Double
-            Dim larg, hauteur, hauteur_high, hauteur_low, x, y As Integer
+            Dim larg, hauteur_high, hauteur_low, x, y As Integer
             Dim chainefor, chainefor2 As String
             Dim xtitre As Integer
             sf.Alignment = StringAlignment.Center
@@ -530,7 +530,7 @@ L0:
             Next
 
             ' calcul des conversions
-            hauteur = CInt(hautcadre / maxtot)
+            hauteur = hautcadre / maxtot
 
             ' calcul de x
             x_graf = Int(largcadre / 3) + 1
@@ -629,12 +629,12 @@ L0:
         Dim sf2 As New StringFormat
         Dim wpic As Integer = Cart_sigma.Width
         Dim hpic = Cart_sigma.Height
-        Dim Inertie As Double
+        Dim Inertie, hauteur As Double
 
         Dim i As Int16
         Dim j As Integer
         Dim x_graf As Double
-        Dim larg, hauteur, hauteur_high, hauteur_low, x As Integer
+        Dim larg, hauteur_high, hauteur_low, x As Integer
         Dim chainefor, chainefor2 As String
         Dim xtitre As Integer
         sf.Alignment = StringAlignment.Center
@@ -671,7 +671,7 @@ L0:
             End If
 
             ' calcul des conversions
-            hauteur = CInt(hautcadre / .MaxSigma)
+            hauteur = hautcadre / .MaxSigma
 
             ' calcul de x
 

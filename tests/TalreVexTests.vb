@@ -199,6 +199,7 @@ Public Class TalreVexTests
         Fen.Fen_simulation.Mesure.Checked = True
         Dim m = Fen.Fen_simulation_mesure
         Assert.Equal(CDec(n), m.NumMesure.Value)
+        Tab_val(n - 4) = Tab_val(n - 3) + 1
         For k As Integer = 0 To 2
             m.Mesures.PerformClick()
             Assert.Equal(Format(Tab_val(n - 1 - k), "0.0"), m.Prof_text.Text)
@@ -206,6 +207,11 @@ Public Class TalreVexTests
             Assert.Equal(Format(Tab_val(n - 1 - k) - 7, "0.0"), m.ecart_text.Text)
         Next
         Assert.Equal(cout0 + 18, CDbl(Cout), 9)
+        ' A repaint, once the selector has moved on to the next piece, keeps the mark at the depth shown.
+        Dim image As New Bitmap(m.PictureBox1.Width, m.PictureBox1.Height)
+        m.PictureBox1.DrawToBitmap(image, m.PictureBox1.ClientRectangle)
+        Dim x1 As Integer = (80 + (Tab_val(n - 3) - 7) * 10) * image.Width / 130
+        Assert.Equal(Color.Purple.ToArgb(), image.GetPixel(x1, 10).ToArgb())
         ' The sample of 3 is full: it goes to the Shewhart table with the number of its last part.
         Assert.Equal(1, nb_echant)
         Assert.Equal({Tab_val(n - 1), Tab_val(n - 2), Tab_val(n - 3), n - 2},
@@ -216,9 +222,21 @@ Public Class TalreVexTests
         m.Poubelle.PerformClick()
         Assert.Equal(n - 1, CInt(Total_prod))
         Assert.Equal(apres, Tab_val(n - 3))
+        ' It only shows the piece selected: no reading, no cost, and the selector stays.
+        Assert.Equal(CDec(n - 3), m.NumMesure.Value)
+        Assert.Equal(Format(Tab_val(n - 4), "0.0"), m.Prof_text.Text)
+        Assert.Equal(3, Nb_ds_ech)
+        Assert.Equal(cout0 + 18, CDbl(Cout), 9)
         m.Nouv_ech.PerformClick()
         Assert.Equal(0, Nb_ds_ech)
         Assert.False(m.Nouv_ech.Visible)
+        ' Every piece thrown away: the panel repaints and Mesure measures nothing, without an error.
+        While Total_prod > 0
+            m.Poubelle.PerformClick()
+        End While
+        m.PictureBox1.DrawToBitmap(image, m.PictureBox1.ClientRectangle)
+        m.Mesures.PerformClick()
+        Assert.Equal(0D, m.NumMesure.Value)
     End Sub
 
     <Fact>

@@ -22,7 +22,9 @@ Public Class Fen_simulation_mesure
             NumMesure.Maximum = Total_prod
             If NumMesure.Value > Total_prod Then NumMesure.Value = Total_prod
             Num_pièce_mesurée.Text = "Pièce n° " & NumMesure.Value
-            Affiche_mesure()
+            ' The piece now shown is only displayed: no new reading, cost or move of the selector.
+            Piece_aff = NumMesure.Value
+            If Piece_aff > 0 Then Aff_prof(Piece_aff)
         End If
     End Sub
     Private Sub Aff_prof(ByRef i As Short)
@@ -69,7 +71,7 @@ Public Class Fen_simulation_mesure
         Cout += 6
         ' The next measurement defaults to the earlier piece.
         If NumMesure.Value > NumMesure.Minimum Then NumMesure.Value -= 1
-        If NumMesure.Value < 1 Then NumMesure.Value = 1
+        If NumMesure.Value < 1 Then NumMesure.Value = Math.Min(1, NumMesure.Maximum)
     End Sub
 
     Private Sub Mesures_Click(sender As Object, e As EventArgs) Handles Mesures.Click
@@ -89,7 +91,7 @@ Public Class Fen_simulation_mesure
         If ecart_text.Text <> "" Then
             ' Value 7 sits at 80/130 of the width and each unit moves the mark 10/130; with a
             ' width of 359, a value of 7 gives x1 = 221.
-            x1 = (80 + (Tab_val(NumMesure.Value - 1) - 7) * 10) * PictureBox1.Size.Width / 130
+            x1 = (80 + (profondeur - 7) * 10) * PictureBox1.Size.Width / 130
             raz = New Rectangle(x1 - 2, 5, 7, PictureBox1.Size.Height - 40)
             graphiques.FillRectangle(Brushes.Purple, raz)
         End If

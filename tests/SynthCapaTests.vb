@@ -79,6 +79,18 @@ Public Class SynthCapaTests
     End Sub
 
     <Fact>
+    Public Sub InitParametreLoi_Weibull_3P_fait_monter_la_position_jusqu_au_minimum()
+        ' Near zero the search starts at min − 2 s = 0.2 − 2.3, past −min, and must still climb towards min.
+        Dim valeurs() As Double = {0.2, 0.5, 0.9, 1.2, 1.4, 1.8, 2.1, 2.5, 3.0, 3.8}
+        Using c As Synth_capa = Capa(valeurs, 0, 10)
+            c.InitParametreLoi(Math_Stat_C.Capabilite.type_distrib.loi_weibull3)
+            Dim loi = DirectCast(GetType(Synth_capa).GetField("parametre_loi", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(c), Double())
+            Dim depart As Double = 0.2 - 2 * Math_Stat_C.Function_stat.STD(New Sample(valeurs))
+            Assert.InRange(loi(2), depart + 0.000001, 0.2)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub Redessin_garde_une_p_value_et_la_courbe_lognormale_a_l_echelle_des_classes()
         Dim c As Synth_capa = Capa(Diametres, 9.98, 10.02)
         Using f As Form = Hote(c)

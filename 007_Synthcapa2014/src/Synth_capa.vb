@@ -2797,9 +2797,8 @@ Public Class Synth_capa
                 GOFminus1 = 0
 
                 ' The location rises while the fit probability keeps increasing. It stops on the
-                ' first drop, or when |location| reaches |minimum|. That bound compares
-                ' magnitudes, so a minimum of 0, or a start such as −1 for a minimum of 1, ends
-                ' after one fit.
+                ' first drop, or when the location reaches the minimum, so every fit keeps the
+                ' shifted values above 0.
                 Do
 
                     tempDBD.Clear()
@@ -2819,7 +2818,7 @@ Public Class Synth_capa
                     GOFminus1 = weib3.GoodnessOfFit.Probability
                     parametre_loi(2) += increment
 
-                Loop Until valeur2 < 0 Or Math.Abs(parametre_loi(2)) >= Math.Abs(valeur)
+                Loop Until valeur2 < 0 Or parametre_loi(2) >= valeur
 
                 ' le bonne valeur est la précédente
                 parametre_loi(2) -= increment

@@ -252,6 +252,15 @@ Public Class TourV2Tests
         Tic(Fen.FenSimulationProd.Horloge2, 2)
         Produire(1)
         Assert.Equal(1, CInt(prod_outil))
+        ' Evolution 1 with an insert worn past 1400 parts: the lengths spread with σ 0.004.
+        Clic(principale.butParametrage)
+        Clic(Fen.FenParametrage.butSimulateur)
+        Clic(Fen.FenParametrageSimulateur.Prod1)
+        prod_outil = 1450
+        Produire(20)
+        Dim longueurs = Enumerable.Range(CInt(Total_prod) - 19, 20).Select(Function(i) Tab_Val(i, 2)).ToArray()
+        Dim moyenne As Double = longueurs.Average()
+        Assert.InRange(Math.Sqrt(longueurs.Sum(Function(v) (v - moyenne) ^ 2) / 19), 0, 0.012)
     End Sub
 
     <Fact>
@@ -350,6 +359,9 @@ Public Class TourV2Tests
         Assert.Equal("Cartes de contrôle au tiers central", t.Text)
         Assert.Equal(c.don(2, 2).Value, t.don(2, 2).Value)
         Assert.Equal(c.don(3, 2).Value, t.don(3, 2).Value)
+        ' Activated again, Diamètre still checked: the grid it clears is filled again.
+        Evenement(t, "OnActivated", EventArgs.Empty)
+        Assert.Equal(c.don(2, 2).Value, t.don(2, 2).Value)
     End Sub
 
     <Fact>

@@ -89,6 +89,8 @@ Friend Class CarttiersCoul
         ecrit_tableau()
 
         don.Refresh()
+        ' The grid was just cleared: when the chosen dimension is already checked, no CheckedChanged redraws it.
+        dessin_carte.Refresh()
 
     End Sub
     ''' <summary>

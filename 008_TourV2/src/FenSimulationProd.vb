@@ -304,7 +304,7 @@ Public Class FenSimulationProd
             Case 1
 
                 If Num < 1401 Then bb = 0.0025
-                If Num > 1400 And Num < 1901 Then bb = 0.04
+                If Num > 1400 And Num < 1901 Then bb = 0.004
                 If Num > 1900 Then bb = 0.008
 
                 If Num < 1401 Then evolution = Num * 0.000025
